@@ -1,0 +1,4 @@
+Partial Class Kampfsimulator
+    Inherits System.Windows.Forms.Form
+
+End Class

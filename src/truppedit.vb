@@ -1,0 +1,401 @@
+Public Class truppedit
+
+    Dim labels(12)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        Dim i As Short
+        For i = 3 To 12
+            If ComboBox1.SelectedIndex = 0 Then
+                labels(i).image = Image.FromFile("Icons/" & i - 2 & ".gif")
+            End If
+            If ComboBox1.SelectedIndex = 1 Then
+                labels(i).image = Image.FromFile("Icons/" & i + 8 & ".gif")
+            End If
+            If ComboBox1.SelectedIndex = 2 Then
+                labels(i).image = Image.FromFile("Icons/" & i + 18 & ".gif")
+            End If
+        Next
+    End Sub
+
+    Private Sub truppedit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        labels(0) = Label1
+        labels(1) = Label2
+        labels(2) = Label3
+        labels(3) = Label4
+        labels(4) = Label5
+        labels(5) = Label6
+        labels(6) = Label7
+        labels(7) = Label8
+        labels(8) = Label9
+        labels(9) = Label10
+        labels(10) = Label11
+        labels(11) = Label12
+        labels(12) = Label13
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        'speichern, bzw. abändern 
+        Dim i, i1 As Short
+        If ttt = 0 Then MsgBox("keine Datenbank vorhanden!") : Exit Sub
+        For i = 0 To ttt - 1
+            If TextBox1.Text = "" Then MsgBox("Sie haben keinen Namen angegeben!") : Exit Sub
+            If TextBox14.Text = "" Then MsgBox("Sie haben kein pers. Passwort angegeben!") : Exit Sub
+            If TextBox3.Text = "" Then MsgBox("Sie haben kein Ally-Passwort angegeben!") : Exit Sub
+
+            If dat(i)(1) = TextBox1.Text Then 'ist schon gespeichert. Dessen Daten werden überschrieben
+                Dim akt = MsgBox("Wollen Sie die alten Daten dieses Spielers Überschreiben?", MsgBoxStyle.YesNo)
+                If akt = 6 Then
+                    Dim ppw As String = InputBox("Geben Sie das pers. Passwort an, welches vor den Änderungen wirksam war!")
+                    If ppw = dat(i)(15) Then
+
+                        dat(i)(0) = TextBox3.Text
+                        dat(i)(2) = TextBox2.Text
+                        dat(i)(3) = ComboBox1.SelectedItem
+                        dat(i)(4) = Val(TextBox4.Text)
+                        dat(i)(5) = Val(TextBox5.Text)
+                        dat(i)(6) = Val(TextBox6.Text)
+                        dat(i)(7) = Val(TextBox7.Text)
+                        dat(i)(8) = Val(TextBox8.Text)
+                        dat(i)(9) = Val(TextBox9.Text)
+                        dat(i)(10) = Val(TextBox10.Text)
+                        dat(i)(11) = Val(TextBox11.Text)
+                        dat(i)(12) = Val(TextBox12.Text)
+                        dat(i)(13) = Val(TextBox13.Text)
+                        dat(i)(14) = Now.Date & " " & Now.Hour & ":" & Now.Minute
+
+                        dat(i)(15) = TextBox14.Text
+                        geändert = dat(i)(1)
+
+                        Dim nr As Short = FreeFile()
+                        Dim datei = "TRP.car"
+                        FileOpen(nr, datei, OpenMode.Output)
+                        'alles übertragen:
+                        Dim stri As String
+                        'in die Datei schreiben
+                        'den string vorher verschlüsseln
+                        Dim ii As Short
+                        For ii = 0 To ttt - 1
+                            stri = stri & verschlüssler2(dat(ii)(0)) & "|" _
+                            & verschlüssler2(dat(ii)(1)) & "|" _
+                            & verschlüssler2(dat(ii)(2)) & "|" _
+                            & verschlüssler2(dat(ii)(3)) & "|" _
+                            & verschlüssler(13, dat(ii)(4)) & "|" _
+                            & verschlüssler(12, dat(ii)(5)) & "|" _
+                            & verschlüssler(11, dat(ii)(6)) & "|" _
+                            & verschlüssler(10, dat(ii)(7)) & "|" _
+                            & verschlüssler(9, dat(ii)(8)) & "|" _
+                            & verschlüssler(8, dat(ii)(9)) & "|" _
+                            & verschlüssler(7, dat(ii)(10)) & "|" _
+                            & verschlüssler(6, dat(ii)(11)) & "|" _
+                            & verschlüssler(5, dat(ii)(12)) & "|" _
+                            & verschlüssler(4, dat(ii)(13)) & "|" _
+                            & verschlüssler2(dat(ii)(14)) & "|" _
+                            & verschlüssler2(dat(ii)(15)) & Chr(10)
+                        Next
+                        stri = stri.TrimEnd(Chr(10))
+
+                        Print(nr, stri)
+                        FileClose(nr)
+                        nr = FreeFile()
+                        datei = "han"
+                        FileOpen(nr, datei, OpenMode.Output)
+                        Print(nr, geändert)
+                        FileClose(nr)
+                    Else
+                        MsgBox("falsches Passwort!")
+                    End If
+                End If
+            Else
+                i1 = i1 + 1
+            End If
+            If i1 = ttt Then MsgBox("Spieler existiert nicht! bitte legen sie ihn neu an!") : Exit Sub
+        Next
+        Me.Close()
+
+    End Sub
+    Function verschlüssler(ByVal verschl As Short, ByVal zahl As String)
+        Dim chrr(26) As Char
+        Dim dez As Integer
+        Dim neu As String
+        Dim haupt As Short
+        Dim i As Short
+        For i = 0 To 25
+            chrr(i) = Chr(65 + i)
+        Next
+        If zahl = "" Then zahl = 0
+
+        dez = Int(zahl)
+
+        Do Until dez = 0
+            haupt = dez Mod Int(verschl)
+
+            If haupt < 10 Then neu = haupt & neu
+            If haupt >= 10 Then neu = Chr(haupt + 55) & neu
+
+            dez = dez \ Int(verschl)
+        Loop
+        If neu = "" Then neu = 0
+        If neu = Nothing Then neu = 0
+        Return neu
+
+    End Function
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        'neu anlegen bzw. 1. eintrag
+        Dim ei As Short
+        Dim i, i1 As Short
+        If ttt = 0 Then
+            MsgBox("keine Datenbank vorhanden!")
+        Else
+            For i = 0 To ttt - 1
+                If TextBox1.Text = "" Then MsgBox("Sie haben keinen Namen angegeben!") : Exit Sub
+                If TextBox14.Text = "" Then MsgBox("Sie haben kein pers. Passwort angegeben!") : Exit Sub
+                If TextBox3.Text = "" Then MsgBox("Sie haben kein Ally-Passwort angegeben!") : Exit Sub
+                If dat(i)(1) = TextBox1.Text Then MsgBox("Name existiert bereits!") : Exit Sub
+
+                i1 = i1 + 1
+                If i1 = ttt Then
+                    Dim bk = MsgBox("Wollen Sie einen neuen Eintrag anlegen?", MsgBoxStyle.YesNo)
+                    If bk = 6 Then
+                        i = dat.Length
+                        ReDim Preserve dat(i)
+                        Dim na1 As Short
+                        For na1 = 0 To 15
+                            ReDim Preserve dat(i)(na1)
+                        Next
+
+                        dat(i)(0) = TextBox3.Text
+                        dat(i)(1) = TextBox1.Text
+                        dat(i)(2) = TextBox2.Text
+                        dat(i)(3) = ComboBox1.SelectedItem
+                        dat(i)(4) = Val(TextBox4.Text)
+                        dat(i)(5) = Val(TextBox5.Text)
+                        dat(i)(6) = Val(TextBox6.Text)
+                        dat(i)(7) = Val(TextBox7.Text)
+                        dat(i)(8) = Val(TextBox8.Text)
+                        dat(i)(9) = Val(TextBox9.Text)
+                        dat(i)(10) = Val(TextBox10.Text)
+                        dat(i)(11) = Val(TextBox11.Text)
+                        dat(i)(12) = Val(TextBox12.Text)
+                        dat(i)(13) = Val(TextBox13.Text)
+                        dat(i)(15) = TextBox14.Text
+
+                        dat(i)(14) = Now.Date & " " & Now.Hour & ":" & Now.Minute
+
+                        geändert = dat(i)(1)
+                        ttt = ttt + 1
+                        ei = FreeFile()
+                        Dim at = "TRP.car"
+                        FileOpen(ei, at, OpenMode.Output)
+                        'alles übertragen:
+                        Dim strin As String
+                        'in die Datei schreiben
+                        'den string vorher verschlüsseln
+                        Dim r As Short
+                        For r = 0 To ttt - 1
+                            strin = strin & verschlüssler2(dat(r)(0)) & "|" _
+                            & verschlüssler2(dat(r)(1)) & "|" _
+                            & verschlüssler2(dat(r)(2)) & "|" _
+                            & verschlüssler2(dat(r)(3)) & "|" _
+                            & verschlüssler(13, dat(r)(4)) & "|" _
+                            & verschlüssler(12, dat(r)(5)) & "|" _
+                            & verschlüssler(11, dat(r)(6)) & "|" _
+                            & verschlüssler(10, dat(r)(7)) & "|" _
+                            & verschlüssler(9, dat(r)(8)) & "|" _
+                            & verschlüssler(8, dat(r)(9)) & "|" _
+                            & verschlüssler(7, dat(r)(10)) & "|" _
+                            & verschlüssler(6, dat(r)(11)) & "|" _
+                            & verschlüssler(5, dat(r)(12)) & "|" _
+                            & verschlüssler(4, dat(r)(13)) & "|" _
+                            & verschlüssler2(dat(r)(14)) & "|" _
+                            & verschlüssler2(dat(r)(15)) & Chr(10)
+                        Next
+                        strin = strin.TrimEnd(Chr(10))
+
+                        Print(ei, strin)
+                        FileClose(ei)
+                    Else
+                        MsgBox("falsches Passwort!")
+                    End If
+                End If
+            Next
+            Me.Close()
+            Exit Sub
+        End If
+        Dim mx As MsgBoxResult = MsgBox("Wollen sie eine neue erstellen?", MsgBoxStyle.YesNo)
+
+        If mx = 6 Then
+            Dim kju As Short
+            Dim lju As Short
+            Dim na As Short = 0
+            ReDim Preserve dat(na)
+            Dim na1 As Short
+            For na1 = 0 To 15
+                ReDim Preserve dat(na)(na1)
+            Next
+
+            dat(na)(0) = TextBox3.Text
+            dat(na)(1) = TextBox1.Text
+            dat(na)(2) = TextBox2.Text
+            dat(na)(3) = ComboBox1.SelectedItem
+            dat(na)(4) = Val(TextBox4.Text)
+            dat(na)(5) = Val(TextBox5.Text)
+            dat(na)(6) = Val(TextBox6.Text)
+            dat(na)(7) = Val(TextBox7.Text)
+            dat(na)(8) = Val(TextBox8.Text)
+            dat(na)(9) = Val(TextBox9.Text)
+            dat(na)(10) = Val(TextBox10.Text)
+            dat(na)(11) = Val(TextBox11.Text)
+            dat(na)(12) = Val(TextBox12.Text)
+            dat(na)(13) = Val(TextBox13.Text)
+            dat(na)(15) = TextBox14.Text
+
+            dat(na)(14) = Now.Date & " " & Now.Hour & ":" & Now.Minute
+
+            geändert = dat(na)(1)
+            ttt = ttt + 1
+            kju = FreeFile()
+            Dim datei = "TRP.car"
+            FileOpen(kju, datei, OpenMode.Output)
+            'alles übertragen:
+            Dim strin As String
+            'in die Datei schreiben
+            'den string vorher verschlüsseln
+            lju = 0
+            strin = strin & verschlüssler2(dat(lju)(0)) & "|" _
+            & verschlüssler2(dat(lju)(1)) & "|" _
+            & verschlüssler2(dat(lju)(2)) & "|" _
+            & verschlüssler2(dat(lju)(3)) & "|" _
+            & verschlüssler(13, dat(lju)(4)) & "|" _
+            & verschlüssler(12, dat(lju)(5)) & "|" _
+            & verschlüssler(11, dat(lju)(6)) & "|" _
+            & verschlüssler(10, dat(lju)(7)) & "|" _
+            & verschlüssler(9, dat(lju)(8)) & "|" _
+            & verschlüssler(8, dat(lju)(9)) & "|" _
+            & verschlüssler(7, dat(lju)(10)) & "|" _
+            & verschlüssler(6, dat(lju)(11)) & "|" _
+            & verschlüssler(5, dat(lju)(12)) & "|" _
+            & verschlüssler(4, dat(lju)(13)) & "|" _
+            & verschlüssler2(dat(lju)(14)) & "|" _
+            & verschlüssler2(dat(lju)(15)) & Chr(10)
+            strin = strin.TrimEnd(Chr(10))
+
+            Print(kju, strin)
+            FileClose(kju)
+
+        End If
+    End Sub
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        'laden des truppen-strings
+        Dim n As String = InputBox("Wer?")
+        Dim ppw As String = InputBox("pers. Passwort?")
+        Dim i, i1 As Short
+        For i = 0 To ttt - 1
+            If dat(i)(1) = n Then
+                If dat(i)(15) = ppw Then
+
+                    TextBox3.Text = dat(i)(0)
+                    TextBox1.Text = dat(i)(1)
+                    TextBox2.Text = dat(i)(2)
+                    ComboBox1.SelectedItem = dat(i)(3)
+                    TextBox4.Text = dat(i)(4)
+                    TextBox5.Text = dat(i)(5)
+                    TextBox6.Text = dat(i)(6)
+                    TextBox7.Text = dat(i)(7)
+                    TextBox8.Text = dat(i)(8)
+                    TextBox9.Text = dat(i)(9)
+                    TextBox10.Text = dat(i)(10)
+                    TextBox11.Text = dat(i)(11)
+                    TextBox12.Text = dat(i)(12)
+                    TextBox13.Text = dat(i)(13)
+                    TextBox14.Text = dat(i)(15)
+
+                Else
+                    MsgBox("falsches Passwort")
+                    Exit For
+                End If
+            Else
+                i1 = i1 + 1
+            End If
+            If i1 = ttt Then MsgBox("Spieler existiert nicht!")
+        Next
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim n As String = InputBox("Wer?")
+        Dim ppw As String = InputBox("pers. Passwort?")
+        Dim anz As Short = ttt
+        Dim i, i1 As Short
+        For i = 0 To ttt - 1
+            If dat(i)(1) = n Then
+                If dat(i)(15) = ppw Then
+
+                    dat(i) = dat(ttt - 1)
+                    ttt = ttt - 1
+                    'neu schreiben
+                    'in die Datei schreiben
+                    'den string vorher verschlüsseln
+
+                    Dim nr As Short = FreeFile()
+                    Dim datei = "TRP.car"
+                    FileOpen(nr, datei, OpenMode.Output)
+                    'alles übertragen:
+                    Dim stri As String
+                    Dim ii As Short
+                    For ii = 0 To ttt - 1
+                        stri = stri & verschlüssler2(dat(ii)(0)) & "|" _
+                        & verschlüssler2(dat(ii)(1)) & "|" _
+                        & verschlüssler2(dat(ii)(2)) & "|" _
+                        & verschlüssler2(dat(ii)(3)) & "|" _
+                        & verschlüssler(13, dat(ii)(4)) & "|" _
+                        & verschlüssler(12, dat(ii)(5)) & "|" _
+                        & verschlüssler(11, dat(ii)(6)) & "|" _
+                        & verschlüssler(10, dat(ii)(7)) & "|" _
+                        & verschlüssler(9, dat(ii)(8)) & "|" _
+                        & verschlüssler(8, dat(ii)(9)) & "|" _
+                        & verschlüssler(7, dat(ii)(10)) & "|" _
+                        & verschlüssler(6, dat(ii)(11)) & "|" _
+                        & verschlüssler(5, dat(ii)(12)) & "|" _
+                        & verschlüssler(4, dat(ii)(13)) & "|" _
+                        & verschlüssler2(dat(ii)(14)) & "|" _
+                        & verschlüssler2(dat(ii)(15)) & Chr(10)
+                    Next
+                    stri = stri.TrimEnd(Chr(10))
+
+                    Print(nr, stri)
+                    FileClose(nr)
+
+
+                Else
+                    MsgBox("falsches Passwort")
+                    Exit For
+                End If
+            Else
+                i1 = i1 + 1
+            End If
+            If i1 = anz Then MsgBox("Spieler existiert nicht!")
+        Next
+
+    End Sub
+
+    Function verschlüssler2(ByVal was As String) As Object
+        Dim stri As String
+        Dim ent As String
+        Dim i As Short, i2 As Short
+        Dim ch As String
+        For i = 0 To was.Length - 1
+            ch = Chr(Asc(was.Substring(i, 1)) + (2 * i) + 2)
+            If ch = "|" Then ch = Chr(15)
+            stri = stri & ch
+        Next
+        For i2 = 0 To Now.Second
+            ent = Chr(Int(Rnd() * 96 + 125)) & Chr(Int(Rnd() * 96 + 125))
+        Next
+
+        Return stri & ent
+    End Function
+End Class

@@ -1,0 +1,628 @@
+Public Class wegberechner
+
+    Public Sub New()
+        MyBase.New()
+
+        'Dieser Aufruf ist für den Windows Form-Designer erforderlich.
+        InitializeComponent()
+
+        'Fügen Sie die Initialisierungen nach dem Aufruf von InitializeComponent() hinzu
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills truzeit(0) to truzeit(60) from Geschw.car, one record per entry. Without the file,
+    ''' truzeit keeps whatever it held before.
+    ''' </summary>
+    Private Sub wegberechner_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Not System.IO.File.Exists("Geschw.car") Then Exit Sub
+        Dim tfil As Short
+        Dim Code As Short
+        Dim Fil As String
+        tfil = FreeFile()
+        Fil = "Geschw.car"
+        FileOpen(tfil, Fil, OpenMode.Random)
+        For Code = 0 To 60
+            ' Random-mode record numbers start at 1, so entry Code is read from record Code + 1.
+            FileGet(tfil, truzeit(Code), Code + 1)
+        Next Code
+        ' FileClose with no argument closes every file opened with FileOpen, not only tfil.
+        FileClose()
+    End Sub
+
+    Private Sub wegberechner_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        nun.show()
+    End Sub
+
+    ''' <summary>
+    ''' Toggles between the narrow form (304) and the wide form (512) that shows GroupBox1. Any
+    ''' other width does nothing. A click while wide always collapses the form, even if GroupBox2
+    ''' was showing.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If Me.Width = 512 Then
+            Me.Width = 304
+            GroupBox1.Visible = False
+            GroupBox2.Visible = False
+        ElseIf Me.Width = 304 Then
+            Me.Width = 512
+            GroupBox1.Visible = True
+            GroupBox2.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same toggle as Button3, but the wide form shows GroupBox2.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If Me.Width = 512 Then
+            Me.Width = 304
+            GroupBox2.Visible = False
+            GroupBox1.Visible = False
+        ElseIf Me.Width = 304 Then
+            Me.Width = 512
+            GroupBox2.Visible = True
+            GroupBox1.Visible = False
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' RB1 and Rb2 are one radio pair. Checking one disables the other mode's control, so only cb1
+    ''' or only lb1 is enabled.
+    ''' </summary>
+    Private Sub RB1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB1.CheckedChanged
+        lb1.Enabled = Not RB1.Checked
+    End Sub
+
+    Private Sub Rb2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rb2.CheckedChanged
+        cb1.Enabled = Not Rb2.Checked
+    End Sub
+
+    Private Sub CB3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB3.SelectedIndexChanged
+        cb1.Items.Clear()
+        lb1.Items.Clear()
+        cb2.Items.Clear()
+        ' CB3 lists Germanen, Gallier, Römer, the reverse of cb4. So here index 2 (Römer) maps to
+        ' entries 0-20, index 1 to 21-40 and index 0 to 41-60. Button5 maps cb4 to the same ranges
+        ' by the opposite indices.
+        If CB3.SelectedIndex = 2 Then
+            For i As Short = 0 To 20
+                ' Empty names are skipped, so all three lists hold the same names in the same
+                ' order. The handlers later find a troop by matching these names against truzeit.
+                If truzeit(i).Name <> "" Then cb1.Items.Add(truzeit(i).Name)
+                If truzeit(i).Name <> "" Then lb1.Items.Add(truzeit(i).Name)
+                If truzeit(i).Name <> "" Then cb2.Items.Add(truzeit(i).Name)
+            Next
+        ElseIf CB3.SelectedIndex = 1 Then
+            For i As Short = 21 To 40
+                If truzeit(i).Name <> "" Then cb1.Items.Add(truzeit(i).Name)
+                If truzeit(i).Name <> "" Then lb1.Items.Add(truzeit(i).Name)
+                If truzeit(i).Name <> "" Then cb2.Items.Add(truzeit(i).Name)
+            Next
+        ElseIf CB3.SelectedIndex = 0 Then
+            For i As Short = 41 To 60
+                If truzeit(i).Name <> "" Then cb1.Items.Add(truzeit(i).Name)
+                If truzeit(i).Name <> "" Then lb1.Items.Add(truzeit(i).Name)
+                If truzeit(i).Name <> "" Then cb2.Items.Add(truzeit(i).Name)
+            Next
+        End If
+        cb1.Enabled = True
+        RB1.Enabled = True
+        Rb2.Enabled = True
+        RB1.Checked = True
+    End Sub
+
+    ''' <summary>
+    ''' Shortest distance from (a1, a2) to (b1, b2) on a map that wraps on both axes. The 400 + 1 +
+    ''' 400 terms assume coordinates from -400 to 400, giving 801 fields per axis. Each axis is
+    ''' taken as the direct difference or wrapped one way or the other, and the smallest of the nine
+    ''' combinations wins.
+    ''' </summary>
+    Function Wegrechner(ByVal a1 As Short, ByVal b1 As Short, ByVal a2 As Short, ByVal b2 As Short) As Double
+        Dim rech(8) As Double
+        Dim a As Double, i As Short
+        rech(0) = Math.Sqrt((400 + b2 + 1 + (400 - a2)) ^ 2 + (400 - b1 + 1 + (400 + a1)) ^ 2)
+        rech(1) = Math.Sqrt((400 + b2 + 1 + (400 - a2)) ^ 2 + (Math.Abs(a1 - b1)) ^ 2)
+        rech(2) = Math.Sqrt((400 + b2 + 1 + (400 - a2)) ^ 2 + (400 + b1 + 1 + (400 - a1)) ^ 2)
+        rech(3) = Math.Sqrt((Math.Abs(a2 - b2)) ^ 2 + (400 - b1 + 1 + (400 + a1)) ^ 2)
+        rech(4) = Math.Sqrt((Math.Abs(a2 - b2)) ^ 2 + (Math.Abs(a1 - b1)) ^ 2)
+        rech(5) = Math.Sqrt((Math.Abs(a2 - b2)) ^ 2 + (400 + b1 + 1 + (400 - a1)) ^ 2)
+        rech(6) = Math.Sqrt((400 - b2 + 1 + (400 + a2)) ^ 2 + (400 + b1 + 1 + (400 - a1)) ^ 2)
+        rech(7) = Math.Sqrt((400 - b2 + 1 + (400 + a2)) ^ 2 + (Math.Abs(a1 - b1)) ^ 2)
+        rech(8) = Math.Sqrt((400 - b2 + 1 + (400 + a2)) ^ 2 + (400 - b1 + 1 + (400 + a1)) ^ 2)
+        ' Above any candidate: an axis is at most 801 + 800 = 1601, and 1601 * Sqrt(2) is about
+        ' 2264. Example: x from -400 to 400 with equal y gives rech(4) = 800 but rech(3) = 1.
+        a = 3000
+        For i = 0 To 8
+            If rech(i) < a Then a = rech(i)
+        Next
+        Return a
+    End Function
+
+    ''' <summary>
+    ''' Travel time in hours, minutes and seconds for one troop (RB1) or for the slowest of several
+    ''' selected troops (Rb2).
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim Result As Double
+        Dim ecc As Double 'Die essentiellen sekinden
+        Dim dce As Double 'alles andere, einfach rechnen bis man sich festgelegt hat nach was man rechnen möchte (sekunden, minuten std.)
+        Dim cec As Double 'alles andere, einfach rechnen bis man sich festgelegt hat nach was man rechnen möchte (sekunden, minuten std.)
+        Dim cce As Double
+        Dim cee, Tempo As Short 'Tempo ist der Feldwert der langsamsten Einheit
+        Dim DFC As Double
+        Dim CFD, FDC As Double
+        If RB1.Checked Then
+            dce = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+            ' This is the text the designer gives cb1, so it means nothing was picked yet.
+            If cb1.Text = "bitte auswählen" Then
+                MsgBox("Keine Truppe ausgewählt")
+                Exit Sub
+            End If
+            ' Looks up the speed by name within the chosen people's range. If no name matches,
+            ' Tempo stays 0.
+            If CB3.SelectedIndex = 2 Then
+                For cee = 0 To 20
+                    If truzeit(cee).Name = cb1.Text Then Tempo = truzeit(cee).Felder
+                Next
+            ElseIf CB3.SelectedIndex = 1 Then
+                For cee = 21 To 40
+                    If truzeit(cee).Name = cb1.Text Then Tempo = truzeit(cee).Felder
+                Next
+            ElseIf CB3.SelectedIndex = 0 Then
+                For cee = 41 To 60
+                    If truzeit(cee).Name = cb1.Text Then Tempo = truzeit(cee).Felder
+                Next
+            End If
+            ' The speed option doubles the troop speed before any time is computed.
+            If ChbS.Checked Then Tempo *= 2
+            ' Plain travel applies when the level box is unchecked or the level is 0 or below.
+            If Not chbT.Checked Or Val(TextBox1.Text) <= 0 Then
+                FDC = dce / Tempo
+                cec = FDC
+                ' Splits decimal hours. Example: 2.5 h gives 2:30:0. A whole-hour result leaves
+                ' minutes and seconds at 0. The parts are not zero-padded.
+                If (cec Mod 1) <> 0 Then
+                    cce = (cec - Math.Floor(cec)) * 60
+                    cec = Math.Floor(cec)
+                    If (cce Mod 1) <> 0 Then
+                        ecc = Math.Round((cce - Math.Floor(cce)) * 60)
+                        cce = Math.Floor(cce)
+                    End If
+                End If
+            Else
+                ' The first 30 fields run at base speed and the rest at Tempo * (1 + level / 10).
+                ' Example: 50 fields, speed 6, level 5 gives 30/6 + 20/9 = 7.222 h, shown as
+                ' 7:13:20.
+                DFC = 30
+                FDC = DFC / Tempo
+                CFD = (dce - 30) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
+                cec = FDC + CFD
+                If (cec Mod 1) <> 0 Then
+                    cce = (cec - Math.Floor(cec)) * 60
+                    cec = Math.Floor(cec)
+                    If (cce Mod 1) <> 0 Then
+                        ecc = Math.Round((cce - Math.Floor(cce)) * 60)
+                        cce = Math.Floor(cce)
+                    End If
+                End If
+            End If
+            space = "Sie benötigen für den Weg von " & dce & " Feldern mit " & cb1.SelectedItem & " soviel Zeit: " & vbCrLf & cec & ":" & cce & ":" & ecc
+            Dim R As New bericht
+            R.ShowDialog()
+        Else
+            Dim mya() As Object
+            Dim cc, langsam As Short
+            Dim Myc2() As Object, cci As Short
+
+            Result = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+
+            ' ReDim n gives n + 1 slots, so mya has one slot more than the selection. CopyTo fills
+            ' the first Count of them and the last stays Nothing.
+            ReDim Preserve mya(lb1.SelectedItems.Count)
+
+            lb1.SelectedItems.CopyTo(mya, 0)
+            Dim i, ex, i3, ex3 As Short
+
+            If CB3.SelectedIndex = 2 Then
+                For i = 0 To lb1.SelectedItems.Count
+                    For i3 = 0 To 20
+                        If mya(i) = truzeit(i3).Name Then
+                            ' Myc2 is only grown when a name matches, so its length follows the
+                            ' highest matched index.
+                            ReDim Preserve Myc2(i)
+                            Myc2(i) = truzeit(i3).Felder
+                        End If
+                    Next
+                Next
+            ElseIf CB3.SelectedIndex = 1 Then
+                For ex = 0 To lb1.SelectedItems.Count
+                    For ex3 = 21 To 40
+                        If mya(ex) = truzeit(ex3).Name Then
+                            ReDim Preserve Myc2(ex)
+                            Myc2(ex) = truzeit(ex3).Felder
+                        End If
+                    Next
+                Next
+            ElseIf CB3.SelectedIndex = 0 Then
+                For ex = 0 To lb1.SelectedItems.Count
+                    For ex3 = 41 To 60
+                        If mya(ex) = truzeit(ex3).Name Then
+                            ReDim Preserve Myc2(ex)
+                            Myc2(ex) = truzeit(ex3).Felder
+                        End If
+                    Next
+                Next
+            End If
+            ' The slowest valid speed wins. Values of 0 or below and of 100 or more never count.
+            ' If nothing qualifies, Tempo stays 100 and langsam stays 0.
+            cci = 100
+
+            For cc = 0 To lb1.SelectedItems.Count
+                If Myc2(cc) < cci And Myc2(cc) > 0 Then
+                    langsam = cc
+                    cci = Myc2(cc)
+                End If
+            Next
+
+            Tempo = cci
+
+            If ChbS.Checked Then Tempo *= 2
+
+            If Not chbT.Checked Or Val(TextBox1.Text) <= 0 Then
+                FDC = Result / Tempo
+                cec = FDC
+                If (cec Mod 1) <> 0 Then
+                    cce = (cec - Math.Floor(cec)) * 60
+                    cec = Math.Floor(cec)
+                    If (cce Mod 1) <> 0 Then
+                        ecc = Math.Round((cce - Math.Floor(cce)) * 60)
+                        cce = Math.Floor(cce)
+                    End If
+                End If
+            Else
+                DFC = 30
+                FDC = DFC / Tempo
+                CFD = (Result - 30) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
+                cec = FDC + CFD
+                If (cec Mod 1) <> 0 Then
+                    cce = (cec - Math.Floor(cec)) * 60
+                    cec = Math.Floor(cec)
+                    If (cce Mod 1) <> 0 Then
+                        ecc = Math.Round((cce - Math.Floor(cce)) * 60)
+                        cce = Math.Floor(cce)
+                    End If
+                End If
+            End If
+
+            ' mya(langsam) names the troop whose speed set the time.
+            space = "Sie benötigen für den Weg von " & Result & " Feldern mit " & mya(langsam) & " als langsamster Einheit soviel Zeit: " & vbCrLf & cec & ":" & cce & ":" & ecc
+            Dim R As New bericht
+            R.ShowDialog()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Guesses which troops an attack holds, from the distance and the time the user enters.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim tt As Double
+        Dim tt2, tt3, tt4 As String
+        Dim t2 As Double
+        t2 = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+        tt = Val(txtz1h.Text) + (Val(txtz1m.Text) / 60) + (Val(txtz1s.Text) / 3600)
+        ' Speed in fields per hour. Example: 20 fields in 2:00:00 gives 10.
+        t2 = t2 / tt
+        ' Table speeds are unboosted, so a boosted march is halved to compare with them.
+        If ChbS.Checked Then t2 /= 2
+        ' Scans all 61 entries, every people, regardless of CB3.
+        For i As Short = 0 To 60
+            ' An army moves at its slowest member's speed. Entries within one field per hour of
+            ' the derived speed are likely present. Faster ones may have travelled along. Slower
+            ' ones could not have arrived in that time.
+            If truzeit(i).Felder <= (t2 + 1) And truzeit(i).Felder >= (t2 - 1) And truzeit(i).Name <> "" Then tt2 &= vbCrLf & truzeit(i).Name
+            If truzeit(i).Felder > (t2 + 1) And truzeit(i).Name <> "" Then tt3 &= vbCrLf & truzeit(i).Name
+            If truzeit(i).Felder < (t2 - 1) And truzeit(i).Name <> "" Then tt4 &= vbCrLf & truzeit(i).Name
+        Next
+        space = "Ohne berücksichtigung des Turnierplatzes sind hier vermutlich dabei:" & tt2 & vbCrLf & vbCrLf & "dabei könnten auch schnellere Truppen dabei sein, wie:" & tt3 & vbCrLf & vbCrLf & "Aber mit sicherheit ohne Turnierplatz keine:" & tt4
+        Dim R As New bericht
+        R.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Estimates the attacker's training-ground level from one known travel time and the selected
+    ''' troops.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Dim a, b, x, y As Double
+        Dim iazi11 As Short
+        Dim my() As Object
+        Dim MYc() As Object
+        Dim Myi, Tempo As Short
+        y = Val(txtz3h.Text) + (Val(txtz3m.Text) / 60) + (Val(txtz3s.Text) / 3600)
+        x = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+        ' Same sizing and name lookup as the multi-troop path of Button1, using cb2.
+        ReDim Preserve my(cb2.SelectedItems.Count)
+        cb2.SelectedItems.CopyTo(my, 0)
+        If CB3.SelectedIndex = 2 Then
+            For iazi11 = 0 To cb2.SelectedItems.Count
+                For Myi = 0 To 20
+                    If my(iazi11) = truzeit(Myi).Name Then
+                        ReDim Preserve MYc(iazi11)
+                        MYc(iazi11) = truzeit(Myi).Felder
+                    End If
+                Next
+            Next
+        ElseIf CB3.SelectedIndex = 1 Then
+            For iazi11 = 0 To cb2.SelectedItems.Count
+                For Myi = 21 To 40
+                    If my(iazi11) = truzeit(Myi).Name Then
+                        ReDim Preserve MYc(iazi11)
+                        MYc(iazi11) = truzeit(Myi).Felder
+                    End If
+                Next
+            Next
+        ElseIf CB3.SelectedIndex = 0 Then
+            For iazi11 = 0 To cb2.SelectedItems.Count
+                For Myi = 41 To 60
+                    If my(iazi11) = truzeit(Myi).Name Then
+                        ReDim Preserve MYc(iazi11)
+                        MYc(iazi11) = truzeit(Myi).Felder
+                    End If
+                Next
+            Next
+        End If
+        ' Same slowest-speed rule as Button1: only speeds above 0 and below 100 count.
+        Tempo = 100
+        For iazi11 = 0 To cb2.SelectedItems.Count
+            If MYc(iazi11) < Tempo And MYc(iazi11) > 0 Then
+                b = iazi11
+                Tempo = MYc(iazi11)
+            End If
+        Next
+        If ChbS.Checked Then Tempo *= 2
+        ' Button1's formula solved for the level: a = 10(x - T*y) / (T*y - 30). Example: x = 50, T
+        ' = 6, y = 7.222 h gives a = 5. When T*y equals 30 the denominator is zero.
+        a = ((((-10 * x) + (Tempo * y * 10))) / (30 - (Tempo * y)))
+        space = "Vermutlich hatte der Angreifer einen Turnierplatz Level " & Math.Round(a) & "." & vbCrLf & "Sollten Sie sich auf einem Speed-Server befinden oder ihr gegner ein Artefakt besitzen, kann der Turnierplatz auch halb so groß sein."
+        Dim R As New bericht
+        R.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Checks up to four attacks and keeps the level that fits all of them. For each checked
+    ''' attack, every troop of the chosen people is tried with the same formula as Button6.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim PT, tt3, FK As Double
+        Dim Str As String
+        Dim PK, PL, PM, PN, PO, UI, UIA As Short
+        Dim er(), e3(), e2(), e4(), ko As Short
+        Dim e20, eu, Erg As Short
+        Dim e21(), h2(), h3(), a As Short
+        Dim it, it3, it4 As Double
+        ' Cleared before the Try. An early exit therefore shows an empty or partial report.
+        space = ""
+        Try
+            If cb4.Text = "feindliches Volk" Then
+                MsgBox("Bitte wählen Sie ein feindliches VOlk aus!")
+                Exit Sub
+            End If
+            If chb1.Checked = False And chb2.Checked = False And chb3.Checked = False And chb4.Checked = False Then
+                MsgBox("Sie müssen schon angegriffen werden, um einen Turnierplatz erraten zu können!")
+                Exit Sub
+            End If
+            PT = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+            If chb1.Checked Then
+                tt3 = Val(txt4h.Text) + Val(txt4m.Text) / 60 + Val(txt4s.Text) / 3600
+                If cb4.SelectedIndex = 0 Then
+                    For ko = 0 To 20
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
+                        ' Only results between 0 and 20 are kept. Each kept level is added to that
+                        ' attack's own array: er, e3, e4 or e2.
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve er(PK)
+                            er(PK) = Math.Round(Math.Round(FK))
+                            PK += 1
+                        End If
+                    Next
+                ElseIf cb4.SelectedIndex = 1 Then
+                    For ko = 21 To 40
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve er(PK)
+                            er(PK) = Math.Round(Math.Round(FK))
+                            PK += 1
+                        End If
+                    Next
+                ElseIf cb4.SelectedIndex = 2 Then
+                    For ko = 41 To 60
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve er(PK)
+                            er(PK) = Math.Round(Math.Round(FK))
+                            PK += 1
+                        End If
+                    Next
+                End If
+                space &= "Der erste Angriff fördert folgende Möglichkeiten (auswertung am ende!): " & vbCrLf & Str
+                Str = ""
+            End If
+            If chb2.Checked Then
+                it = Val(txt5h.Text) + Val(txt5m.Text) / 60 + Val(txt5s.Text) / 3600
+                If cb4.SelectedIndex = 0 Then
+                    For ko = 0 To 20
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e3(PM)
+                            e3(PM) = Math.Round(Math.Round(FK))
+                            PM += 1
+                        End If
+                    Next
+                ElseIf cb4.SelectedIndex = 1 Then
+                    For ko = 21 To 40
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e3(PM)
+                            e3(PM) = Math.Round(Math.Round(FK))
+                            PM += 1
+                        End If
+                    Next
+                ElseIf cb4.SelectedIndex = 2 Then
+                    For ko = 41 To 60
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e3(PM)
+                            e3(PM) = Math.Round(Math.Round(FK))
+                            PM += 1
+                        End If
+                    Next
+                End If
+                space &= vbCrLf & vbCrLf & "Der zweite Angriff fördert folgende Möglichkeiten: " & vbCrLf & Str
+                Str = ""
+            End If
+            If chb3.Checked Then
+                it3 = Val(txt6h.Text) + Val(txt6m.Text) / 60 + Val(txt6s.Text) / 3600
+                If cb4.SelectedIndex = 0 Then
+                    For ko = 0 To 20
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e4(PN)
+                            e4(PN) = Math.Round(Math.Round(FK))
+                            PN += 1
+                        End If
+                    Next
+                ElseIf cb4.SelectedIndex = 1 Then
+                    For ko = 21 To 40
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e4(PN)
+                            e4(PN) = Math.Round(Math.Round(FK))
+                            PN += 1
+                        End If
+                    Next
+                ElseIf cb4.SelectedIndex = 2 Then
+                    For ko = 41 To 60
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e4(PN)
+                            e4(PN) = Math.Round(Math.Round(FK))
+                            PN += 1
+                        End If
+                    Next
+                End If
+                space &= vbCrLf & vbCrLf & "Der dritte Angriff fördert folgende Möglichkeiten: " & Str
+                Str = ""
+            End If
+            If chb4.Checked Then
+                it4 = Val(txt7h.Text) + Val(txt7m.Text) / 60 + Val(txt7s.Text) / 3600
+                If cb4.SelectedIndex = 0 Then
+                    For ko = 0 To 20
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e2(PO)
+                            e2(PO) = Math.Round(Math.Round(FK))
+                            PO += 1
+                        End If
+                    Next
+                ElseIf cb4.SelectedIndex = 1 Then
+                    For ko = 21 To 40
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e2(PO)
+                            e2(PO) = Math.Round(Math.Round(FK))
+                            PO += 1
+                        End If
+                    Next
+                ElseIf cb4.SelectedIndex = 2 Then
+                    For ko = 41 To 60
+                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
+                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
+                            ReDim Preserve e2(PO)
+                            e2(PO) = Math.Round(Math.Round(FK))
+                            PO += 1
+                        End If
+                    Next
+                End If
+                space &= vbCrLf & vbCrLf & "Der dritte Angriff fördert folgende Möglichkeiten: " & Str
+                Str = ""
+            End If
+            ' The first attack is required. The later ones only narrow its candidates.
+            If PK = 0 Then
+                MsgBox("Haben Sie einen Angriff ins erste Feld eingesetzt?")
+                Exit Sub
+            End If
+            ' Levels common to attacks 1 and 2 go into e21. The next stage matches e21 against
+            ' attack 3 into h2, and the last stage matches h2 against attack 4.
+            If Not PK = 0 And Not PM = 0 Then
+                e20 = 0
+                For eu = 0 To PK - 1
+                    For a = 0 To PM - 1
+                        If er(eu) = e3(a) Then
+                            ReDim Preserve e21(PL)
+                            e21(PL) = er(eu)
+                            PL += 1
+                            e20 = er(eu)
+                        End If
+                    Next
+                Next
+                ' Erg takes the last common level found. A common level of 0 looks the same as no
+                ' match, so it never replaces Erg.
+                If Not e20 = 0 Then Erg = e20
+            End If
+            ' This stage reads e21, so it finds nothing unless attacks 1 and 2 already shared a
+            ' level.
+            If Not PM = 0 And Not PN = 0 Then
+                e20 = 0
+                For eu = 0 To PL - 1
+                    For a = 0 To PN - 1
+                        If e21(eu) = e4(a) Then
+                            ReDim Preserve h2(UI)
+                            h2(UI) = e21(eu)
+                            UI += 1
+                            e20 = e21(eu)
+                        End If
+                    Next
+                Next
+                If Not e20 = 0 Then Erg = e20
+            End If
+            If Not PN = 0 And Not PO = 0 Then
+                e20 = 0
+                For eu = 0 To UI - 1
+                    For a = 0 To PO - 1
+                        If h2(eu) = e2(a) Then
+                            ReDim Preserve h3(UI)
+                            h3(UI) = h2(eu)
+                            UIA += 1
+                            e20 = h2(eu)
+                        End If
+                    Next
+                Next
+                If Not e20 = 0 Then Erg = e20
+            End If
+            space &= vbCrLf & vbCrLf & "Auswertung:"
+            space = space & vbCrLf & vbCrLf & "vermutlich ist es ein Turnierplatz lv " & Erg & vbCrLf
+            space &= vbCrLf & "Wenn kein Turnierplatz mit Sicherheit angegeben werden konnte, stammen die Truppen vermutlich nicht aus dem selben Dorf oder der angreifer hatte ein Speed-artefakt"
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        Finally
+            ' Finally also runs after Exit Sub and after an exception. The report dialog therefore
+            ' opens on every path, including the message-box exits.
+            Dim R As New bericht
+            R.ShowDialog()
+        End Try
+    End Sub
+End Class
