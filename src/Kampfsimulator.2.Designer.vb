@@ -1,4 +1,0 @@
-Partial Class Kampfsimulator
-    Inherits System.Windows.Forms.Form
-
-End Class
