@@ -38,8 +38,7 @@ Public Class Dorf
         FileOpen(i, filename, OpenMode.Input, OpenAccess.Default, OpenShare.Default)
         zähler = LineInput(i)
         FileClose(i)
-        ' Windows file names ignore case, so this opens the same file as "Dorf.car".
-        filename = "dorf.car"
+        filename = "Dorf.car"
         i = FreeFile()
         FileOpen(i, filename, OpenMode.Random, OpenAccess.Default, OpenShare.Default)
         Dim s As Short

@@ -500,7 +500,7 @@ Public Class Form3
             FileClose(file)
             'ende
             'dörfer neu laden....
-            temp = "dorf.car"
+            temp = "Dorf.car"
             file = FreeFile()
             FileOpen(file, temp, OpenMode.Random)
             ' Random-access record numbers start at 1, so record i + 1 goes into doorf(i). ReDim
@@ -580,7 +580,7 @@ Public Class Form3
 
     Sub laden()
         ' Same reload as in Form3_Load; both must stay in step with the layout of edit.car and
-        ' dorf.car.
+        ' Dorf.car.
         If IO.File.Exists("Dorf.car") = True Then
             If Not IO.File.Exists("edit.car") Then Exit Sub
             Dim file As Int16 = FreeFile()
@@ -592,7 +592,7 @@ Public Class Form3
             FileClose(file)
             'ende
             'dörfer neu laden....
-            temp = "dorf.car"
+            temp = "Dorf.car"
             file = FreeFile()
             FileOpen(file, temp, OpenMode.Random)
             For i As Int16 = 0 To zähler - 1
