@@ -90,7 +90,7 @@ Partial Public Class Kampfsimulator
 
     ''' <summary>
     ''' Works like tools for the other two label rows, but the flag is read the other way round:
-    ''' angr False fills Label30 to Label39 and True fills Label43 to Label53.
+    ''' angr False fills Label30 to Label39 and True fills Label43 to Label52.
     ''' </summary>
     Sub tools2(ByVal volk As Int16, ByVal angr As Boolean)
         If angr = False Then
@@ -138,10 +138,8 @@ Partial Public Class Kampfsimulator
                 ToolTip1.SetToolTip(Me.Label48, römer(5).Name)
                 ToolTip1.SetToolTip(Me.Label49, römer(6).Name)
                 ToolTip1.SetToolTip(Me.Label50, römer(7).Name)
-                ' There is no Label51 in this row, so the ninth and tenth units go to Label52 and
-                ' Label53.
-                ToolTip1.SetToolTip(Me.Label52, römer(8).Name)
-                ToolTip1.SetToolTip(Me.Label53, römer(9).Name)
+                ToolTip1.SetToolTip(Me.Label51, römer(8).Name)
+                ToolTip1.SetToolTip(Me.Label52, römer(9).Name)
             ElseIf volk = 1 Then
                 ToolTip1.SetToolTip(Me.Label43, germane(0).Name)
                 ToolTip1.SetToolTip(Me.Label44, germane(1).Name)
@@ -151,8 +149,8 @@ Partial Public Class Kampfsimulator
                 ToolTip1.SetToolTip(Me.Label48, germane(5).Name)
                 ToolTip1.SetToolTip(Me.Label49, germane(6).Name)
                 ToolTip1.SetToolTip(Me.Label50, germane(7).Name)
-                ToolTip1.SetToolTip(Me.Label52, germane(8).Name)
-                ToolTip1.SetToolTip(Me.Label53, germane(9).Name)
+                ToolTip1.SetToolTip(Me.Label51, germane(8).Name)
+                ToolTip1.SetToolTip(Me.Label52, germane(9).Name)
             Else
                 ToolTip1.SetToolTip(Me.Label43, gallier(0).Name)
                 ToolTip1.SetToolTip(Me.Label44, gallier(1).Name)
@@ -162,8 +160,8 @@ Partial Public Class Kampfsimulator
                 ToolTip1.SetToolTip(Me.Label48, gallier(5).Name)
                 ToolTip1.SetToolTip(Me.Label49, gallier(6).Name)
                 ToolTip1.SetToolTip(Me.Label50, gallier(7).Name)
-                ToolTip1.SetToolTip(Me.Label52, gallier(8).Name)
-                ToolTip1.SetToolTip(Me.Label53, gallier(9).Name)
+                ToolTip1.SetToolTip(Me.Label51, gallier(8).Name)
+                ToolTip1.SetToolTip(Me.Label52, gallier(9).Name)
             End If
         End If
     End Sub
@@ -215,7 +213,7 @@ Partial Public Class Kampfsimulator
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         Call bilder(ComboBox3.SelectedIndex, 3)
         ' False here selects the Label30 to Label39 row in tools2. ComboBox4 passes True for the
-        ' Label43 to Label53 row.
+        ' Label43 to Label52 row.
         Call tools2(ComboBox3.SelectedIndex, False)
     End Sub
 
