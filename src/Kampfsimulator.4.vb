@@ -210,6 +210,129 @@ Partial Public Class Kampfsimulator
         bericht.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Battle of the attacker's army against the defender and the support armies whose box is
+    ''' checked. Losses go into the loss boxes of every army that took part, the summary into
+    ''' bericht.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If ComboBox1.SelectedIndex < 0 Or ComboBox2.SelectedIndex < 0 Then
+            MsgBox("Bitte wählen Sie das Volk des Angreifers und des Verteidigers aus!")
+            Exit Sub
+        End If
+        Dim armeen() As String = {"Angreifer", "Verteidiger", "Unterstützung 1", "Unterstützung 2"}
+        Dim volk() As ComboBox = {ComboBox1, ComboBox2, ComboBox3, ComboBox4}
+        ' A support army takes part only when its box is checked and its tribe is chosen.
+        Dim dabei() As Boolean = {True, True, CheckBox5.Checked And ComboBox3.SelectedIndex >= 0, CheckBox6.Checked And ComboBox4.SelectedIndex >= 0}
+        Dim anzahl()() As TextBox = {New TextBox() {txtA1, txtA2, txtA3, txtA4, txtA5, TXTA6, TxtA7, TxtA8, TXTA9, TXTA10}, _
+            New TextBox() {TXTV1, TXTV2, TXTV3, TXTV4, TXTV5, TXTV6, TXTV7, TXTV8, TXTV9, TXTV10}, _
+            New TextBox() {TXTV21, TXTV22, TXTV23, TXTV24, TXTV25, TXTV26, TXTV27, TXTV28, TXTV29, TXTV210}, _
+            New TextBox() {TXTV31, TXTV32, TXTv33, TXTV34, TXTV35, TXTV36, TXTV37, TXTV38, TXTV39, TXTV310}}
+        Dim stufe()() As TextBox = {New TextBox() {TXTAS1, TXTAS2, txtAS3, TXTAs4, TXTAs5, TXTAS6, TXTAs7, TXTAs8, TXTAs9, TXTAS10}, _
+            New TextBox() {TXTVS1, TXTVS2, TXTVS3, TXTVS4, TXTVS5, TXTVS6, TXTVS7, TXTVS8, TXTVS9, TXTVS10}, _
+            New TextBox() {TXTVS21, TXTVS22, TXTVS23, TXTVS24, TXTVS25, TXTVS26, TXTVS27, TXTVS28, TXTVS29, TXTVS210}, _
+            New TextBox() {TXTVS31, TXTVS32, TXTVS33, TXTVS34, TXTVS35, TXTVS36, TXTVS37, TXTVS38, TXTVS39, TXTVS310}}
+        Dim verlust()() As TextBox = {New TextBox() {TXTAV1, TXTAv2, TXTAV3, TXTAV4, TXTAV5, TXTAV6, TXTAV7, TXTAV8, TXTAV9, TXTAV10}, _
+            New TextBox() {TXTVV1, TXTVV2, TXTVV3, TXTVV4, TXTVV5, TXTVV6, TXTVV7, TXTVV8, TXTVV9, TXTVV10}, _
+            New TextBox() {TXTVV21, TXTVV22, TXTVV23, TXTVV24, TXTVV25, TXTVV26, TXTVV27, TXTVV28, TXTVV29, TXTVV210}, _
+            New TextBox() {TXTVV31, TXTVV32, TXTVV33, TXTVV34, TXTVV35, TXTVV36, TXTVV37, TXTVV38, TXTVV39, TXTVV310}}
+        Dim held() As CheckBox = {CheckBox1, CheckBox2, CheckBox3, CheckBox4}
+        Dim heldwerte()() As TextBox = {New TextBox() {TXToffhoff, TXToffhdeffi, TXToffhdeffk, TXToffhoffp, TXToffhdeffp}, _
+            New TextBox() {TXTDeffhoff, TXTDEFFhdeffi, TXTdeffhdeffk, txtdeffhfoffp, TXTdeffhdeffp}, _
+            New TextBox() {TXTDEFFHOFF2, TXTDEFFHDEFFI2, TXTDEFFHDEFFK2, TXTDEFFHFOFFP2, TXTDEFFHDEFFP2}, _
+            New TextBox() {TXTDEFFHOFF3, TXTDEFFHDEFFi3, TXTDEFFHDEFFK3, TXTDEFFHFOFFp3, TXTDEFFHDEFFp3}}
+        Dim werte(3)() As Double
+        Dim p, i As Short
+        For p = 0 To 3
+            If dabei(p) Then werte(p) = armee(volk(p).SelectedIndex, anzahl(p), stufe(p), held(p), heldwerte(p))
+        Next
+
+        Dim angriff As Double = werte(0)(0) + werte(0)(1)
+        ' Share of the attack made by infantry; an army without attack counts as infantry.
+        Dim infanterie As Double = 1
+        If angriff > 0 Then infanterie = werte(0)(0) / angriff
+        Dim verteidigung As Double
+        For p = 1 To 3
+            If dabei(p) Then verteidigung = verteidigung + werte(p)(2) * infanterie + werte(p)(3) * (1 - infanterie)
+        Next
+        ' Wall bonus per level: römer 3 %, germane 2 %, gallier 2.5 %; then the palace's own
+        ' defence and the base defence of 10.
+        Dim mauer() As Double = {1.03, 1.02, 1.025}
+        verteidigung = verteidigung * mauer(ComboBox2.SelectedIndex) ^ Val(TXTMauer.Text) + 10 + 2 * Val(TXTPalast.Text) ^ 2
+        If Val(TXTAEW.Text) > Val(TXTVEW.Text) And Val(TXTVEW.Text) > 0 Then
+            verteidigung = verteidigung * Math.Min((Val(TXTAEW.Text) / Val(TXTVEW.Text)) ^ 0.2, 1.5)
+        End If
+
+        ' As in the scout fight, the winner's losses grow with (weaker / stronger) ^ 1.5.
+        Dim gewonnen As Boolean = angriff > verteidigung
+        Dim x As Double
+        If gewonnen Then
+            x = (verteidigung / angriff) ^ 1.5
+        Else
+            x = (angriff / verteidigung) ^ 1.5
+        End If
+        Dim sieger, verlierer As Double
+        If RadioButton1.Checked Then
+            sieger = x
+            verlierer = 1
+        Else
+            sieger = x / (1 + x)
+            verlierer = 1 / (1 + x)
+        End If
+
+        space = "Angriff: " & Math.Round(angriff) & vbCrLf & "Verteidigung: " & Math.Round(verteidigung) & vbCrLf
+        If gewonnen Then
+            space = space & "Der Angreifer gewinnt!"
+        Else
+            space = space & "Der Verteidiger gewinnt!"
+        End If
+        For p = 0 To 3
+            If dabei(p) Then
+                Dim anteil As Double = verlierer
+                If gewonnen = (p = 0) Then anteil = sieger
+                space = space & vbCrLf & vbCrLf & "Verluste " & armeen(p) & ":"
+                For i = 0 To 9
+                    verlust(p)(i).Text = Math.Round(Val(anzahl(p)(i).Text) * anteil)
+                    space = space & " " & verlust(p)(i).Text
+                Next
+            End If
+        Next
+        Dim bericht As New bericht
+        bericht.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Infantry attack, cavalry attack, defence against infantry and defence against cavalry of
+    ''' one panel's army. Volk is 0 römer, 1 germane, 2 gallier; each upgrade level adds 1.5 %.
+    ''' </summary>
+    Function armee(ByVal volk As Short, ByVal anzahl() As TextBox, ByVal stufe() As TextBox, ByVal held As CheckBox, ByVal heldwerte() As TextBox) As Double()
+        Dim einheiten()() As Truppenn = {römer, germane, gallier}
+        ' Cavalry are the slots from this one up to slot 6 (1-based).
+        Dim ersterReiter() As Short = {4, 5, 3}
+        Dim w(3) As Double
+        Dim i As Short
+        For i = 0 To 9
+            Dim menge As Double = Val(anzahl(i).Text) * 1.015 ^ Val(stufe(i).Text)
+            If i + 1 >= ersterReiter(volk) And i + 1 <= 6 Then
+                w(1) = w(1) + menge * einheiten(volk)(i).off
+            Else
+                w(0) = w(0) + menge * einheiten(volk)(i).off
+            End If
+            w(2) = w(2) + menge * einheiten(volk)(i).deffinf
+            w(3) = w(3) + menge * einheiten(volk)(i).deffkav
+        Next
+        If held.Checked Then
+            w(0) = w(0) + Val(heldwerte(0).Text)
+            w(2) = w(2) + Val(heldwerte(1).Text)
+            w(3) = w(3) + Val(heldwerte(2).Text)
+            For i = 0 To 1
+                w(i) = w(i) * (1 + Val(heldwerte(3).Text) / 100)
+                w(i + 2) = w(i + 2) * (1 + Val(heldwerte(4).Text) / 100)
+            Next
+        End If
+        Return w
+    End Function
+
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         Call bilder(ComboBox3.SelectedIndex, 3)
         ' False here selects the Label30 to Label39 row in tools2. ComboBox4 passes True for the
