@@ -446,8 +446,8 @@ Partial Class Kampfsimulator
         Me.ComboBox1.Items.AddRange(New Object() {"Römer", "Germane", "Gallier"})
         Me.ComboBox1.Location = New System.Drawing.Point(8, 12)
         Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.TabIndex = 0
         Me.ComboBox1.Size = New System.Drawing.Size(104, 21)
+        Me.ComboBox1.TabIndex = 0
         Me.ComboBox1.Text = "Angreifer"
         '
         'Label1
@@ -455,157 +455,157 @@ Partial Class Kampfsimulator
         Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label1.Location = New System.Drawing.Point(120, 8)
         Me.Label1.Name = "Label1"
-        Me.Label1.TabIndex = 1
         Me.Label1.Size = New System.Drawing.Size(44, 32)
+        Me.Label1.TabIndex = 1
         '
         'Label2
         '
         Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label2.Location = New System.Drawing.Point(168, 8)
         Me.Label2.Name = "Label2"
-        Me.Label2.TabIndex = 2
         Me.Label2.Size = New System.Drawing.Size(44, 32)
+        Me.Label2.TabIndex = 2
         '
         'Label3
         '
         Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label3.Location = New System.Drawing.Point(216, 8)
         Me.Label3.Name = "Label3"
-        Me.Label3.TabIndex = 3
         Me.Label3.Size = New System.Drawing.Size(44, 32)
+        Me.Label3.TabIndex = 3
         '
         'Label4
         '
         Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label4.Location = New System.Drawing.Point(264, 8)
         Me.Label4.Name = "Label4"
-        Me.Label4.TabIndex = 4
         Me.Label4.Size = New System.Drawing.Size(44, 32)
+        Me.Label4.TabIndex = 4
         '
         'Label5
         '
         Me.Label5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label5.Location = New System.Drawing.Point(312, 8)
         Me.Label5.Name = "Label5"
-        Me.Label5.TabIndex = 5
         Me.Label5.Size = New System.Drawing.Size(44, 32)
+        Me.Label5.TabIndex = 5
         '
         'Label6
         '
         Me.Label6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label6.Location = New System.Drawing.Point(360, 8)
         Me.Label6.Name = "Label6"
-        Me.Label6.TabIndex = 6
         Me.Label6.Size = New System.Drawing.Size(44, 32)
+        Me.Label6.TabIndex = 6
         '
         'Label7
         '
         Me.Label7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label7.Location = New System.Drawing.Point(408, 8)
         Me.Label7.Name = "Label7"
-        Me.Label7.TabIndex = 7
         Me.Label7.Size = New System.Drawing.Size(44, 32)
+        Me.Label7.TabIndex = 7
         '
         'Label8
         '
         Me.Label8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label8.Location = New System.Drawing.Point(456, 8)
         Me.Label8.Name = "Label8"
-        Me.Label8.TabIndex = 8
         Me.Label8.Size = New System.Drawing.Size(44, 32)
+        Me.Label8.TabIndex = 8
         '
         'Label9
         '
         Me.Label9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label9.Location = New System.Drawing.Point(504, 8)
         Me.Label9.Name = "Label9"
-        Me.Label9.TabIndex = 9
         Me.Label9.Size = New System.Drawing.Size(44, 32)
+        Me.Label9.TabIndex = 9
         '
         'Label10
         '
         Me.Label10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label10.Location = New System.Drawing.Point(552, 8)
         Me.Label10.Name = "Label10"
-        Me.Label10.TabIndex = 10
         Me.Label10.Size = New System.Drawing.Size(44, 32)
+        Me.Label10.TabIndex = 10
         '
         'txtA1
         '
         Me.txtA1.Location = New System.Drawing.Point(120, 44)
         Me.txtA1.Name = "txtA1"
-        Me.txtA1.TabIndex = 11
         Me.txtA1.Size = New System.Drawing.Size(44, 20)
+        Me.txtA1.TabIndex = 11
         '
         'txtA2
         '
         Me.txtA2.Location = New System.Drawing.Point(168, 44)
         Me.txtA2.Name = "txtA2"
-        Me.txtA2.TabIndex = 12
         Me.txtA2.Size = New System.Drawing.Size(44, 20)
+        Me.txtA2.TabIndex = 12
         '
         'txtA3
         '
         Me.txtA3.Location = New System.Drawing.Point(216, 44)
         Me.txtA3.Name = "txtA3"
-        Me.txtA3.TabIndex = 13
         Me.txtA3.Size = New System.Drawing.Size(44, 20)
+        Me.txtA3.TabIndex = 13
         '
         'txtA4
         '
         Me.txtA4.Location = New System.Drawing.Point(264, 44)
         Me.txtA4.Name = "txtA4"
-        Me.txtA4.TabIndex = 14
         Me.txtA4.Size = New System.Drawing.Size(44, 20)
+        Me.txtA4.TabIndex = 14
         '
         'txtA5
         '
         Me.txtA5.Location = New System.Drawing.Point(312, 44)
         Me.txtA5.Name = "txtA5"
-        Me.txtA5.TabIndex = 15
         Me.txtA5.Size = New System.Drawing.Size(44, 20)
+        Me.txtA5.TabIndex = 15
         '
         'TXTA6
         '
         Me.TXTA6.Location = New System.Drawing.Point(360, 44)
         Me.TXTA6.Name = "TXTA6"
-        Me.TXTA6.TabIndex = 16
         Me.TXTA6.Size = New System.Drawing.Size(44, 20)
+        Me.TXTA6.TabIndex = 16
         '
         'TxtA7
         '
         Me.TxtA7.Location = New System.Drawing.Point(408, 44)
         Me.TxtA7.Name = "TxtA7"
-        Me.TxtA7.TabIndex = 17
         Me.TxtA7.Size = New System.Drawing.Size(44, 20)
+        Me.TxtA7.TabIndex = 17
         '
         'TxtA8
         '
         Me.TxtA8.Location = New System.Drawing.Point(456, 44)
         Me.TxtA8.Name = "TxtA8"
-        Me.TxtA8.TabIndex = 18
         Me.TxtA8.Size = New System.Drawing.Size(44, 20)
+        Me.TxtA8.TabIndex = 18
         '
         'TXTA9
         '
         Me.TXTA9.Location = New System.Drawing.Point(504, 44)
         Me.TXTA9.Name = "TXTA9"
-        Me.TXTA9.TabIndex = 19
         Me.TXTA9.Size = New System.Drawing.Size(44, 20)
+        Me.TXTA9.TabIndex = 19
         '
         'TXTA10
         '
         Me.TXTA10.Location = New System.Drawing.Point(552, 44)
         Me.TXTA10.Name = "TXTA10"
-        Me.TXTA10.TabIndex = 20
         Me.TXTA10.Size = New System.Drawing.Size(44, 20)
+        Me.TXTA10.TabIndex = 20
         '
         'Label22
         '
         Me.Label22.Location = New System.Drawing.Point(8, 68)
         Me.Label22.Name = "Label22"
-        Me.Label22.TabIndex = 21
         Me.Label22.Size = New System.Drawing.Size(104, 20)
+        Me.Label22.TabIndex = 21
         Me.Label22.Text = "Waffen"
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -613,78 +613,78 @@ Partial Class Kampfsimulator
         '
         Me.TXTAS1.Location = New System.Drawing.Point(120, 68)
         Me.TXTAS1.Name = "TXTAS1"
-        Me.TXTAS1.TabIndex = 22
         Me.TXTAS1.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAS1.TabIndex = 22
         '
         'TXTAS2
         '
         Me.TXTAS2.Location = New System.Drawing.Point(168, 68)
         Me.TXTAS2.Name = "TXTAS2"
-        Me.TXTAS2.TabIndex = 23
         Me.TXTAS2.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAS2.TabIndex = 23
         '
         'txtAS3
         '
         Me.txtAS3.Location = New System.Drawing.Point(216, 68)
         Me.txtAS3.Name = "txtAS3"
-        Me.txtAS3.TabIndex = 24
         Me.txtAS3.Size = New System.Drawing.Size(44, 20)
+        Me.txtAS3.TabIndex = 24
         '
         'TXTAs4
         '
         Me.TXTAs4.Location = New System.Drawing.Point(264, 68)
         Me.TXTAs4.Name = "TXTAs4"
-        Me.TXTAs4.TabIndex = 25
         Me.TXTAs4.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAs4.TabIndex = 25
         '
         'TXTAs5
         '
         Me.TXTAs5.Location = New System.Drawing.Point(312, 68)
         Me.TXTAs5.Name = "TXTAs5"
-        Me.TXTAs5.TabIndex = 26
         Me.TXTAs5.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAs5.TabIndex = 26
         '
         'TXTAS6
         '
         Me.TXTAS6.Location = New System.Drawing.Point(360, 68)
         Me.TXTAS6.Name = "TXTAS6"
-        Me.TXTAS6.TabIndex = 27
         Me.TXTAS6.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAS6.TabIndex = 27
         '
         'TXTAs7
         '
         Me.TXTAs7.Location = New System.Drawing.Point(408, 68)
         Me.TXTAs7.Name = "TXTAs7"
-        Me.TXTAs7.TabIndex = 28
         Me.TXTAs7.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAs7.TabIndex = 28
         '
         'TXTAs8
         '
         Me.TXTAs8.Location = New System.Drawing.Point(456, 68)
         Me.TXTAs8.Name = "TXTAs8"
-        Me.TXTAs8.TabIndex = 29
         Me.TXTAs8.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAs8.TabIndex = 29
         '
         'TXTAs9
         '
         Me.TXTAs9.Location = New System.Drawing.Point(504, 68)
         Me.TXTAs9.Name = "TXTAs9"
-        Me.TXTAs9.TabIndex = 30
         Me.TXTAs9.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAs9.TabIndex = 30
         '
         'TXTAS10
         '
         Me.TXTAS10.Location = New System.Drawing.Point(552, 68)
         Me.TXTAS10.Name = "TXTAS10"
-        Me.TXTAS10.TabIndex = 31
         Me.TXTAS10.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAS10.TabIndex = 31
         '
         'Label23
         '
         Me.Label23.Location = New System.Drawing.Point(8, 92)
         Me.Label23.Name = "Label23"
-        Me.Label23.TabIndex = 32
         Me.Label23.Size = New System.Drawing.Size(104, 20)
+        Me.Label23.TabIndex = 32
         Me.Label23.Text = "Verluste"
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -692,136 +692,136 @@ Partial Class Kampfsimulator
         '
         Me.TXTAV1.Location = New System.Drawing.Point(120, 92)
         Me.TXTAV1.Name = "TXTAV1"
-        Me.TXTAV1.TabIndex = 33
         Me.TXTAV1.ReadOnly = True
         Me.TXTAV1.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV1.TabIndex = 33
         '
         'TXTAv2
         '
         Me.TXTAv2.Location = New System.Drawing.Point(168, 92)
         Me.TXTAv2.Name = "TXTAv2"
-        Me.TXTAv2.TabIndex = 34
         Me.TXTAv2.ReadOnly = True
         Me.TXTAv2.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAv2.TabIndex = 34
         '
         'TXTAV3
         '
         Me.TXTAV3.Location = New System.Drawing.Point(216, 92)
         Me.TXTAV3.Name = "TXTAV3"
-        Me.TXTAV3.TabIndex = 35
         Me.TXTAV3.ReadOnly = True
         Me.TXTAV3.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV3.TabIndex = 35
         '
         'TXTAV4
         '
         Me.TXTAV4.Location = New System.Drawing.Point(264, 92)
         Me.TXTAV4.Name = "TXTAV4"
-        Me.TXTAV4.TabIndex = 36
         Me.TXTAV4.ReadOnly = True
         Me.TXTAV4.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV4.TabIndex = 36
         '
         'TXTAV5
         '
         Me.TXTAV5.Location = New System.Drawing.Point(312, 92)
         Me.TXTAV5.Name = "TXTAV5"
-        Me.TXTAV5.TabIndex = 37
         Me.TXTAV5.ReadOnly = True
         Me.TXTAV5.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV5.TabIndex = 37
         '
         'TXTAV6
         '
         Me.TXTAV6.Location = New System.Drawing.Point(360, 92)
         Me.TXTAV6.Name = "TXTAV6"
-        Me.TXTAV6.TabIndex = 38
         Me.TXTAV6.ReadOnly = True
         Me.TXTAV6.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV6.TabIndex = 38
         '
         'TXTAV7
         '
         Me.TXTAV7.Location = New System.Drawing.Point(408, 92)
         Me.TXTAV7.Name = "TXTAV7"
-        Me.TXTAV7.TabIndex = 39
         Me.TXTAV7.ReadOnly = True
         Me.TXTAV7.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV7.TabIndex = 39
         '
         'TXTAV8
         '
         Me.TXTAV8.Location = New System.Drawing.Point(456, 92)
         Me.TXTAV8.Name = "TXTAV8"
-        Me.TXTAV8.TabIndex = 40
         Me.TXTAV8.ReadOnly = True
         Me.TXTAV8.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV8.TabIndex = 40
         '
         'TXTAV9
         '
         Me.TXTAV9.Location = New System.Drawing.Point(504, 92)
         Me.TXTAV9.Name = "TXTAV9"
-        Me.TXTAV9.TabIndex = 41
         Me.TXTAV9.ReadOnly = True
         Me.TXTAV9.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV9.TabIndex = 41
         '
         'TXTAV10
         '
         Me.TXTAV10.Location = New System.Drawing.Point(552, 92)
         Me.TXTAV10.Name = "TXTAV10"
-        Me.TXTAV10.TabIndex = 42
         Me.TXTAV10.ReadOnly = True
         Me.TXTAV10.Size = New System.Drawing.Size(44, 20)
+        Me.TXTAV10.TabIndex = 42
         '
         'CheckBox1
         '
         Me.CheckBox1.Location = New System.Drawing.Point(608, 8)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.TabIndex = 43
         Me.CheckBox1.Size = New System.Drawing.Size(272, 24)
-        Me.CheckBox1.Text = "Held (Off, Deff Inf, Deff Kav, Off-Bonus %, Deff-Bonus %)"
+        Me.CheckBox1.TabIndex = 43
+        Me.CheckBox1.Text = "Held (Off, Deff Inf, Deff Kav, Off %, Deff %)"
         '
         'TXToffhoff
         '
         Me.TXToffhoff.Location = New System.Drawing.Point(608, 44)
         Me.TXToffhoff.Name = "TXToffhoff"
-        Me.TXToffhoff.TabIndex = 44
         Me.TXToffhoff.Size = New System.Drawing.Size(48, 20)
+        Me.TXToffhoff.TabIndex = 44
         Me.ToolTip1.SetToolTip(Me.TXToffhoff, "Angriffswert des Helden")
         '
         'TXToffhdeffi
         '
         Me.TXToffhdeffi.Location = New System.Drawing.Point(662, 44)
         Me.TXToffhdeffi.Name = "TXToffhdeffi"
-        Me.TXToffhdeffi.TabIndex = 45
         Me.TXToffhdeffi.Size = New System.Drawing.Size(48, 20)
+        Me.TXToffhdeffi.TabIndex = 45
         Me.ToolTip1.SetToolTip(Me.TXToffhdeffi, "Verteidigung gegen Infanterie")
         '
         'TXToffhdeffk
         '
         Me.TXToffhdeffk.Location = New System.Drawing.Point(716, 44)
         Me.TXToffhdeffk.Name = "TXToffhdeffk"
-        Me.TXToffhdeffk.TabIndex = 46
         Me.TXToffhdeffk.Size = New System.Drawing.Size(48, 20)
+        Me.TXToffhdeffk.TabIndex = 46
         Me.ToolTip1.SetToolTip(Me.TXToffhdeffk, "Verteidigung gegen Kavallerie")
         '
         'TXToffhoffp
         '
         Me.TXToffhoffp.Location = New System.Drawing.Point(770, 44)
         Me.TXToffhoffp.Name = "TXToffhoffp"
-        Me.TXToffhoffp.TabIndex = 47
         Me.TXToffhoffp.Size = New System.Drawing.Size(48, 20)
+        Me.TXToffhoffp.TabIndex = 47
         Me.ToolTip1.SetToolTip(Me.TXToffhoffp, "Off-Bonus %")
         '
         'TXToffhdeffp
         '
         Me.TXToffhdeffp.Location = New System.Drawing.Point(824, 44)
         Me.TXToffhdeffp.Name = "TXToffhdeffp"
-        Me.TXToffhdeffp.TabIndex = 48
         Me.TXToffhdeffp.Size = New System.Drawing.Size(48, 20)
+        Me.TXToffhdeffp.TabIndex = 48
         Me.ToolTip1.SetToolTip(Me.TXToffhdeffp, "Deff-Bonus %")
         '
         'PictureBox2
         '
         Me.PictureBox2.Location = New System.Drawing.Point(8, 118)
         Me.PictureBox2.Name = "PictureBox2"
-        Me.PictureBox2.TabIndex = 49
         Me.PictureBox2.Size = New System.Drawing.Size(872, 2)
+        Me.PictureBox2.TabIndex = 49
         Me.PictureBox2.TabStop = False
         '
         'ComboBox2
@@ -829,8 +829,8 @@ Partial Class Kampfsimulator
         Me.ComboBox2.Items.AddRange(New Object() {"Römer", "Germane", "Gallier"})
         Me.ComboBox2.Location = New System.Drawing.Point(8, 132)
         Me.ComboBox2.Name = "ComboBox2"
-        Me.ComboBox2.TabIndex = 50
         Me.ComboBox2.Size = New System.Drawing.Size(104, 21)
+        Me.ComboBox2.TabIndex = 50
         Me.ComboBox2.Text = "Verteidiger"
         '
         'label11
@@ -838,157 +838,157 @@ Partial Class Kampfsimulator
         Me.label11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.label11.Location = New System.Drawing.Point(120, 128)
         Me.label11.Name = "label11"
-        Me.label11.TabIndex = 51
         Me.label11.Size = New System.Drawing.Size(44, 32)
+        Me.label11.TabIndex = 51
         '
         'label12
         '
         Me.label12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.label12.Location = New System.Drawing.Point(168, 128)
         Me.label12.Name = "label12"
-        Me.label12.TabIndex = 52
         Me.label12.Size = New System.Drawing.Size(44, 32)
+        Me.label12.TabIndex = 52
         '
         'label13
         '
         Me.label13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.label13.Location = New System.Drawing.Point(216, 128)
         Me.label13.Name = "label13"
-        Me.label13.TabIndex = 53
         Me.label13.Size = New System.Drawing.Size(44, 32)
+        Me.label13.TabIndex = 53
         '
         'Label14
         '
         Me.Label14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label14.Location = New System.Drawing.Point(264, 128)
         Me.Label14.Name = "Label14"
-        Me.Label14.TabIndex = 54
         Me.Label14.Size = New System.Drawing.Size(44, 32)
+        Me.Label14.TabIndex = 54
         '
         'label15
         '
         Me.label15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.label15.Location = New System.Drawing.Point(312, 128)
         Me.label15.Name = "label15"
-        Me.label15.TabIndex = 55
         Me.label15.Size = New System.Drawing.Size(44, 32)
+        Me.label15.TabIndex = 55
         '
         'label16
         '
         Me.label16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.label16.Location = New System.Drawing.Point(360, 128)
         Me.label16.Name = "label16"
-        Me.label16.TabIndex = 56
         Me.label16.Size = New System.Drawing.Size(44, 32)
+        Me.label16.TabIndex = 56
         '
         'label17
         '
         Me.label17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.label17.Location = New System.Drawing.Point(408, 128)
         Me.label17.Name = "label17"
-        Me.label17.TabIndex = 57
         Me.label17.Size = New System.Drawing.Size(44, 32)
+        Me.label17.TabIndex = 57
         '
         'label18
         '
         Me.label18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.label18.Location = New System.Drawing.Point(456, 128)
         Me.label18.Name = "label18"
-        Me.label18.TabIndex = 58
         Me.label18.Size = New System.Drawing.Size(44, 32)
+        Me.label18.TabIndex = 58
         '
         'label19
         '
         Me.label19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.label19.Location = New System.Drawing.Point(504, 128)
         Me.label19.Name = "label19"
-        Me.label19.TabIndex = 59
         Me.label19.Size = New System.Drawing.Size(44, 32)
+        Me.label19.TabIndex = 59
         '
         'Label20
         '
         Me.Label20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label20.Location = New System.Drawing.Point(552, 128)
         Me.Label20.Name = "Label20"
-        Me.Label20.TabIndex = 60
         Me.Label20.Size = New System.Drawing.Size(44, 32)
+        Me.Label20.TabIndex = 60
         '
         'TXTV1
         '
         Me.TXTV1.Location = New System.Drawing.Point(120, 164)
         Me.TXTV1.Name = "TXTV1"
-        Me.TXTV1.TabIndex = 61
         Me.TXTV1.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV1.TabIndex = 61
         '
         'TXTV2
         '
         Me.TXTV2.Location = New System.Drawing.Point(168, 164)
         Me.TXTV2.Name = "TXTV2"
-        Me.TXTV2.TabIndex = 62
         Me.TXTV2.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV2.TabIndex = 62
         '
         'TXTV3
         '
         Me.TXTV3.Location = New System.Drawing.Point(216, 164)
         Me.TXTV3.Name = "TXTV3"
-        Me.TXTV3.TabIndex = 63
         Me.TXTV3.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV3.TabIndex = 63
         '
         'TXTV4
         '
         Me.TXTV4.Location = New System.Drawing.Point(264, 164)
         Me.TXTV4.Name = "TXTV4"
-        Me.TXTV4.TabIndex = 64
         Me.TXTV4.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV4.TabIndex = 64
         '
         'TXTV5
         '
         Me.TXTV5.Location = New System.Drawing.Point(312, 164)
         Me.TXTV5.Name = "TXTV5"
-        Me.TXTV5.TabIndex = 65
         Me.TXTV5.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV5.TabIndex = 65
         '
         'TXTV6
         '
         Me.TXTV6.Location = New System.Drawing.Point(360, 164)
         Me.TXTV6.Name = "TXTV6"
-        Me.TXTV6.TabIndex = 66
         Me.TXTV6.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV6.TabIndex = 66
         '
         'TXTV7
         '
         Me.TXTV7.Location = New System.Drawing.Point(408, 164)
         Me.TXTV7.Name = "TXTV7"
-        Me.TXTV7.TabIndex = 67
         Me.TXTV7.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV7.TabIndex = 67
         '
         'TXTV8
         '
         Me.TXTV8.Location = New System.Drawing.Point(456, 164)
         Me.TXTV8.Name = "TXTV8"
-        Me.TXTV8.TabIndex = 68
         Me.TXTV8.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV8.TabIndex = 68
         '
         'TXTV9
         '
         Me.TXTV9.Location = New System.Drawing.Point(504, 164)
         Me.TXTV9.Name = "TXTV9"
-        Me.TXTV9.TabIndex = 69
         Me.TXTV9.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV9.TabIndex = 69
         '
         'TXTV10
         '
         Me.TXTV10.Location = New System.Drawing.Point(552, 164)
         Me.TXTV10.Name = "TXTV10"
-        Me.TXTV10.TabIndex = 70
         Me.TXTV10.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV10.TabIndex = 70
         '
         'Label24
         '
         Me.Label24.Location = New System.Drawing.Point(8, 188)
         Me.Label24.Name = "Label24"
-        Me.Label24.TabIndex = 71
         Me.Label24.Size = New System.Drawing.Size(104, 20)
+        Me.Label24.TabIndex = 71
         Me.Label24.Text = "Rüstung"
         Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -996,78 +996,78 @@ Partial Class Kampfsimulator
         '
         Me.TXTVS1.Location = New System.Drawing.Point(120, 188)
         Me.TXTVS1.Name = "TXTVS1"
-        Me.TXTVS1.TabIndex = 72
         Me.TXTVS1.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS1.TabIndex = 72
         '
         'TXTVS2
         '
         Me.TXTVS2.Location = New System.Drawing.Point(168, 188)
         Me.TXTVS2.Name = "TXTVS2"
-        Me.TXTVS2.TabIndex = 73
         Me.TXTVS2.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS2.TabIndex = 73
         '
         'TXTVS3
         '
         Me.TXTVS3.Location = New System.Drawing.Point(216, 188)
         Me.TXTVS3.Name = "TXTVS3"
-        Me.TXTVS3.TabIndex = 74
         Me.TXTVS3.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS3.TabIndex = 74
         '
         'TXTVS4
         '
         Me.TXTVS4.Location = New System.Drawing.Point(264, 188)
         Me.TXTVS4.Name = "TXTVS4"
-        Me.TXTVS4.TabIndex = 75
         Me.TXTVS4.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS4.TabIndex = 75
         '
         'TXTVS5
         '
         Me.TXTVS5.Location = New System.Drawing.Point(312, 188)
         Me.TXTVS5.Name = "TXTVS5"
-        Me.TXTVS5.TabIndex = 76
         Me.TXTVS5.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS5.TabIndex = 76
         '
         'TXTVS6
         '
         Me.TXTVS6.Location = New System.Drawing.Point(360, 188)
         Me.TXTVS6.Name = "TXTVS6"
-        Me.TXTVS6.TabIndex = 77
         Me.TXTVS6.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS6.TabIndex = 77
         '
         'TXTVS7
         '
         Me.TXTVS7.Location = New System.Drawing.Point(408, 188)
         Me.TXTVS7.Name = "TXTVS7"
-        Me.TXTVS7.TabIndex = 78
         Me.TXTVS7.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS7.TabIndex = 78
         '
         'TXTVS8
         '
         Me.TXTVS8.Location = New System.Drawing.Point(456, 188)
         Me.TXTVS8.Name = "TXTVS8"
-        Me.TXTVS8.TabIndex = 79
         Me.TXTVS8.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS8.TabIndex = 79
         '
         'TXTVS9
         '
         Me.TXTVS9.Location = New System.Drawing.Point(504, 188)
         Me.TXTVS9.Name = "TXTVS9"
-        Me.TXTVS9.TabIndex = 80
         Me.TXTVS9.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS9.TabIndex = 80
         '
         'TXTVS10
         '
         Me.TXTVS10.Location = New System.Drawing.Point(552, 188)
         Me.TXTVS10.Name = "TXTVS10"
-        Me.TXTVS10.TabIndex = 81
         Me.TXTVS10.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS10.TabIndex = 81
         '
         'Label25
         '
         Me.Label25.Location = New System.Drawing.Point(8, 212)
         Me.Label25.Name = "Label25"
-        Me.Label25.TabIndex = 82
         Me.Label25.Size = New System.Drawing.Size(104, 20)
+        Me.Label25.TabIndex = 82
         Me.Label25.Text = "Verluste"
         Me.Label25.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -1075,136 +1075,136 @@ Partial Class Kampfsimulator
         '
         Me.TXTVV1.Location = New System.Drawing.Point(120, 212)
         Me.TXTVV1.Name = "TXTVV1"
-        Me.TXTVV1.TabIndex = 83
         Me.TXTVV1.ReadOnly = True
         Me.TXTVV1.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV1.TabIndex = 83
         '
         'TXTVV2
         '
         Me.TXTVV2.Location = New System.Drawing.Point(168, 212)
         Me.TXTVV2.Name = "TXTVV2"
-        Me.TXTVV2.TabIndex = 84
         Me.TXTVV2.ReadOnly = True
         Me.TXTVV2.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV2.TabIndex = 84
         '
         'TXTVV3
         '
         Me.TXTVV3.Location = New System.Drawing.Point(216, 212)
         Me.TXTVV3.Name = "TXTVV3"
-        Me.TXTVV3.TabIndex = 85
         Me.TXTVV3.ReadOnly = True
         Me.TXTVV3.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV3.TabIndex = 85
         '
         'TXTVV4
         '
         Me.TXTVV4.Location = New System.Drawing.Point(264, 212)
         Me.TXTVV4.Name = "TXTVV4"
-        Me.TXTVV4.TabIndex = 86
         Me.TXTVV4.ReadOnly = True
         Me.TXTVV4.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV4.TabIndex = 86
         '
         'TXTVV5
         '
         Me.TXTVV5.Location = New System.Drawing.Point(312, 212)
         Me.TXTVV5.Name = "TXTVV5"
-        Me.TXTVV5.TabIndex = 87
         Me.TXTVV5.ReadOnly = True
         Me.TXTVV5.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV5.TabIndex = 87
         '
         'TXTVV6
         '
         Me.TXTVV6.Location = New System.Drawing.Point(360, 212)
         Me.TXTVV6.Name = "TXTVV6"
-        Me.TXTVV6.TabIndex = 88
         Me.TXTVV6.ReadOnly = True
         Me.TXTVV6.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV6.TabIndex = 88
         '
         'TXTVV7
         '
         Me.TXTVV7.Location = New System.Drawing.Point(408, 212)
         Me.TXTVV7.Name = "TXTVV7"
-        Me.TXTVV7.TabIndex = 89
         Me.TXTVV7.ReadOnly = True
         Me.TXTVV7.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV7.TabIndex = 89
         '
         'TXTVV8
         '
         Me.TXTVV8.Location = New System.Drawing.Point(456, 212)
         Me.TXTVV8.Name = "TXTVV8"
-        Me.TXTVV8.TabIndex = 90
         Me.TXTVV8.ReadOnly = True
         Me.TXTVV8.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV8.TabIndex = 90
         '
         'TXTVV9
         '
         Me.TXTVV9.Location = New System.Drawing.Point(504, 212)
         Me.TXTVV9.Name = "TXTVV9"
-        Me.TXTVV9.TabIndex = 91
         Me.TXTVV9.ReadOnly = True
         Me.TXTVV9.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV9.TabIndex = 91
         '
         'TXTVV10
         '
         Me.TXTVV10.Location = New System.Drawing.Point(552, 212)
         Me.TXTVV10.Name = "TXTVV10"
-        Me.TXTVV10.TabIndex = 92
         Me.TXTVV10.ReadOnly = True
         Me.TXTVV10.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV10.TabIndex = 92
         '
         'CheckBox2
         '
         Me.CheckBox2.Location = New System.Drawing.Point(608, 128)
         Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.TabIndex = 93
         Me.CheckBox2.Size = New System.Drawing.Size(272, 24)
-        Me.CheckBox2.Text = "Held (Off, Deff Inf, Deff Kav, Off-Bonus %, Deff-Bonus %)"
+        Me.CheckBox2.TabIndex = 93
+        Me.CheckBox2.Text = "Held (Off, Deff Inf, Deff Kav, Off %, Deff %)"
         '
         'TXTDeffhoff
         '
         Me.TXTDeffhoff.Location = New System.Drawing.Point(608, 164)
         Me.TXTDeffhoff.Name = "TXTDeffhoff"
-        Me.TXTDeffhoff.TabIndex = 94
         Me.TXTDeffhoff.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDeffhoff.TabIndex = 94
         Me.ToolTip1.SetToolTip(Me.TXTDeffhoff, "Angriffswert des Helden")
         '
         'TXTDEFFhdeffi
         '
         Me.TXTDEFFhdeffi.Location = New System.Drawing.Point(662, 164)
         Me.TXTDEFFhdeffi.Name = "TXTDEFFhdeffi"
-        Me.TXTDEFFhdeffi.TabIndex = 95
         Me.TXTDEFFhdeffi.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFhdeffi.TabIndex = 95
         Me.ToolTip1.SetToolTip(Me.TXTDEFFhdeffi, "Verteidigung gegen Infanterie")
         '
         'TXTdeffhdeffk
         '
         Me.TXTdeffhdeffk.Location = New System.Drawing.Point(716, 164)
         Me.TXTdeffhdeffk.Name = "TXTdeffhdeffk"
-        Me.TXTdeffhdeffk.TabIndex = 96
         Me.TXTdeffhdeffk.Size = New System.Drawing.Size(48, 20)
+        Me.TXTdeffhdeffk.TabIndex = 96
         Me.ToolTip1.SetToolTip(Me.TXTdeffhdeffk, "Verteidigung gegen Kavallerie")
         '
         'txtdeffhfoffp
         '
         Me.txtdeffhfoffp.Location = New System.Drawing.Point(770, 164)
         Me.txtdeffhfoffp.Name = "txtdeffhfoffp"
-        Me.txtdeffhfoffp.TabIndex = 97
         Me.txtdeffhfoffp.Size = New System.Drawing.Size(48, 20)
+        Me.txtdeffhfoffp.TabIndex = 97
         Me.ToolTip1.SetToolTip(Me.txtdeffhfoffp, "Off-Bonus %")
         '
         'TXTdeffhdeffp
         '
         Me.TXTdeffhdeffp.Location = New System.Drawing.Point(824, 164)
         Me.TXTdeffhdeffp.Name = "TXTdeffhdeffp"
-        Me.TXTdeffhdeffp.TabIndex = 98
         Me.TXTdeffhdeffp.Size = New System.Drawing.Size(48, 20)
+        Me.TXTdeffhdeffp.TabIndex = 98
         Me.ToolTip1.SetToolTip(Me.TXTdeffhdeffp, "Deff-Bonus %")
         '
         'PictureBox3
         '
         Me.PictureBox3.Location = New System.Drawing.Point(8, 238)
         Me.PictureBox3.Name = "PictureBox3"
-        Me.PictureBox3.TabIndex = 99
         Me.PictureBox3.Size = New System.Drawing.Size(872, 2)
+        Me.PictureBox3.TabIndex = 99
         Me.PictureBox3.TabStop = False
         '
         'ComboBox3
@@ -1212,16 +1212,16 @@ Partial Class Kampfsimulator
         Me.ComboBox3.Items.AddRange(New Object() {"Römer", "Germane", "Gallier"})
         Me.ComboBox3.Location = New System.Drawing.Point(8, 252)
         Me.ComboBox3.Name = "ComboBox3"
-        Me.ComboBox3.TabIndex = 100
         Me.ComboBox3.Size = New System.Drawing.Size(104, 21)
+        Me.ComboBox3.TabIndex = 100
         Me.ComboBox3.Text = "Unterstützung 1"
         '
         'CheckBox5
         '
-        Me.CheckBox5.Location = New System.Drawing.Point(8, 284)
+        Me.CheckBox5.Location = New System.Drawing.Point(608, 308)
         Me.CheckBox5.Name = "CheckBox5"
+        Me.CheckBox5.Size = New System.Drawing.Size(272, 20)
         Me.CheckBox5.TabIndex = 101
-        Me.CheckBox5.Size = New System.Drawing.Size(104, 20)
         Me.CheckBox5.Text = "Unterstützung einbeziehen"
         '
         'Label30
@@ -1229,157 +1229,157 @@ Partial Class Kampfsimulator
         Me.Label30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label30.Location = New System.Drawing.Point(120, 248)
         Me.Label30.Name = "Label30"
-        Me.Label30.TabIndex = 102
         Me.Label30.Size = New System.Drawing.Size(44, 32)
+        Me.Label30.TabIndex = 102
         '
         'Label31
         '
         Me.Label31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label31.Location = New System.Drawing.Point(168, 248)
         Me.Label31.Name = "Label31"
-        Me.Label31.TabIndex = 103
         Me.Label31.Size = New System.Drawing.Size(44, 32)
+        Me.Label31.TabIndex = 103
         '
         'Label32
         '
         Me.Label32.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label32.Location = New System.Drawing.Point(216, 248)
         Me.Label32.Name = "Label32"
-        Me.Label32.TabIndex = 104
         Me.Label32.Size = New System.Drawing.Size(44, 32)
+        Me.Label32.TabIndex = 104
         '
         'Label33
         '
         Me.Label33.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label33.Location = New System.Drawing.Point(264, 248)
         Me.Label33.Name = "Label33"
-        Me.Label33.TabIndex = 105
         Me.Label33.Size = New System.Drawing.Size(44, 32)
+        Me.Label33.TabIndex = 105
         '
         'Label34
         '
         Me.Label34.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label34.Location = New System.Drawing.Point(312, 248)
         Me.Label34.Name = "Label34"
-        Me.Label34.TabIndex = 106
         Me.Label34.Size = New System.Drawing.Size(44, 32)
+        Me.Label34.TabIndex = 106
         '
         'Label35
         '
         Me.Label35.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label35.Location = New System.Drawing.Point(360, 248)
         Me.Label35.Name = "Label35"
-        Me.Label35.TabIndex = 107
         Me.Label35.Size = New System.Drawing.Size(44, 32)
+        Me.Label35.TabIndex = 107
         '
         'Label36
         '
         Me.Label36.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label36.Location = New System.Drawing.Point(408, 248)
         Me.Label36.Name = "Label36"
-        Me.Label36.TabIndex = 108
         Me.Label36.Size = New System.Drawing.Size(44, 32)
+        Me.Label36.TabIndex = 108
         '
         'Label37
         '
         Me.Label37.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label37.Location = New System.Drawing.Point(456, 248)
         Me.Label37.Name = "Label37"
-        Me.Label37.TabIndex = 109
         Me.Label37.Size = New System.Drawing.Size(44, 32)
+        Me.Label37.TabIndex = 109
         '
         'Label38
         '
         Me.Label38.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label38.Location = New System.Drawing.Point(504, 248)
         Me.Label38.Name = "Label38"
-        Me.Label38.TabIndex = 110
         Me.Label38.Size = New System.Drawing.Size(44, 32)
+        Me.Label38.TabIndex = 110
         '
         'Label39
         '
         Me.Label39.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label39.Location = New System.Drawing.Point(552, 248)
         Me.Label39.Name = "Label39"
-        Me.Label39.TabIndex = 111
         Me.Label39.Size = New System.Drawing.Size(44, 32)
+        Me.Label39.TabIndex = 111
         '
         'TXTV21
         '
         Me.TXTV21.Location = New System.Drawing.Point(120, 284)
         Me.TXTV21.Name = "TXTV21"
-        Me.TXTV21.TabIndex = 112
         Me.TXTV21.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV21.TabIndex = 112
         '
         'TXTV22
         '
         Me.TXTV22.Location = New System.Drawing.Point(168, 284)
         Me.TXTV22.Name = "TXTV22"
-        Me.TXTV22.TabIndex = 113
         Me.TXTV22.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV22.TabIndex = 113
         '
         'TXTV23
         '
         Me.TXTV23.Location = New System.Drawing.Point(216, 284)
         Me.TXTV23.Name = "TXTV23"
-        Me.TXTV23.TabIndex = 114
         Me.TXTV23.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV23.TabIndex = 114
         '
         'TXTV24
         '
         Me.TXTV24.Location = New System.Drawing.Point(264, 284)
         Me.TXTV24.Name = "TXTV24"
-        Me.TXTV24.TabIndex = 115
         Me.TXTV24.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV24.TabIndex = 115
         '
         'TXTV25
         '
         Me.TXTV25.Location = New System.Drawing.Point(312, 284)
         Me.TXTV25.Name = "TXTV25"
-        Me.TXTV25.TabIndex = 116
         Me.TXTV25.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV25.TabIndex = 116
         '
         'TXTV26
         '
         Me.TXTV26.Location = New System.Drawing.Point(360, 284)
         Me.TXTV26.Name = "TXTV26"
-        Me.TXTV26.TabIndex = 117
         Me.TXTV26.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV26.TabIndex = 117
         '
         'TXTV27
         '
         Me.TXTV27.Location = New System.Drawing.Point(408, 284)
         Me.TXTV27.Name = "TXTV27"
-        Me.TXTV27.TabIndex = 118
         Me.TXTV27.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV27.TabIndex = 118
         '
         'TXTV28
         '
         Me.TXTV28.Location = New System.Drawing.Point(456, 284)
         Me.TXTV28.Name = "TXTV28"
-        Me.TXTV28.TabIndex = 119
         Me.TXTV28.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV28.TabIndex = 119
         '
         'TXTV29
         '
         Me.TXTV29.Location = New System.Drawing.Point(504, 284)
         Me.TXTV29.Name = "TXTV29"
-        Me.TXTV29.TabIndex = 120
         Me.TXTV29.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV29.TabIndex = 120
         '
         'TXTV210
         '
         Me.TXTV210.Location = New System.Drawing.Point(552, 284)
         Me.TXTV210.Name = "TXTV210"
-        Me.TXTV210.TabIndex = 121
         Me.TXTV210.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV210.TabIndex = 121
         '
         'Label26
         '
         Me.Label26.Location = New System.Drawing.Point(8, 308)
         Me.Label26.Name = "Label26"
-        Me.Label26.TabIndex = 122
         Me.Label26.Size = New System.Drawing.Size(104, 20)
+        Me.Label26.TabIndex = 122
         Me.Label26.Text = "Rüstung"
         Me.Label26.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -1387,78 +1387,78 @@ Partial Class Kampfsimulator
         '
         Me.TXTVS21.Location = New System.Drawing.Point(120, 308)
         Me.TXTVS21.Name = "TXTVS21"
-        Me.TXTVS21.TabIndex = 123
         Me.TXTVS21.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS21.TabIndex = 123
         '
         'TXTVS22
         '
         Me.TXTVS22.Location = New System.Drawing.Point(168, 308)
         Me.TXTVS22.Name = "TXTVS22"
-        Me.TXTVS22.TabIndex = 124
         Me.TXTVS22.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS22.TabIndex = 124
         '
         'TXTVS23
         '
         Me.TXTVS23.Location = New System.Drawing.Point(216, 308)
         Me.TXTVS23.Name = "TXTVS23"
-        Me.TXTVS23.TabIndex = 125
         Me.TXTVS23.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS23.TabIndex = 125
         '
         'TXTVS24
         '
         Me.TXTVS24.Location = New System.Drawing.Point(264, 308)
         Me.TXTVS24.Name = "TXTVS24"
-        Me.TXTVS24.TabIndex = 126
         Me.TXTVS24.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS24.TabIndex = 126
         '
         'TXTVS25
         '
         Me.TXTVS25.Location = New System.Drawing.Point(312, 308)
         Me.TXTVS25.Name = "TXTVS25"
-        Me.TXTVS25.TabIndex = 127
         Me.TXTVS25.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS25.TabIndex = 127
         '
         'TXTVS26
         '
         Me.TXTVS26.Location = New System.Drawing.Point(360, 308)
         Me.TXTVS26.Name = "TXTVS26"
-        Me.TXTVS26.TabIndex = 128
         Me.TXTVS26.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS26.TabIndex = 128
         '
         'TXTVS27
         '
         Me.TXTVS27.Location = New System.Drawing.Point(408, 308)
         Me.TXTVS27.Name = "TXTVS27"
-        Me.TXTVS27.TabIndex = 129
         Me.TXTVS27.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS27.TabIndex = 129
         '
         'TXTVS28
         '
         Me.TXTVS28.Location = New System.Drawing.Point(456, 308)
         Me.TXTVS28.Name = "TXTVS28"
-        Me.TXTVS28.TabIndex = 130
         Me.TXTVS28.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS28.TabIndex = 130
         '
         'TXTVS29
         '
         Me.TXTVS29.Location = New System.Drawing.Point(504, 308)
         Me.TXTVS29.Name = "TXTVS29"
-        Me.TXTVS29.TabIndex = 131
         Me.TXTVS29.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS29.TabIndex = 131
         '
         'TXTVS210
         '
         Me.TXTVS210.Location = New System.Drawing.Point(552, 308)
         Me.TXTVS210.Name = "TXTVS210"
-        Me.TXTVS210.TabIndex = 132
         Me.TXTVS210.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS210.TabIndex = 132
         '
         'Label27
         '
         Me.Label27.Location = New System.Drawing.Point(8, 332)
         Me.Label27.Name = "Label27"
-        Me.Label27.TabIndex = 133
         Me.Label27.Size = New System.Drawing.Size(104, 20)
+        Me.Label27.TabIndex = 133
         Me.Label27.Text = "Verluste"
         Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -1466,136 +1466,136 @@ Partial Class Kampfsimulator
         '
         Me.TXTVV21.Location = New System.Drawing.Point(120, 332)
         Me.TXTVV21.Name = "TXTVV21"
-        Me.TXTVV21.TabIndex = 134
         Me.TXTVV21.ReadOnly = True
         Me.TXTVV21.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV21.TabIndex = 134
         '
         'TXTVV22
         '
         Me.TXTVV22.Location = New System.Drawing.Point(168, 332)
         Me.TXTVV22.Name = "TXTVV22"
-        Me.TXTVV22.TabIndex = 135
         Me.TXTVV22.ReadOnly = True
         Me.TXTVV22.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV22.TabIndex = 135
         '
         'TXTVV23
         '
         Me.TXTVV23.Location = New System.Drawing.Point(216, 332)
         Me.TXTVV23.Name = "TXTVV23"
-        Me.TXTVV23.TabIndex = 136
         Me.TXTVV23.ReadOnly = True
         Me.TXTVV23.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV23.TabIndex = 136
         '
         'TXTVV24
         '
         Me.TXTVV24.Location = New System.Drawing.Point(264, 332)
         Me.TXTVV24.Name = "TXTVV24"
-        Me.TXTVV24.TabIndex = 137
         Me.TXTVV24.ReadOnly = True
         Me.TXTVV24.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV24.TabIndex = 137
         '
         'TXTVV25
         '
         Me.TXTVV25.Location = New System.Drawing.Point(312, 332)
         Me.TXTVV25.Name = "TXTVV25"
-        Me.TXTVV25.TabIndex = 138
         Me.TXTVV25.ReadOnly = True
         Me.TXTVV25.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV25.TabIndex = 138
         '
         'TXTVV26
         '
         Me.TXTVV26.Location = New System.Drawing.Point(360, 332)
         Me.TXTVV26.Name = "TXTVV26"
-        Me.TXTVV26.TabIndex = 139
         Me.TXTVV26.ReadOnly = True
         Me.TXTVV26.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV26.TabIndex = 139
         '
         'TXTVV27
         '
         Me.TXTVV27.Location = New System.Drawing.Point(408, 332)
         Me.TXTVV27.Name = "TXTVV27"
-        Me.TXTVV27.TabIndex = 140
         Me.TXTVV27.ReadOnly = True
         Me.TXTVV27.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV27.TabIndex = 140
         '
         'TXTVV28
         '
         Me.TXTVV28.Location = New System.Drawing.Point(456, 332)
         Me.TXTVV28.Name = "TXTVV28"
-        Me.TXTVV28.TabIndex = 141
         Me.TXTVV28.ReadOnly = True
         Me.TXTVV28.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV28.TabIndex = 141
         '
         'TXTVV29
         '
         Me.TXTVV29.Location = New System.Drawing.Point(504, 332)
         Me.TXTVV29.Name = "TXTVV29"
-        Me.TXTVV29.TabIndex = 142
         Me.TXTVV29.ReadOnly = True
         Me.TXTVV29.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV29.TabIndex = 142
         '
         'TXTVV210
         '
         Me.TXTVV210.Location = New System.Drawing.Point(552, 332)
         Me.TXTVV210.Name = "TXTVV210"
-        Me.TXTVV210.TabIndex = 143
         Me.TXTVV210.ReadOnly = True
         Me.TXTVV210.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV210.TabIndex = 143
         '
         'CheckBox3
         '
         Me.CheckBox3.Location = New System.Drawing.Point(608, 248)
         Me.CheckBox3.Name = "CheckBox3"
-        Me.CheckBox3.TabIndex = 144
         Me.CheckBox3.Size = New System.Drawing.Size(272, 24)
-        Me.CheckBox3.Text = "Held (Off, Deff Inf, Deff Kav, Off-Bonus %, Deff-Bonus %)"
+        Me.CheckBox3.TabIndex = 144
+        Me.CheckBox3.Text = "Held (Off, Deff Inf, Deff Kav, Off %, Deff %)"
         '
         'TXTDEFFHOFF2
         '
         Me.TXTDEFFHOFF2.Location = New System.Drawing.Point(608, 284)
         Me.TXTDEFFHOFF2.Name = "TXTDEFFHOFF2"
-        Me.TXTDEFFHOFF2.TabIndex = 145
         Me.TXTDEFFHOFF2.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHOFF2.TabIndex = 145
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHOFF2, "Angriffswert des Helden")
         '
         'TXTDEFFHDEFFI2
         '
         Me.TXTDEFFHDEFFI2.Location = New System.Drawing.Point(662, 284)
         Me.TXTDEFFHDEFFI2.Name = "TXTDEFFHDEFFI2"
-        Me.TXTDEFFHDEFFI2.TabIndex = 146
         Me.TXTDEFFHDEFFI2.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHDEFFI2.TabIndex = 146
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHDEFFI2, "Verteidigung gegen Infanterie")
         '
         'TXTDEFFHDEFFK2
         '
         Me.TXTDEFFHDEFFK2.Location = New System.Drawing.Point(716, 284)
         Me.TXTDEFFHDEFFK2.Name = "TXTDEFFHDEFFK2"
-        Me.TXTDEFFHDEFFK2.TabIndex = 147
         Me.TXTDEFFHDEFFK2.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHDEFFK2.TabIndex = 147
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHDEFFK2, "Verteidigung gegen Kavallerie")
         '
         'TXTDEFFHFOFFP2
         '
         Me.TXTDEFFHFOFFP2.Location = New System.Drawing.Point(770, 284)
         Me.TXTDEFFHFOFFP2.Name = "TXTDEFFHFOFFP2"
-        Me.TXTDEFFHFOFFP2.TabIndex = 148
         Me.TXTDEFFHFOFFP2.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHFOFFP2.TabIndex = 148
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHFOFFP2, "Off-Bonus %")
         '
         'TXTDEFFHDEFFP2
         '
         Me.TXTDEFFHDEFFP2.Location = New System.Drawing.Point(824, 284)
         Me.TXTDEFFHDEFFP2.Name = "TXTDEFFHDEFFP2"
-        Me.TXTDEFFHDEFFP2.TabIndex = 149
         Me.TXTDEFFHDEFFP2.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHDEFFP2.TabIndex = 149
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHDEFFP2, "Deff-Bonus %")
         '
         'PictureBox5
         '
         Me.PictureBox5.Location = New System.Drawing.Point(8, 358)
         Me.PictureBox5.Name = "PictureBox5"
-        Me.PictureBox5.TabIndex = 150
         Me.PictureBox5.Size = New System.Drawing.Size(872, 2)
+        Me.PictureBox5.TabIndex = 150
         Me.PictureBox5.TabStop = False
         '
         'ComboBox4
@@ -1603,16 +1603,16 @@ Partial Class Kampfsimulator
         Me.ComboBox4.Items.AddRange(New Object() {"Römer", "Germane", "Gallier"})
         Me.ComboBox4.Location = New System.Drawing.Point(8, 372)
         Me.ComboBox4.Name = "ComboBox4"
-        Me.ComboBox4.TabIndex = 151
         Me.ComboBox4.Size = New System.Drawing.Size(104, 21)
+        Me.ComboBox4.TabIndex = 151
         Me.ComboBox4.Text = "Unterstützung 2"
         '
         'CheckBox6
         '
-        Me.CheckBox6.Location = New System.Drawing.Point(8, 404)
+        Me.CheckBox6.Location = New System.Drawing.Point(608, 428)
         Me.CheckBox6.Name = "CheckBox6"
+        Me.CheckBox6.Size = New System.Drawing.Size(272, 20)
         Me.CheckBox6.TabIndex = 152
-        Me.CheckBox6.Size = New System.Drawing.Size(104, 20)
         Me.CheckBox6.Text = "Unterstützung einbeziehen"
         '
         'Label43
@@ -1620,157 +1620,157 @@ Partial Class Kampfsimulator
         Me.Label43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label43.Location = New System.Drawing.Point(120, 368)
         Me.Label43.Name = "Label43"
-        Me.Label43.TabIndex = 153
         Me.Label43.Size = New System.Drawing.Size(44, 32)
+        Me.Label43.TabIndex = 153
         '
         'Label44
         '
         Me.Label44.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label44.Location = New System.Drawing.Point(168, 368)
         Me.Label44.Name = "Label44"
-        Me.Label44.TabIndex = 154
         Me.Label44.Size = New System.Drawing.Size(44, 32)
+        Me.Label44.TabIndex = 154
         '
         'Label45
         '
         Me.Label45.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label45.Location = New System.Drawing.Point(216, 368)
         Me.Label45.Name = "Label45"
-        Me.Label45.TabIndex = 155
         Me.Label45.Size = New System.Drawing.Size(44, 32)
+        Me.Label45.TabIndex = 155
         '
         'Label46
         '
         Me.Label46.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label46.Location = New System.Drawing.Point(264, 368)
         Me.Label46.Name = "Label46"
-        Me.Label46.TabIndex = 156
         Me.Label46.Size = New System.Drawing.Size(44, 32)
+        Me.Label46.TabIndex = 156
         '
         'Label47
         '
         Me.Label47.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label47.Location = New System.Drawing.Point(312, 368)
         Me.Label47.Name = "Label47"
-        Me.Label47.TabIndex = 157
         Me.Label47.Size = New System.Drawing.Size(44, 32)
+        Me.Label47.TabIndex = 157
         '
         'Label48
         '
         Me.Label48.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label48.Location = New System.Drawing.Point(360, 368)
         Me.Label48.Name = "Label48"
-        Me.Label48.TabIndex = 158
         Me.Label48.Size = New System.Drawing.Size(44, 32)
+        Me.Label48.TabIndex = 158
         '
         'Label49
         '
         Me.Label49.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label49.Location = New System.Drawing.Point(408, 368)
         Me.Label49.Name = "Label49"
-        Me.Label49.TabIndex = 159
         Me.Label49.Size = New System.Drawing.Size(44, 32)
+        Me.Label49.TabIndex = 159
         '
         'Label50
         '
         Me.Label50.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label50.Location = New System.Drawing.Point(456, 368)
         Me.Label50.Name = "Label50"
-        Me.Label50.TabIndex = 160
         Me.Label50.Size = New System.Drawing.Size(44, 32)
+        Me.Label50.TabIndex = 160
         '
         'Label51
         '
         Me.Label51.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label51.Location = New System.Drawing.Point(504, 368)
         Me.Label51.Name = "Label51"
-        Me.Label51.TabIndex = 161
         Me.Label51.Size = New System.Drawing.Size(44, 32)
+        Me.Label51.TabIndex = 161
         '
         'Label52
         '
         Me.Label52.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Label52.Location = New System.Drawing.Point(552, 368)
         Me.Label52.Name = "Label52"
-        Me.Label52.TabIndex = 162
         Me.Label52.Size = New System.Drawing.Size(44, 32)
+        Me.Label52.TabIndex = 162
         '
         'TXTV31
         '
         Me.TXTV31.Location = New System.Drawing.Point(120, 404)
         Me.TXTV31.Name = "TXTV31"
-        Me.TXTV31.TabIndex = 163
         Me.TXTV31.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV31.TabIndex = 163
         '
         'TXTV32
         '
         Me.TXTV32.Location = New System.Drawing.Point(168, 404)
         Me.TXTV32.Name = "TXTV32"
-        Me.TXTV32.TabIndex = 164
         Me.TXTV32.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV32.TabIndex = 164
         '
         'TXTv33
         '
         Me.TXTv33.Location = New System.Drawing.Point(216, 404)
         Me.TXTv33.Name = "TXTv33"
-        Me.TXTv33.TabIndex = 165
         Me.TXTv33.Size = New System.Drawing.Size(44, 20)
+        Me.TXTv33.TabIndex = 165
         '
         'TXTV34
         '
         Me.TXTV34.Location = New System.Drawing.Point(264, 404)
         Me.TXTV34.Name = "TXTV34"
-        Me.TXTV34.TabIndex = 166
         Me.TXTV34.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV34.TabIndex = 166
         '
         'TXTV35
         '
         Me.TXTV35.Location = New System.Drawing.Point(312, 404)
         Me.TXTV35.Name = "TXTV35"
-        Me.TXTV35.TabIndex = 167
         Me.TXTV35.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV35.TabIndex = 167
         '
         'TXTV36
         '
         Me.TXTV36.Location = New System.Drawing.Point(360, 404)
         Me.TXTV36.Name = "TXTV36"
-        Me.TXTV36.TabIndex = 168
         Me.TXTV36.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV36.TabIndex = 168
         '
         'TXTV37
         '
         Me.TXTV37.Location = New System.Drawing.Point(408, 404)
         Me.TXTV37.Name = "TXTV37"
-        Me.TXTV37.TabIndex = 169
         Me.TXTV37.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV37.TabIndex = 169
         '
         'TXTV38
         '
         Me.TXTV38.Location = New System.Drawing.Point(456, 404)
         Me.TXTV38.Name = "TXTV38"
-        Me.TXTV38.TabIndex = 170
         Me.TXTV38.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV38.TabIndex = 170
         '
         'TXTV39
         '
         Me.TXTV39.Location = New System.Drawing.Point(504, 404)
         Me.TXTV39.Name = "TXTV39"
-        Me.TXTV39.TabIndex = 171
         Me.TXTV39.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV39.TabIndex = 171
         '
         'TXTV310
         '
         Me.TXTV310.Location = New System.Drawing.Point(552, 404)
         Me.TXTV310.Name = "TXTV310"
-        Me.TXTV310.TabIndex = 172
         Me.TXTV310.Size = New System.Drawing.Size(44, 20)
+        Me.TXTV310.TabIndex = 172
         '
         'Label28
         '
         Me.Label28.Location = New System.Drawing.Point(8, 428)
         Me.Label28.Name = "Label28"
-        Me.Label28.TabIndex = 173
         Me.Label28.Size = New System.Drawing.Size(104, 20)
+        Me.Label28.TabIndex = 173
         Me.Label28.Text = "Rüstung"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -1778,78 +1778,78 @@ Partial Class Kampfsimulator
         '
         Me.TXTVS31.Location = New System.Drawing.Point(120, 428)
         Me.TXTVS31.Name = "TXTVS31"
-        Me.TXTVS31.TabIndex = 174
         Me.TXTVS31.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS31.TabIndex = 174
         '
         'TXTVS32
         '
         Me.TXTVS32.Location = New System.Drawing.Point(168, 428)
         Me.TXTVS32.Name = "TXTVS32"
-        Me.TXTVS32.TabIndex = 175
         Me.TXTVS32.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS32.TabIndex = 175
         '
         'TXTVS33
         '
         Me.TXTVS33.Location = New System.Drawing.Point(216, 428)
         Me.TXTVS33.Name = "TXTVS33"
-        Me.TXTVS33.TabIndex = 176
         Me.TXTVS33.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS33.TabIndex = 176
         '
         'TXTVS34
         '
         Me.TXTVS34.Location = New System.Drawing.Point(264, 428)
         Me.TXTVS34.Name = "TXTVS34"
-        Me.TXTVS34.TabIndex = 177
         Me.TXTVS34.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS34.TabIndex = 177
         '
         'TXTVS35
         '
         Me.TXTVS35.Location = New System.Drawing.Point(312, 428)
         Me.TXTVS35.Name = "TXTVS35"
-        Me.TXTVS35.TabIndex = 178
         Me.TXTVS35.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS35.TabIndex = 178
         '
         'TXTVS36
         '
         Me.TXTVS36.Location = New System.Drawing.Point(360, 428)
         Me.TXTVS36.Name = "TXTVS36"
-        Me.TXTVS36.TabIndex = 179
         Me.TXTVS36.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS36.TabIndex = 179
         '
         'TXTVS37
         '
         Me.TXTVS37.Location = New System.Drawing.Point(408, 428)
         Me.TXTVS37.Name = "TXTVS37"
-        Me.TXTVS37.TabIndex = 180
         Me.TXTVS37.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS37.TabIndex = 180
         '
         'TXTVS38
         '
         Me.TXTVS38.Location = New System.Drawing.Point(456, 428)
         Me.TXTVS38.Name = "TXTVS38"
-        Me.TXTVS38.TabIndex = 181
         Me.TXTVS38.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS38.TabIndex = 181
         '
         'TXTVS39
         '
         Me.TXTVS39.Location = New System.Drawing.Point(504, 428)
         Me.TXTVS39.Name = "TXTVS39"
-        Me.TXTVS39.TabIndex = 182
         Me.TXTVS39.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS39.TabIndex = 182
         '
         'TXTVS310
         '
         Me.TXTVS310.Location = New System.Drawing.Point(552, 428)
         Me.TXTVS310.Name = "TXTVS310"
-        Me.TXTVS310.TabIndex = 183
         Me.TXTVS310.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVS310.TabIndex = 183
         '
         'Label29
         '
         Me.Label29.Location = New System.Drawing.Point(8, 452)
         Me.Label29.Name = "Label29"
-        Me.Label29.TabIndex = 184
         Me.Label29.Size = New System.Drawing.Size(104, 20)
+        Me.Label29.TabIndex = 184
         Me.Label29.Text = "Verluste"
         Me.Label29.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -1857,144 +1857,144 @@ Partial Class Kampfsimulator
         '
         Me.TXTVV31.Location = New System.Drawing.Point(120, 452)
         Me.TXTVV31.Name = "TXTVV31"
-        Me.TXTVV31.TabIndex = 185
         Me.TXTVV31.ReadOnly = True
         Me.TXTVV31.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV31.TabIndex = 185
         '
         'TXTVV32
         '
         Me.TXTVV32.Location = New System.Drawing.Point(168, 452)
         Me.TXTVV32.Name = "TXTVV32"
-        Me.TXTVV32.TabIndex = 186
         Me.TXTVV32.ReadOnly = True
         Me.TXTVV32.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV32.TabIndex = 186
         '
         'TXTVV33
         '
         Me.TXTVV33.Location = New System.Drawing.Point(216, 452)
         Me.TXTVV33.Name = "TXTVV33"
-        Me.TXTVV33.TabIndex = 187
         Me.TXTVV33.ReadOnly = True
         Me.TXTVV33.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV33.TabIndex = 187
         '
         'TXTVV34
         '
         Me.TXTVV34.Location = New System.Drawing.Point(264, 452)
         Me.TXTVV34.Name = "TXTVV34"
-        Me.TXTVV34.TabIndex = 188
         Me.TXTVV34.ReadOnly = True
         Me.TXTVV34.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV34.TabIndex = 188
         '
         'TXTVV35
         '
         Me.TXTVV35.Location = New System.Drawing.Point(312, 452)
         Me.TXTVV35.Name = "TXTVV35"
-        Me.TXTVV35.TabIndex = 189
         Me.TXTVV35.ReadOnly = True
         Me.TXTVV35.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV35.TabIndex = 189
         '
         'TXTVV36
         '
         Me.TXTVV36.Location = New System.Drawing.Point(360, 452)
         Me.TXTVV36.Name = "TXTVV36"
-        Me.TXTVV36.TabIndex = 190
         Me.TXTVV36.ReadOnly = True
         Me.TXTVV36.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV36.TabIndex = 190
         '
         'TXTVV37
         '
         Me.TXTVV37.Location = New System.Drawing.Point(408, 452)
         Me.TXTVV37.Name = "TXTVV37"
-        Me.TXTVV37.TabIndex = 191
         Me.TXTVV37.ReadOnly = True
         Me.TXTVV37.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV37.TabIndex = 191
         '
         'TXTVV38
         '
         Me.TXTVV38.Location = New System.Drawing.Point(456, 452)
         Me.TXTVV38.Name = "TXTVV38"
-        Me.TXTVV38.TabIndex = 192
         Me.TXTVV38.ReadOnly = True
         Me.TXTVV38.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV38.TabIndex = 192
         '
         'TXTVV39
         '
         Me.TXTVV39.Location = New System.Drawing.Point(504, 452)
         Me.TXTVV39.Name = "TXTVV39"
-        Me.TXTVV39.TabIndex = 193
         Me.TXTVV39.ReadOnly = True
         Me.TXTVV39.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV39.TabIndex = 193
         '
         'TXTVV310
         '
         Me.TXTVV310.Location = New System.Drawing.Point(552, 452)
         Me.TXTVV310.Name = "TXTVV310"
-        Me.TXTVV310.TabIndex = 194
         Me.TXTVV310.ReadOnly = True
         Me.TXTVV310.Size = New System.Drawing.Size(44, 20)
+        Me.TXTVV310.TabIndex = 194
         '
         'CheckBox4
         '
         Me.CheckBox4.Location = New System.Drawing.Point(608, 368)
         Me.CheckBox4.Name = "CheckBox4"
-        Me.CheckBox4.TabIndex = 195
         Me.CheckBox4.Size = New System.Drawing.Size(272, 24)
-        Me.CheckBox4.Text = "Held (Off, Deff Inf, Deff Kav, Off-Bonus %, Deff-Bonus %)"
+        Me.CheckBox4.TabIndex = 195
+        Me.CheckBox4.Text = "Held (Off, Deff Inf, Deff Kav, Off %, Deff %)"
         '
         'TXTDEFFHOFF3
         '
         Me.TXTDEFFHOFF3.Location = New System.Drawing.Point(608, 404)
         Me.TXTDEFFHOFF3.Name = "TXTDEFFHOFF3"
-        Me.TXTDEFFHOFF3.TabIndex = 196
         Me.TXTDEFFHOFF3.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHOFF3.TabIndex = 196
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHOFF3, "Angriffswert des Helden")
         '
         'TXTDEFFHDEFFi3
         '
         Me.TXTDEFFHDEFFi3.Location = New System.Drawing.Point(662, 404)
         Me.TXTDEFFHDEFFi3.Name = "TXTDEFFHDEFFi3"
-        Me.TXTDEFFHDEFFi3.TabIndex = 197
         Me.TXTDEFFHDEFFi3.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHDEFFi3.TabIndex = 197
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHDEFFi3, "Verteidigung gegen Infanterie")
         '
         'TXTDEFFHDEFFK3
         '
         Me.TXTDEFFHDEFFK3.Location = New System.Drawing.Point(716, 404)
         Me.TXTDEFFHDEFFK3.Name = "TXTDEFFHDEFFK3"
-        Me.TXTDEFFHDEFFK3.TabIndex = 198
         Me.TXTDEFFHDEFFK3.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHDEFFK3.TabIndex = 198
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHDEFFK3, "Verteidigung gegen Kavallerie")
         '
         'TXTDEFFHFOFFp3
         '
         Me.TXTDEFFHFOFFp3.Location = New System.Drawing.Point(770, 404)
         Me.TXTDEFFHFOFFp3.Name = "TXTDEFFHFOFFp3"
-        Me.TXTDEFFHFOFFp3.TabIndex = 199
         Me.TXTDEFFHFOFFp3.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHFOFFp3.TabIndex = 199
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHFOFFp3, "Off-Bonus %")
         '
         'TXTDEFFHDEFFp3
         '
         Me.TXTDEFFHDEFFp3.Location = New System.Drawing.Point(824, 404)
         Me.TXTDEFFHDEFFp3.Name = "TXTDEFFHDEFFp3"
-        Me.TXTDEFFHDEFFp3.TabIndex = 200
         Me.TXTDEFFHDEFFp3.Size = New System.Drawing.Size(48, 20)
+        Me.TXTDEFFHDEFFp3.TabIndex = 200
         Me.ToolTip1.SetToolTip(Me.TXTDEFFHDEFFp3, "Deff-Bonus %")
         '
         'PictureBox6
         '
         Me.PictureBox6.Location = New System.Drawing.Point(8, 478)
         Me.PictureBox6.Name = "PictureBox6"
-        Me.PictureBox6.TabIndex = 201
         Me.PictureBox6.Size = New System.Drawing.Size(872, 2)
+        Me.PictureBox6.TabIndex = 201
         Me.PictureBox6.TabStop = False
         '
         'Label40
         '
         Me.Label40.Location = New System.Drawing.Point(8, 488)
         Me.Label40.Name = "Label40"
-        Me.Label40.TabIndex = 202
         Me.Label40.Size = New System.Drawing.Size(152, 20)
+        Me.Label40.TabIndex = 202
         Me.Label40.Text = "Einwohner Angreifer"
         Me.Label40.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -2002,15 +2002,15 @@ Partial Class Kampfsimulator
         '
         Me.TXTAEW.Location = New System.Drawing.Point(160, 488)
         Me.TXTAEW.Name = "TXTAEW"
-        Me.TXTAEW.TabIndex = 203
         Me.TXTAEW.Size = New System.Drawing.Size(48, 20)
+        Me.TXTAEW.TabIndex = 203
         '
         'Label41
         '
         Me.Label41.Location = New System.Drawing.Point(228, 488)
         Me.Label41.Name = "Label41"
-        Me.Label41.TabIndex = 204
         Me.Label41.Size = New System.Drawing.Size(152, 20)
+        Me.Label41.TabIndex = 204
         Me.Label41.Text = "Einwohner Verteidiger"
         Me.Label41.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -2018,15 +2018,15 @@ Partial Class Kampfsimulator
         '
         Me.TXTVEW.Location = New System.Drawing.Point(380, 488)
         Me.TXTVEW.Name = "TXTVEW"
-        Me.TXTVEW.TabIndex = 205
         Me.TXTVEW.Size = New System.Drawing.Size(48, 20)
+        Me.TXTVEW.TabIndex = 205
         '
         'Label42
         '
         Me.Label42.Location = New System.Drawing.Point(448, 488)
         Me.Label42.Name = "Label42"
-        Me.Label42.TabIndex = 206
         Me.Label42.Size = New System.Drawing.Size(152, 20)
+        Me.Label42.TabIndex = 206
         Me.Label42.Text = "Mauer-Stufe"
         Me.Label42.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -2034,15 +2034,15 @@ Partial Class Kampfsimulator
         '
         Me.TXTMauer.Location = New System.Drawing.Point(600, 488)
         Me.TXTMauer.Name = "TXTMauer"
-        Me.TXTMauer.TabIndex = 207
         Me.TXTMauer.Size = New System.Drawing.Size(48, 20)
+        Me.TXTMauer.TabIndex = 207
         '
         'Label53
         '
         Me.Label53.Location = New System.Drawing.Point(668, 488)
         Me.Label53.Name = "Label53"
-        Me.Label53.TabIndex = 208
         Me.Label53.Size = New System.Drawing.Size(152, 20)
+        Me.Label53.TabIndex = 208
         Me.Label53.Text = "Palast/Residenz-Stufe"
         Me.Label53.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
@@ -2050,16 +2050,16 @@ Partial Class Kampfsimulator
         '
         Me.TXTPalast.Location = New System.Drawing.Point(820, 488)
         Me.TXTPalast.Name = "TXTPalast"
-        Me.TXTPalast.TabIndex = 209
         Me.TXTPalast.Size = New System.Drawing.Size(48, 20)
+        Me.TXTPalast.TabIndex = 209
         '
         'RadioButton1
         '
         Me.RadioButton1.Checked = True
         Me.RadioButton1.Location = New System.Drawing.Point(8, 520)
         Me.RadioButton1.Name = "RadioButton1"
-        Me.RadioButton1.TabIndex = 210
         Me.RadioButton1.Size = New System.Drawing.Size(80, 24)
+        Me.RadioButton1.TabIndex = 210
         Me.RadioButton1.TabStop = True
         Me.RadioButton1.Text = "Normal"
         '
@@ -2067,32 +2067,32 @@ Partial Class Kampfsimulator
         '
         Me.RadioButton2.Location = New System.Drawing.Point(96, 520)
         Me.RadioButton2.Name = "RadioButton2"
-        Me.RadioButton2.TabIndex = 211
         Me.RadioButton2.Size = New System.Drawing.Size(80, 24)
+        Me.RadioButton2.TabIndex = 211
         Me.RadioButton2.Text = "Raubzug"
         '
         'Button1
         '
         Me.Button1.Location = New System.Drawing.Point(232, 520)
         Me.Button1.Name = "Button1"
-        Me.Button1.TabIndex = 212
         Me.Button1.Size = New System.Drawing.Size(200, 24)
+        Me.Button1.TabIndex = 212
         Me.Button1.Text = "Kampf simulieren"
         '
         'Button2
         '
         Me.Button2.Location = New System.Drawing.Point(448, 520)
         Me.Button2.Name = "Button2"
-        Me.Button2.TabIndex = 213
         Me.Button2.Size = New System.Drawing.Size(200, 24)
+        Me.Button2.TabIndex = 213
         Me.Button2.Text = "Späherkampf"
         '
         'Button3
         '
         Me.Button3.Location = New System.Drawing.Point(664, 520)
         Me.Button3.Name = "Button3"
-        Me.Button3.TabIndex = 214
         Me.Button3.Size = New System.Drawing.Size(200, 24)
+        Me.Button3.TabIndex = 214
         Me.Button3.Text = "Katapulte"
         '
         'Kampfsimulator
