@@ -35,16 +35,17 @@ Public Class wegberechner
     End Sub
 
     ''' <summary>
-    ''' Toggles between the narrow form (304) and the wide form (512) that shows GroupBox1. Any
-    ''' other width does nothing. A click while wide always collapses the form, even if GroupBox2
-    ''' was showing.
+    ''' Toggles between the narrow form (304) and the wide form (512) that shows GroupBox1. The
+    ''' narrow width at the start depends on the system's window borders, so any width other than
+    ''' 512 counts as narrow. A click while wide always collapses the form, even if GroupBox2 was
+    ''' showing.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If Me.Width = 512 Then
             Me.Width = 304
             GroupBox1.Visible = False
             GroupBox2.Visible = False
-        ElseIf Me.Width = 304 Then
+        Else
             Me.Width = 512
             GroupBox1.Visible = True
             GroupBox2.Visible = False
@@ -59,7 +60,7 @@ Public Class wegberechner
             Me.Width = 304
             GroupBox2.Visible = False
             GroupBox1.Visible = False
-        ElseIf Me.Width = 304 Then
+        Else
             Me.Width = 512
             GroupBox2.Visible = True
             GroupBox1.Visible = False
