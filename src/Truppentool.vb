@@ -155,7 +155,7 @@ Public Class Truppentool
     End Function
 
     Function entschlüssler2(ByVal text As String) 'Dekodierung
-        Dim i As Int16, temp As String
+        Dim i As Int16, temp As String = ""
         Try
             text = text.Substring(0, text.Length - 2)
             For i = 0 To text.Length - 1
