@@ -82,7 +82,7 @@ Module Form3Tests
 
         f3 = Öffne()
         Gleich("Nord|Süd", Liste(f3.ComboBox4.Items))
-        Dim vorher, felder, nachher As String
+        Dim vorher As String = Nothing, felder As String = Nothing, nachher As String = Nothing
         Erwarte(Bei(Of Dorf)(Sub(d)
                                  vorher = Liste(d.ListBox1.Items)
                                  d.ListBox1.SelectedIndex = 1

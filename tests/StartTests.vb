@@ -12,9 +12,10 @@ Module StartTests
         Dim knöpfe() As Button = {startform.Button1, startform.Button2, startform.Button3, startform.Button4, startform.Button5}
         Dim werkzeuge() As Type = {GetType(Kampfsimulator), GetType(Form3), GetType(Truppentool), GetType(signatur), GetType(wegberechner)}
         For i As Integer = 0 To 4
+            Dim typ As Type = werkzeuge(i)
             knöpfe(i).PerformClick()
             Application.DoEvents()
-            Dim werkzeug As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType() Is werkzeuge(i))
+            Dim werkzeug As Form = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType() Is typ)
             Gleich(True, werkzeug.Visible, werkzeuge(i).Name & " sichtbar")
             Gleich(False, startform.Visible, "Startform versteckt")
             werkzeug.Close()
