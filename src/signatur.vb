@@ -136,7 +136,9 @@ Partial Public Class signatur
     Dim datei, wohin As String
     Dim haio As New Process
     Dim TTL As String
-    Dim NAAM As String
+    ' Empty rather than Nothing: txt1_TextChanged copies NAAM into txt1, and under Mono a Text
+    ' of Nothing on an empty box raises TextChanged again without end.
+    Dim NAAM As String = ""
 
     ''' <summary>
     ''' The chosen folder is not written to savdaten here, so it lasts only until the program
