@@ -111,6 +111,40 @@ Module Helfer
                                End Sub)
     End Function
 
+    ''' <summary>
+    ''' The folder dialog (Mono's FolderBrowserDialog): opens the tree down to the folder, selects
+    ''' it and presses OK.
+    ''' </summary>
+    Function Ordner(ByVal pfad As String) As KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))
+        Return New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(Function(f) f.Controls.OfType(Of TreeView)().Any(), _
+            Sub(f)
+                Dim baum As TreeView = f.Controls.OfType(Of TreeView)().First()
+                Dim knoten As TreeNode = baum.Nodes(0)
+                Dim wege As New List(Of String) From {"MyComputer://", "/"}
+                For Each teil In pfad.Split("/"c).Where(Function(t) t <> "")
+                    wege.Add(wege.Last().TrimEnd("/"c) & "/" & teil)
+                Next
+                For Each weg In wege
+                    knoten.Expand()
+                    knoten = knoten.Nodes.Cast(Of TreeNode)().First(Function(k) CStr(k.GetType().GetProperty("RealPath").GetValue(k)) = weg)
+                Next
+                baum.SelectedNode = knoten
+                Drücke(f, "OK")
+            End Sub)
+    End Function
+
+    ''' <summary>
+    ''' Replaces Icons/1.gif to Icons/30.gif in the working folder by images n pixels wide, so a
+    ''' test can tell which file a label shows.
+    ''' </summary>
+    Sub UnterscheidbareBilder()
+        For n As Integer = 1 To 30
+            Using b As New Drawing.Bitmap(n, 1)
+                b.Save("Icons/" & n & ".gif", Drawing.Imaging.ImageFormat.Gif)
+            End Using
+        Next
+    End Sub
+
     Function IstMeldung(ByVal f As Form) As Boolean
         Return f.GetType().Name = "MessageBoxForm"
     End Function
@@ -136,7 +170,13 @@ Module Helfer
                     ' Posted rather than run here: Mono fires no timer again while its tick runs,
                     ' so a dialog that the answer opens in turn could not be answered.
                     Dim schritt = Schritte.Dequeue()
-                    f.BeginInvoke(schritt.Value, f)
+                    f.BeginInvoke(New Action(Sub()
+                                                 Try
+                                                     schritt.Value.Invoke(f)
+                                                 Catch ex As Exception
+                                                     Unbeantwortet.Add(ex.ToString())
+                                                 End Try
+                                             End Sub))
                     Exit Sub
                 End If
             Next
@@ -149,6 +189,11 @@ Module Helfer
             If Wartezeit > 100 Then
                 Wartezeit = 0
                 Unbeantwortet.Add(If(IstMeldung(dialog), MeldungText(dialog), dialog.Text))
+                ' A dialog that the program opens again and again would keep the test from ending.
+                If Unbeantwortet.Count > 5 Then
+                    Console.WriteLine("abgebrochen: " & String.Join(" | ", Unbeantwortet))
+                    Environment.Exit(1)
+                End If
                 If IstMeldung(dialog) Then dialog.BeginInvoke(New Action(AddressOf dialog.Controls.OfType(Of Button)().First().PerformClick)) Else dialog.BeginInvoke(New Action(AddressOf dialog.Close))
             End If
         End If

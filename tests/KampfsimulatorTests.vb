@@ -25,11 +25,7 @@ Module KampfsimulatorTests
     ''' unit names on the panel's ten labels in slot order.
     ''' </summary>
     Public Sub Volkswahl_setzt_Bilder_und_Namen_jedes_Feldes()
-        For n As Integer = 1 To 30
-            Using b As New Drawing.Bitmap(n, 1)
-                b.Save("Icons/" & n & ".gif", Drawing.Imaging.ImageFormat.Gif)
-            End Using
-        Next
+        UnterscheidbareBilder()
         Dim ks As Kampfsimulator = Öffne()
         Dim boxen() As ComboBox = {ks.ComboBox1, ks.ComboBox2, ks.ComboBox3, ks.ComboBox4}
         Dim erstes() As Integer = {1, 11, 30, 43}

@@ -174,4 +174,16 @@ Module TruppentoolTests
         Enthält(t.ListBox2.Items(2), "3 Phalanx")
         Gleich("Cäsar", Laden(t, "rom"))
     End Sub
+    ''' <summary>
+    ''' E5: the Germane tribe puts Icons/11.gif to Icons/20.gif on Label4 to Label13.
+    ''' </summary>
+    Public Sub Volkswahl_zeigt_die_Einheitenbilder()
+        UnterscheidbareBilder()
+        Dim breiten As String = Nothing
+        Editiere(Öffne(), Sub(e)
+                              e.ComboBox1.SelectedIndex = 1
+                              breiten = String.Join(",", {e.Label4, e.Label5, e.Label6, e.Label7, e.Label8, e.Label9, e.Label10, e.Label11, e.Label12, e.Label13}.Select(Function(l) l.Image.Width))
+                          End Sub)
+        Gleich("11,12,13,14,15,16,17,18,19,20", breiten)
+    End Sub
 End Module
