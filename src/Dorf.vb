@@ -11,8 +11,8 @@ Public Class Dorf
     End Sub
 
     ''' <summary>
-    ''' Entry count. Only Dorf_Load assigns it, from edit.car. The loops in Dorf_Load, Button3_Click
-    ''' and aktualisierer run up to it.
+    ''' Entry count. Dorf_Load assigns it from edit.car and Button2_Click keeps it at the list's
+    ''' count. The loops in Dorf_Load, Button3_Click and aktualisierer run up to it.
     ''' </summary>
     Dim zähler As Short
 
@@ -70,6 +70,7 @@ Public Class Dorf
                 ' The name is added to the list only after every CInt succeeds. After a failed
                 ' conversion the list count stays the same, so the next add reuses that slot.
                 ListBox1.Items.Add(txt1.Text)
+                zähler = ListBox1.Items.Count
             Catch ex As Exception
                 MsgBox("Fehler! Haben Sie auch bei den Werten nur zahlen eingegeben?")
             End Try
