@@ -66,17 +66,23 @@ Module Form3Tests
     End Sub
 
     ''' <summary>
-    ''' D1: two villages are saved, listed again after a new start (Form3 and Dorf), changed
-    ''' after Yes and deleted.
+    ''' D1: two villages are added and one changed after Yes; after a new start Form3 and Dorf
+    ''' list them again, the change kept, and deleting one leaves the other.
     ''' </summary>
     Public Sub Dörfer_bleiben_gespeichert_und_lassen_sich_ändern_und_löschen()
         Dim f3 As Form3 = Öffne()
+        Dim geändert As String = Nothing
         Erwarte(Bei(Of Dorf)(Sub(d)
                                  Anlegen(d, "Nord", 10, 20, 30, 40, 100, 200, 300, 400)
                                  Anlegen(d, "Süd", 1, 2, 3, 4, 5, 6, 7, 8)
+                                 d.ListBox1.SelectedIndex = 1
+                                 d.txt2.Text = "9"
+                                 d.Button1.PerformClick()
+                                 geändert = Liste(d.ListBox1.Items)
                                  d.Close()
-                             End Sub))
+                             End Sub), Meldung("Yes"))
         f3.Button2.PerformClick()
+        Gleich("Nord|Süd", geändert)
         Gleich("Nord|Süd", Liste(f3.ComboBox2.Items))
         f3.Close()
 
@@ -87,19 +93,16 @@ Module Form3Tests
                                  vorher = Liste(d.ListBox1.Items)
                                  d.ListBox1.SelectedIndex = 1
                                  felder = Liste({d.txt1.Text, d.txt2.Text, d.txt5.Text, d.txt6.Text, d.txt9.Text})
-                                 d.txt2.Text = "9"
-                                 d.Button1.PerformClick()
                                  d.ListBox1.SelectedIndex = 0
                                  d.Button3.PerformClick()
                                  nachher = Liste(d.ListBox1.Items)
                                  d.Close()
-                             End Sub), Meldung("Yes"))
+                             End Sub))
         f3.Button3.PerformClick()
         Gleich("Nord|Süd", vorher)
-        Gleich("Süd|1|4|5|8", felder)
+        Gleich("Süd|9|4|5|8", felder)
         Gleich("Süd", nachher)
         Gleich("Süd", Liste(f3.ComboBox4.Items))
-        Gleich(9, doorf(0).prodh)
     End Sub
 
     Public Sub Dorf_meldet_leere_und_falsche_Felder()
