@@ -37,6 +37,8 @@ Module Helfer
                     fenster.Dispose()
                 Next
                 FileClose()
+                Environment.CurrentDirectory = basis
+                IO.Directory.Delete(ordner, True)
                 If fehler Is Nothing Then
                     bestanden += 1
                     Console.WriteLine("ok " & modul.Name & "." & test.Name)
