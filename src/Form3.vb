@@ -212,7 +212,7 @@ Public Class Form3
                 Dim zeitm As String = mn & ":" & proberesteh & ":" & proberestem
 
                 space &= ControlChars.NewLine & ControlChars.NewLine 'space-trenner
-                space &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & max \ 24 & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
+                space &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & Math.Floor(max / 24) & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
 
                 space &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
@@ -262,7 +262,7 @@ Public Class Form3
                     i_h1 &= -e4 & " Getreide "
                 End If
 
-                space &= "Ich würde " & i_h1 & " kaufen während ich " & i_h2 & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Round((((max + min) / 2) \ 24), 2) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
+                space &= "Ich würde " & i_h1 & " kaufen während ich " & i_h2 & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
 
                 Dim b As New bericht
                 b.ShowDialog()
@@ -419,7 +419,7 @@ Public Class Form3
                 Dim zeitm As String = mn & ":" & proberesteh & ":" & proberestem
 
                 space &= ControlChars.NewLine & ControlChars.NewLine 'space-trenner
-                space &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & max \ 24 & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
+                space &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & Math.Floor(max / 24) & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
 
                 space &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
