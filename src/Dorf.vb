@@ -68,10 +68,12 @@ Public Class Dorf
                 doorf(ListBox1.Items.Count).lage = CInt(txt8.Text)
                 doorf(ListBox1.Items.Count).lagg = CInt(txt9.Text)
                 ' The name is added to the list only after every CInt succeeds. After a failed
-                ' conversion the list count stays the same, so the next add reuses that slot.
+                ' conversion the list count stays the same and the slot is emptied again, so a
+                ' later delete does not shift it into the list and the next add reuses it.
                 ListBox1.Items.Add(txt1.Text)
                 zähler = ListBox1.Items.Count
             Catch ex As Exception
+                doorf(ListBox1.Items.Count) = New dorrff
                 MsgBox("Fehler! Haben Sie auch bei den Werten nur zahlen eingegeben?")
             End Try
         Else

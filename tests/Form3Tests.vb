@@ -27,10 +27,11 @@ Module Form3Tests
         f3.RadioButton1.Checked = True
         Erwarte(Bei(Of Dorf)(Sub(d)
                                  Anlegen(d, "Hauptdorf", 100, 100, 100, 100, 500, 500, 500, 500)
+                                 Anlegen(d, "Nebendorf", 200, 150, 100, 50, 1000, 800, 525, 400)
                                  d.Close()
                              End Sub))
         f3.Button2.PerformClick()
-        Gleich("Hauptdorf", Liste(f3.ComboBox2.Items))
+        Gleich("Hauptdorf|Nebendorf", Liste(f3.ComboBox2.Items))
         f3.RadioButton5.Checked = True
         Gleich("Phalanx|Schwertkämpfer", Liste(f3.ComboBox1.Items).Substring(0, 22))
         f3.ComboBox1.SelectedIndex = 1
@@ -39,6 +40,13 @@ Module Form3Tests
         f3.Button1.PerformClick()
         Enthält(Berichte(0), "Sie benötigen 1400 Holz, 1500 Lehm, 1850 Eisen und 600 Getreide.")
         Enthält(Berichte(0), "nur noch 900 Holz, 1000 Lehm, 1350 Eisen und 100 Getreide.")
+        f3.RadioButton4.Checked = True
+        f3.ComboBox1.SelectedItem = "Paladin"
+        f3.ComboBox2.SelectedIndex = 1
+        Erwarte(Bericht())
+        f3.Button1.PerformClick()
+        Enthält(Berichte(1), "23.75 Stunden brauchen")
+        Enthält(Berichte(1), "( 0 Tage und 23.75 Stunden)")
     End Sub
 
     ''' <summary>
@@ -105,17 +113,29 @@ Module Form3Tests
         Gleich("Süd", Liste(f3.ComboBox4.Items))
     End Sub
 
+    ''' <summary>
+    ''' A village refused for a non-numeric value stays out of the list, also after a delete.
+    ''' </summary>
     Public Sub Dorf_meldet_leere_und_falsche_Felder()
         Dim f3 As Form3 = Öffne()
+        Dim nachher As String = Nothing
         Erwarte(Bei(Of Dorf)(Sub(d)
                                  d.txt1.Text = "Nord"
                                  d.Button2.PerformClick()
                                  Anlegen(d, "Nord", 10, "viel", 30, 40, 100, 200, 300, 400)
+                                 Anlegen(d, "Nord", 1, 2, 3, 4, 5, 6, 7, 8)
+                                 Anlegen(d, "Süd", 1, 2, 3, 4, 5, 6, 7, 8)
+                                 Anlegen(d, "West", 1, 2, 3, 4, 5, 6, 7, 8)
+                                 Anlegen(d, "Geist", 1, 2, 3, 4, 5, 6, 7, "fünf")
+                                 d.ListBox1.SelectedIndex = 2
+                                 d.Button3.PerformClick()
+                                 nachher = Liste(d.ListBox1.Items)
                                  d.Close()
-                             End Sub), Meldung(), Meldung())
+                             End Sub), Meldung(), Meldung(), Meldung())
         f3.Button2.PerformClick()
         Gleich("Sie müssen etwas in jedes Textfeld eingeben!", Meldungen(0))
         Gleich("Fehler! Haben Sie auch bei den Werten nur zahlen eingegeben?", Meldungen(1))
-        Gleich(0, f3.ComboBox2.Items.Count)
+        Gleich("Nord|Süd", nachher)
+        Gleich("Nord|Süd", Liste(f3.ComboBox2.Items))
     End Sub
 End Module
