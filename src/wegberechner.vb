@@ -196,9 +196,9 @@ Public Class wegberechner
                 ' The first 30 fields run at base speed and the rest at Tempo * (1 + level / 10).
                 ' Example: 50 fields, speed 6, level 5 gives 30/6 + 20/9 = 7.222 h, shown as
                 ' 7:13:20.
-                DFC = 30
+                DFC = Math.Min(dce, 30)
                 FDC = DFC / Tempo
-                CFD = (dce - 30) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
+                CFD = (dce - DFC) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
                 cec = FDC + CFD
                 If (cec Mod 1) <> 0 Then
                     cce = (cec - Math.Floor(cec)) * 60
@@ -283,9 +283,9 @@ Public Class wegberechner
                     End If
                 End If
             Else
-                DFC = 30
+                DFC = Math.Min(Result, 30)
                 FDC = DFC / Tempo
-                CFD = (Result - 30) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
+                CFD = (Result - DFC) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
                 cec = FDC + CFD
                 If (cec Mod 1) <> 0 Then
                     cce = (cec - Math.Floor(cec)) * 60
@@ -422,7 +422,7 @@ Public Class wegberechner
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
                         ' Only results between 0 and 20 are kept. Each kept level is added to that
                         ' attack's own array: er, e3, e4 or e2.
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve er(PK)
                             er(PK) = Math.Round(Math.Round(FK))
@@ -432,7 +432,7 @@ Public Class wegberechner
                 ElseIf cb4.SelectedIndex = 1 Then
                     For ko = 21 To 40
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve er(PK)
                             er(PK) = Math.Round(Math.Round(FK))
@@ -442,7 +442,7 @@ Public Class wegberechner
                 ElseIf cb4.SelectedIndex = 2 Then
                     For ko = 41 To 60
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve er(PK)
                             er(PK) = Math.Round(Math.Round(FK))
@@ -458,7 +458,7 @@ Public Class wegberechner
                 If cb4.SelectedIndex = 0 Then
                     For ko = 0 To 20
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e3(PM)
                             e3(PM) = Math.Round(Math.Round(FK))
@@ -468,7 +468,7 @@ Public Class wegberechner
                 ElseIf cb4.SelectedIndex = 1 Then
                     For ko = 21 To 40
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e3(PM)
                             e3(PM) = Math.Round(Math.Round(FK))
@@ -478,7 +478,7 @@ Public Class wegberechner
                 ElseIf cb4.SelectedIndex = 2 Then
                     For ko = 41 To 60
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e3(PM)
                             e3(PM) = Math.Round(Math.Round(FK))
@@ -494,7 +494,7 @@ Public Class wegberechner
                 If cb4.SelectedIndex = 0 Then
                     For ko = 0 To 20
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e4(PN)
                             e4(PN) = Math.Round(Math.Round(FK))
@@ -504,7 +504,7 @@ Public Class wegberechner
                 ElseIf cb4.SelectedIndex = 1 Then
                     For ko = 21 To 40
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e4(PN)
                             e4(PN) = Math.Round(Math.Round(FK))
@@ -514,7 +514,7 @@ Public Class wegberechner
                 ElseIf cb4.SelectedIndex = 2 Then
                     For ko = 41 To 60
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e4(PN)
                             e4(PN) = Math.Round(Math.Round(FK))
@@ -530,7 +530,7 @@ Public Class wegberechner
                 If cb4.SelectedIndex = 0 Then
                     For ko = 0 To 20
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e2(PO)
                             e2(PO) = Math.Round(Math.Round(FK))
@@ -540,7 +540,7 @@ Public Class wegberechner
                 ElseIf cb4.SelectedIndex = 1 Then
                     For ko = 21 To 40
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e2(PO)
                             e2(PO) = Math.Round(Math.Round(FK))
@@ -550,7 +550,7 @@ Public Class wegberechner
                 ElseIf cb4.SelectedIndex = 2 Then
                     For ko = 41 To 60
                         FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
-                        If FK - Math.Round(FK) < 0.08 And FK <= 20 And FK >= 0 Then
+                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
                             Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
                             ReDim Preserve e2(PO)
                             e2(PO) = Math.Round(Math.Round(FK))
@@ -558,7 +558,7 @@ Public Class wegberechner
                         End If
                     Next
                 End If
-                space &= vbCrLf & vbCrLf & "Der dritte Angriff fördert folgende Möglichkeiten: " & Str
+                space &= vbCrLf & vbCrLf & "Der vierte Angriff fördert folgende Möglichkeiten: " & Str
                 Str = ""
             End If
             ' The first attack is required. The later ones only narrow its candidates.

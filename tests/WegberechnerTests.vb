@@ -18,7 +18,8 @@ Module WegberechnerTests
 
     ''' <summary>
     ''' W1: a Legionär (6 fields per hour) over 30 fields, with the speed option, and over 50
-    ''' fields with Turnierplatz level 5: 30 / 6 + 20 / 9 hours.
+    ''' fields with Turnierplatz level 5: 30 / 6 + 20 / 9 hours. Under 30 fields the Turnierplatz
+    ''' changes nothing.
     ''' </summary>
     Public Sub Laufzeit_einer_Truppe()
         Dim w As wegberechner = Öffne(30)
@@ -31,10 +32,15 @@ Module WegberechnerTests
         w.chbT.Checked = True
         w.TextBox1.Text = "5"
         Enthält(Rechne(w.Button1), "7:13:20")
+        w.cb1.SelectedItem = "Rammbock"
+        w.txtb2.Text = "16"
+        w.TextBox1.Text = "10"
+        Enthält(Rechne(w.Button1), "von 16 Feldern mit Rammbock soviel Zeit: " & vbCrLf & "4:0:0")
     End Sub
 
     ''' <summary>
-    ''' W1: the slowest of Legionär, Equites Imperatoris and Rammbock (4) sets the time.
+    ''' W1: the slowest of Legionär, Equites Imperatoris and Rammbock (4) sets the time, also
+    ''' with a Turnierplatz under 30 fields.
     ''' </summary>
     Public Sub Laufzeit_mehrerer_Truppen()
         Dim w As wegberechner = Öffne(30)
@@ -43,6 +49,10 @@ Module WegberechnerTests
             w.lb1.SetSelected(w.lb1.Items.IndexOf(name), True)
         Next
         Enthält(Rechne(w.Button1), "mit Rammbock als langsamster Einheit soviel Zeit: " & vbCrLf & "7:30:0")
+        w.txtb2.Text = "16"
+        w.chbT.Checked = True
+        w.TextBox1.Text = "10"
+        Enthält(Rechne(w.Button1), "mit Rammbock als langsamster Einheit soviel Zeit: " & vbCrLf & "4:0:0")
     End Sub
 
     ''' <summary>
@@ -80,7 +90,8 @@ Module WegberechnerTests
 
     ''' <summary>
     ''' W5, W4: two attacks over 50 fields, 7:13:20 (Legionär) and 6:11:26 (Imperianer), share
-    ''' level 5; without an enemy tribe the code says so.
+    ''' level 5; without an enemy tribe the code says so. Four attacks list only troops within
+    ''' 0.08 of a whole level.
     ''' </summary>
     Public Sub Turnierplatz_erraten()
         Dim w As wegberechner = Öffne(50)
@@ -98,5 +109,16 @@ Module WegberechnerTests
         Enthält(text, "Es könnte bei Legionär ein Turnierplatz lv 5 sein.")
         Enthält(text, "Es könnte bei Imperianer ein Turnierplatz lv 5 sein.")
         Enthält(text, "vermutlich ist es ein Turnierplatz lv 5")
+        w.txt4h.Text = "9" : w.txt4m.Text = "46" : w.txt4s.Text = "22"
+        w.txt5h.Text = "6" : w.txt5m.Text = "30" : w.txt5s.Text = "55"
+        w.chb3.Checked = True
+        w.txt6h.Text = "2" : w.txt6m.Text = "47" : w.txt6s.Text = "32"
+        w.chb4.Checked = True
+        w.txt7h.Text = "7" : w.txt7m.Text = "49" : w.txt7s.Text = "05"
+        text = Rechne(w.Button5)
+        Enthält(text, "Der vierte Angriff fördert folgende Möglichkeiten: " & vbCrLf & "Es könnte bei Prätorianer ein Turnierplatz lv 12 sein.")
+        Dim treffer = text.Split({vbCrLf}, StringSplitOptions.None).Where(Function(z) z.StartsWith("Es könnte"))
+        Gleich(6, treffer.Count())
+        Gleich(True, treffer.All(Function(z) z.EndsWith("lv 12 sein.")), "nur ganze Level")
     End Sub
 End Module
