@@ -160,7 +160,7 @@ Public Class truppedit
                 If i1 = ttt Then
                     Dim bk = MsgBox("Wollen Sie einen neuen Eintrag anlegen?", MsgBoxStyle.YesNo)
                     If bk = 6 Then
-                        i = dat.Length
+                        i = ttt
                         ReDim Preserve dat(i)
                         Dim na1 As Short
                         For na1 = 0 To 15
