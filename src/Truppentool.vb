@@ -182,6 +182,7 @@ Public Class Truppentool
             If File.Exists("TRP.car") = False Then
                 FileCopy("TRP2.car", "TRP.car")
                 Kill("TRP2.car")
+                Call Truppentool_Load(sender, e)
                 MsgBox("Liste wurde heruntergeladen.")
                 Exit Sub
             End If
@@ -237,7 +238,7 @@ Public Class Truppentool
                         z3 = z3 + 1
                     End If
                 Next
-                If z3 = 0 Then
+                If z3 = 0 And z2 <> 0 Then
                     ReDim Preserve dat2(ttt2 + 1)
                     ReDim Preserve dat2((ttt2 + 1))(15)
                     dat2(ttt2) = dat((z2 - 1))

@@ -130,7 +130,8 @@ Module TruppentoolTests
     End Sub
 
     ''' <summary>
-    ''' E4: "löschen" removes an entry after its personal password.
+    ''' E4: "löschen" removes an entry after its personal password; "Neu" after it adds to the
+    ''' rest.
     ''' </summary>
     Public Sub Löschen_entfernt_einen_Eintrag()
         Dim t As Truppentool = ZweiEinträge()
@@ -138,10 +139,17 @@ Module TruppentoolTests
         Gleich(1, IO.File.ReadAllLines("TRP.car").Length)
         Gleich("", Laden(t, "gallien"))
         Gleich("Cäsar", Laden(t, "rom"))
+        Editiere(t, Sub(e)
+                        Fülle(e, "Idefix", "", "gallien", "knochen", "Gallier")
+                        e.Button5.PerformClick()
+                    End Sub, Meldung("Yes"))
+        Gleich("Idefix", Laden(t, "gallien"))
+        Gleich("Cäsar", Laden(t, "rom"))
     End Sub
 
     ''' <summary>
-    ''' T3 without a local list: the served list becomes the list.
+    ''' T3 without a local list: the served list becomes the list, loaded in the window, and
+    ''' "Neu" adds to it.
     ''' </summary>
     Public Sub Aktualisieren_lädt_die_Liste_herunter()
         Dim t As Truppentool = Öffne()
@@ -149,11 +157,18 @@ Module TruppentoolTests
         t.Button3.PerformClick()
         Gleich("Liste wurde heruntergeladen.", Meldungen(1))
         Gleich(New Net.WebClient().DownloadString("http://trp-sync.example/TRP.car"), IO.File.ReadAllText("TRP.car"))
+        Gleich("Asterix|Majestix", Laden(t, "gallien"))
+        Editiere(t, Sub(e)
+                        Fülle(e, "Troubadix", "", "gallien", "lied", "Gallier", 3)
+                        e.Button5.PerformClick()
+                    End Sub, Meldung("Yes"))
+        Gleich(4, IO.File.ReadAllLines("TRP.car").Length)
     End Sub
 
     ''' <summary>
     ''' T3 with a local list and a local change: TRP.car holds the served entries and the new
     ''' local one. The upload after it (h.bat for Windows' ftp client) cannot start under Mono.
+    ''' Once the local entry is deleted again, the next merge leaves it out.
     ''' </summary>
     Public Sub Aktualisieren_führt_die_lokale_Änderung_ein()
         Dim t As Truppentool = Öffne()
@@ -173,6 +188,14 @@ Module TruppentoolTests
         Gleich("Asterix|Majestix|Troubadix", Laden(t, "gallien"))
         Enthält(t.ListBox2.Items(2), "3 Phalanx")
         Gleich("Cäsar", Laden(t, "rom"))
+        Editiere(t, Sub(e) e.Button4.PerformClick(), Eingabe("Troubadix"), Eingabe("lied"))
+        Erwarte(Meldung("Yes"))
+        Try
+            t.Button3.PerformClick()
+        Catch ex As System.ComponentModel.Win32Exception
+        End Try
+        Gleich(3, IO.File.ReadAllLines("TRP.car").Length)
+        Gleich("Asterix|Majestix", Laden(t, "gallien"))
     End Sub
     ''' <summary>
     ''' E5: the Germane tribe puts Icons/11.gif to Icons/20.gif on Label4 to Label13.
