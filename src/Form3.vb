@@ -142,18 +142,18 @@ Public Class Form3
                 End If
 
                 Dim min As Double
-                ' min only takes positive hours, so it is the time until the first missing
-                ' resource is covered. If no resource is missing, min stays 0.
-                If prod <= profl And prod <= prode And prod <= prodg And prod > 0 Then
+                ' min is the smallest of the positive hours, so it is the time until the first
+                ' missing resource is covered. If no resource is missing, min stays 0.
+                If (prod <= profl Or profl <= 0) And (prod <= prode Or prode <= 0) And (prod <= prodg Or prodg <= 0) And prod > 0 Then
                     min = prod
                 End If
-                If profl <= prod And profl <= prode And profl <= prodg And profl > 0 Then
+                If (profl <= prod Or prod <= 0) And (profl <= prode Or prode <= 0) And (profl <= prodg Or prodg <= 0) And profl > 0 Then
                     min = profl
                 End If
-                If prode <= profl And prode <= prod And prode <= prodg And prode > 0 Then
+                If (prode <= profl Or profl <= 0) And (prode <= prod Or prod <= 0) And (prode <= prodg Or prodg <= 0) And prode > 0 Then
                     min = prode
                 End If
-                If prodg <= profl And prodg <= prode And prod >= prodg And prodg > 0 Then
+                If (prodg <= profl Or profl <= 0) And (prodg <= prode Or prode <= 0) And (prod >= prodg Or prod <= 0) And prodg > 0 Then
                     min = prodg
                 End If
 
@@ -359,16 +359,16 @@ Public Class Form3
                 End If
 
                 Dim min As Double
-                If prodh <= profl And prodh <= prode And prodh <= prodg And prodh > 0 Then
+                If (prodh <= profl Or profl <= 0) And (prodh <= prode Or prode <= 0) And (prodh <= prodg Or prodg <= 0) And prodh > 0 Then
                     min = prodh
                 End If
-                If profl <= prodh And profl <= prode And profl <= prodg And profl > 0 Then
+                If (profl <= prodh Or prodh <= 0) And (profl <= prode Or prode <= 0) And (profl <= prodg Or prodg <= 0) And profl > 0 Then
                     min = profl
                 End If
-                If prode <= profl And prode <= prodh And prode <= prodg And prode > 0 Then
+                If (prode <= profl Or profl <= 0) And (prode <= prodh Or prodh <= 0) And (prode <= prodg Or prodg <= 0) And prode > 0 Then
                     min = prode
                 End If
-                If prodg <= profl And prodg <= prode And prodh >= prodg And prodg > 0 Then
+                If (prodg <= profl Or profl <= 0) And (prodg <= prode Or prode <= 0) And (prodh >= prodg Or prodh <= 0) And prodg > 0 Then
                     min = prodg
                 End If
 
@@ -488,10 +488,9 @@ Public Class Form3
     Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'zwischenspeicher....
 
-        If IO.File.Exists("Dorf.car") = True Then
-            ' edit.car holds the village count on its first line. Without it no village is loaded
-            ' and the lists keep their previous content.
-            If Not IO.File.Exists("edit.car") Then Exit Sub
+        ' edit.car holds the village count on its first line. Without it no village is loaded
+        ' and the lists keep their previous content; the buildings are still read.
+        If IO.File.Exists("Dorf.car") = True And IO.File.Exists("edit.car") Then
             Dim file As Int16 = FreeFile()
             Dim temp As String
             temp = "edit.car"

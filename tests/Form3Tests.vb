@@ -20,13 +20,14 @@ Module Form3Tests
     End Function
 
     ''' <summary>
-    ''' F1, F3: ten Schwertkämpfer (Gallier) for a village added through "Dörfer verwalten".
+    ''' F1, F3: ten Schwertkämpfer (Gallier) for a village added through "Dörfer verwalten"; its
+    ''' grain is already in surplus, and the tip gives the 9 hours until the wood is covered.
     ''' </summary>
     Public Sub Truppenbericht_für_ein_neues_Dorf()
         Dim f3 As Form3 = Öffne()
         f3.RadioButton1.Checked = True
         Erwarte(Bei(Of Dorf)(Sub(d)
-                                 Anlegen(d, "Hauptdorf", 100, 100, 100, 100, 500, 500, 500, 500)
+                                 Anlegen(d, "Hauptdorf", 100, 100, 100, 100, 500, 500, 500, 700)
                                  Anlegen(d, "Nebendorf", 200, 150, 100, 50, 1000, 800, 525, 400)
                                  d.Close()
                              End Sub))
@@ -39,7 +40,8 @@ Module Form3Tests
         Erwarte(Bericht())
         f3.Button1.PerformClick()
         Enthält(Berichte(0), "Sie benötigen 1400 Holz, 1500 Lehm, 1850 Eisen und 600 Getreide.")
-        Enthält(Berichte(0), "nur noch 900 Holz, 1000 Lehm, 1350 Eisen und 100 Getreide.")
+        Enthält(Berichte(0), "nur noch 900 Holz, 1000 Lehm, 1350 Eisen und -100 Getreide.")
+        Enthält(Berichte(0), "in 9 Stunden, also in 9:0:0")
         f3.RadioButton4.Checked = True
         f3.ComboBox1.SelectedItem = "Paladin"
         f3.ComboBox2.SelectedIndex = 1
@@ -51,12 +53,12 @@ Module Form3Tests
 
     ''' <summary>
     ''' F2: Hauptgebäude level 3 (factor 1.28 per level) and Holzfäller level 2 (1.67), rounded
-    ''' to 5.
+    ''' to 5. Clay and grain are in surplus for level 3; the tip gives the half hour until the iron is covered.
     ''' </summary>
     Public Sub Gebäudebericht_für_ein_neues_Dorf()
         Dim f3 As Form3 = Öffne()
         Erwarte(Bei(Of Dorf)(Sub(d)
-                                 Anlegen(d, "Hauptdorf", 100, 100, 100, 100, 500, 500, 500, 500)
+                                 Anlegen(d, "Hauptdorf", 100, 100, 100, 100, 50, 500, 50, 50)
                                  d.Close()
                              End Sub))
         f3.Button3.PerformClick()
@@ -66,6 +68,7 @@ Module Form3Tests
         Erwarte(Bericht())
         f3.Button1.PerformClick()
         Enthält(Berichte(0), "Sie benötigen 115 Holz, 65 Lehm, 100 Eisen und 35 Getreide.")
+        Enthält(Berichte(0), "in 0.5 Stunden, also in 0:30:0")
         f3.ComboBox3.SelectedItem = "Holzfäller"
         f3.NumericUpDown2.Value = 2
         Erwarte(Bericht())
@@ -75,7 +78,7 @@ Module Form3Tests
 
     ''' <summary>
     ''' D1: two villages are added and one changed after Yes; after a new start Form3 and Dorf
-    ''' list them again, the change kept, and deleting one leaves the other.
+    ''' list them again, the change kept; deleting one after adding two more leaves the other three.
     ''' </summary>
     Public Sub Dörfer_bleiben_gespeichert_und_lassen_sich_ändern_und_löschen()
         Dim f3 As Form3 = Öffne()
@@ -101,6 +104,8 @@ Module Form3Tests
                                  vorher = Liste(d.ListBox1.Items)
                                  d.ListBox1.SelectedIndex = 1
                                  felder = Liste({d.txt1.Text, d.txt2.Text, d.txt5.Text, d.txt6.Text, d.txt9.Text})
+                                 Anlegen(d, "Ost", 1, 2, 3, 4, 5, 6, 7, 8)
+                                 Anlegen(d, "West", 1, 2, 3, 4, 5, 6, 7, 8)
                                  d.ListBox1.SelectedIndex = 0
                                  d.Button3.PerformClick()
                                  nachher = Liste(d.ListBox1.Items)
@@ -109,8 +114,8 @@ Module Form3Tests
         f3.Button3.PerformClick()
         Gleich("Nord|Süd", vorher)
         Gleich("Süd|9|4|5|8", felder)
-        Gleich("Süd", nachher)
-        Gleich("Süd", Liste(f3.ComboBox4.Items))
+        Gleich("Süd|Ost|West", nachher)
+        Gleich("Süd|Ost|West", Liste(f3.ComboBox4.Items))
     End Sub
 
     ''' <summary>
