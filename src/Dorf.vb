@@ -177,10 +177,14 @@ Public Class Dorf
     End Sub
 
     ''' <summary>
-    ''' Overwrites the selected entry only after a Yes. If any field is empty, nothing happens and
-    ''' no message is shown.
+    ''' Overwrites the selected entry only after a Yes. If no entry is selected or any field is
+    ''' empty, nothing happens and no message is shown. A field that is not a number leaves the
+    ''' entry as it was.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If ListBox1.SelectedIndex <= -1 Then
+            Exit Sub
+        End If
         Dim antwort As MsgBoxResult
         antwort = MsgBox("Wollen sie die Eigenschaft des ausgewählten Dorfes mit den unten eingegebenen Werten überschreiben?", MsgBoxStyle.YesNo)
         If antwort <> MsgBoxResult.Yes Then
@@ -188,15 +192,17 @@ Public Class Dorf
         End If
         If txt1.Text <> "" And txt2.Text <> "" And txt3.Text <> "" And txt4.Text <> "" And txt5.Text <> "" And txt6.Text <> "" And txt7.Text <> "" And txt8.Text <> "" And txt9.Text <> "" Then
             Try
-                doorf(ListBox1.SelectedIndex).name = txt1.Text
-                doorf(ListBox1.SelectedIndex).prodh = CInt(txt2.Text)
-                doorf(ListBox1.SelectedIndex).profl = CInt(txt3.Text)
-                doorf(ListBox1.SelectedIndex).prode = CInt(txt4.Text)
-                doorf(ListBox1.SelectedIndex).prodg = CInt(txt5.Text)
-                doorf(ListBox1.SelectedIndex).lagh = CInt(txt6.Text)
-                doorf(ListBox1.SelectedIndex).lagl = CInt(txt7.Text)
-                doorf(ListBox1.SelectedIndex).lage = CInt(txt8.Text)
-                doorf(ListBox1.SelectedIndex).lagg = CInt(txt9.Text)
+                Dim neu As dorrff = doorf(ListBox1.SelectedIndex)
+                neu.name = txt1.Text
+                neu.prodh = CInt(txt2.Text)
+                neu.profl = CInt(txt3.Text)
+                neu.prode = CInt(txt4.Text)
+                neu.prodg = CInt(txt5.Text)
+                neu.lagh = CInt(txt6.Text)
+                neu.lagl = CInt(txt7.Text)
+                neu.lage = CInt(txt8.Text)
+                neu.lagg = CInt(txt9.Text)
+                doorf(ListBox1.SelectedIndex) = neu
 
                 aktualisierer()
             Catch ex As Exception
