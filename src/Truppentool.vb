@@ -246,10 +246,9 @@ Public Class Truppentool
                 End If
             End If
 
-            Dim geht, batpfad As String
+            Dim geht As String = "", batpfad As String
             ds = FreeFile()
             datei = "TRP.car"
-            FileOpen(ds, datei, OpenMode.Output)
             For a = 0 To ttt2 - 1
                 geht = geht & verschlüssler2(dat2(a)(0))
                 geht = geht & "|" & verschlüssler2(dat2(a)(1)) & "|"
@@ -269,6 +268,7 @@ Public Class Truppentool
                 geht = geht & "|" & verschlüssler2(dat2(a)(15)) & Chr(10)
             Next
             geht = geht.TrimEnd(Chr(10))
+            FileOpen(ds, datei, OpenMode.Output)
             Print(ds, geht)
             FileClose(ds)
 
@@ -336,7 +336,7 @@ Public Class Truppentool
 
     Public Function verschlüssler2(ByVal was As String)
         Dim i As Int16, temp, ant As String
-        For i = 0 To was.Length - 1
+        For i = 0 To Len(was) - 1
             Dim temp2 As String
             temp2 = Chr((Asc(was.Substring(i, 1)) + 2 * i + 2))
             If temp2 = "|" Then

@@ -71,7 +71,6 @@ Public Class truppedit
 
                         Dim nr As Short = FreeFile()
                         Dim datei = "TRP.car"
-                        FileOpen(nr, datei, OpenMode.Output)
                         'alles übertragen:
                         Dim stri As String
                         'in die Datei schreiben
@@ -97,6 +96,7 @@ Public Class truppedit
                         Next
                         stri = stri.TrimEnd(Chr(10))
 
+                        FileOpen(nr, datei, OpenMode.Output)
                         Print(nr, stri)
                         FileClose(nr)
                         nr = FreeFile()
@@ -189,7 +189,6 @@ Public Class truppedit
                         ttt = ttt + 1
                         ei = FreeFile()
                         Dim at = "TRP.car"
-                        FileOpen(ei, at, OpenMode.Output)
                         'alles übertragen:
                         Dim strin As String
                         'in die Datei schreiben
@@ -215,6 +214,7 @@ Public Class truppedit
                         Next
                         strin = strin.TrimEnd(Chr(10))
 
+                        FileOpen(ei, at, OpenMode.Output)
                         Print(ei, strin)
                         FileClose(ei)
                     Else
@@ -259,7 +259,6 @@ Public Class truppedit
             ttt = ttt + 1
             kju = FreeFile()
             Dim datei = "TRP.car"
-            FileOpen(kju, datei, OpenMode.Output)
             'alles übertragen:
             Dim strin As String
             'in die Datei schreiben
@@ -283,6 +282,7 @@ Public Class truppedit
             & verschlüssler2(dat(lju)(15)) & Chr(10)
             strin = strin.TrimEnd(Chr(10))
 
+            FileOpen(kju, datei, OpenMode.Output)
             Print(kju, strin)
             FileClose(kju)
 
@@ -342,9 +342,8 @@ Public Class truppedit
 
                     Dim nr As Short = FreeFile()
                     Dim datei = "TRP.car"
-                    FileOpen(nr, datei, OpenMode.Output)
                     'alles übertragen:
-                    Dim stri As String
+                    Dim stri As String = ""
                     Dim ii As Short
                     For ii = 0 To ttt - 1
                         stri = stri & verschlüssler2(dat(ii)(0)) & "|" _
@@ -366,6 +365,7 @@ Public Class truppedit
                     Next
                     stri = stri.TrimEnd(Chr(10))
 
+                    FileOpen(nr, datei, OpenMode.Output)
                     Print(nr, stri)
                     FileClose(nr)
 
@@ -387,7 +387,7 @@ Public Class truppedit
         Dim ent As String
         Dim i As Short, i2 As Short
         Dim ch As String
-        For i = 0 To was.Length - 1
+        For i = 0 To Len(was) - 1
             ch = Chr(Asc(was.Substring(i, 1)) + (2 * i) + 2)
             If ch = "|" Then ch = Chr(15)
             stri = stri & ch

@@ -106,7 +106,7 @@ Module TruppentoolTests
 
     ''' <summary>
     ''' E3: "Speichern" refuses an empty name and a wrong old password, then overwrites the entry
-    ''' after the right one.
+    ''' after the right one, also with no tribe chosen.
     ''' </summary>
     Public Sub Speichern_überschreibt_nach_dem_alten_Passwort()
         Dim t As Truppentool = ZweiEinträge()
@@ -122,16 +122,21 @@ Module TruppentoolTests
                     End Sub, Meldung("Yes"), Eingabe("hinkelstein"))
         Gleich("Sie haben keinen Namen angegeben!|falsches Passwort!", String.Join("|", Meldungen.Skip(3).Where(Function(m) Not m.StartsWith("Wollen"))))
         Gleich("Asterix", IO.File.ReadAllText("han").Trim())
+        Editiere(t, Sub(e)
+                        Fülle(e, "Cäsar", "Brutus", "rom", "imperium", Nothing, 400)
+                        e.Button1.PerformClick()
+                    End Sub, Meldung("Yes"), Eingabe("imperium"))
         t.Close()
         ttt = 0
         t = Öffne()
         Laden(t, "gallien")
         Enthält(t.ListBox2.Items(0), "7 Phalanx, 0 Schwertkämpfer")
+        Gleich("Cäsar", Laden(t, "rom"))
     End Sub
 
     ''' <summary>
     ''' E4: "löschen" removes an entry after its personal password; "Neu" after it adds to the
-    ''' rest.
+    ''' rest. Deleting every entry leaves an empty list.
     ''' </summary>
     Public Sub Löschen_entfernt_einen_Eintrag()
         Dim t As Truppentool = ZweiEinträge()
@@ -145,6 +150,11 @@ Module TruppentoolTests
                     End Sub, Meldung("Yes"))
         Gleich("Idefix", Laden(t, "gallien"))
         Gleich("Cäsar", Laden(t, "rom"))
+        Editiere(t, Sub(e)
+                        e.Button4.PerformClick()
+                        e.Button4.PerformClick()
+                    End Sub, Eingabe("Idefix"), Eingabe("knochen"), Eingabe("Cäsar"), Eingabe("imperium"))
+        Gleich("", IO.File.ReadAllText("TRP.car"))
     End Sub
 
     ''' <summary>
@@ -168,7 +178,8 @@ Module TruppentoolTests
     ''' <summary>
     ''' T3 with a local list and a local change: TRP.car holds the served entries and the new
     ''' local one. The upload after it (h.bat for Windows' ftp client) cannot start under Mono.
-    ''' Once the local entry is deleted again, the next merge leaves it out.
+    ''' Once the local entry is deleted again, the next merge leaves it out, also when the served
+    ''' list holds nothing else.
     ''' </summary>
     Public Sub Aktualisieren_führt_die_lokale_Änderung_ein()
         Dim t As Truppentool = Öffne()
@@ -188,6 +199,7 @@ Module TruppentoolTests
         Gleich("Asterix|Majestix|Troubadix", Laden(t, "gallien"))
         Enthält(t.ListBox2.Items(2), "3 Phalanx")
         Gleich("Cäsar", Laden(t, "rom"))
+        Dim eintrag As String = IO.File.ReadAllLines("TRP.car")(3)
         Editiere(t, Sub(e) e.Button4.PerformClick(), Eingabe("Troubadix"), Eingabe("lied"))
         Erwarte(Meldung("Yes"))
         Try
@@ -196,6 +208,19 @@ Module TruppentoolTests
         End Try
         Gleich(3, IO.File.ReadAllLines("TRP.car").Length)
         Gleich("Asterix|Majestix", Laden(t, "gallien"))
+        Dim online As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/trp-sync/www/TRP.car")
+        Dim liste() As Byte = IO.File.ReadAllBytes(online)
+        Try
+            IO.File.WriteAllText(online, eintrag)
+            Erwarte(Meldung("Yes"))
+            Try
+                t.Button3.PerformClick()
+            Catch ex As System.ComponentModel.Win32Exception
+            End Try
+        Finally
+            IO.File.WriteAllBytes(online, liste)
+        End Try
+        Gleich("", IO.File.ReadAllText("TRP.car"))
     End Sub
     ''' <summary>
     ''' E5: the Germane tribe puts Icons/11.gif to Icons/20.gif on Label4 to Label13.
