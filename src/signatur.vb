@@ -69,6 +69,8 @@ Partial Public Class signatur
         gr.DrawString(txt5.Text, New Font("Bitstream Vera Sans Mono", 9), New SolidBrush(Color.Black), 120, 77)
         gr.DrawString(txt6.Text, New Font("Bitstream Vera Sans Mono", 9), New SolidBrush(Color.Black), 120, 95)
         gr.DrawImage(bck, New PointF(0, 0))
+        gr.Dispose()
+        If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose() ' Gibt das vorige Bild und seine Datei frei
         PictureBox1.Image = bck 'und kopiert es in die Picturebox 1
     End Sub
 
