@@ -1,3 +1,5 @@
+Imports System.Windows.Forms.Clipboard
+
 Partial Public Class Kampfsimulator
     Inherits System.Windows.Forms.Form
 
@@ -31,5 +33,9 @@ Partial Public Class Kampfsimulator
         ' handle and child controls.
         MyBase.Dispose(disposing)
     End Sub
+#End Region
+
+#Region " Código generado por el Diseñador de Windows Forms "
+
 #End Region
 End Class
