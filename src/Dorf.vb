@@ -43,10 +43,10 @@ Public Class Dorf
         FileOpen(i, filename, OpenMode.Random, OpenAccess.Default, OpenShare.Default)
         Dim s As Short
         For s = 0 To zähler - 1
-            ReDim Preserve doorf(s)
-            ' Random-mode record numbers start at 1, so array index s is record s + 1 (doorf(0) is
+            ReDim Preserve dörfer(s)
+            ' Random-mode record numbers start at 1, so array index s is record s + 1 (dörfer(0) is
             ' record 1).
-            FileGet(i, doorf(s), s + 1)
+            FileGet(i, dörfer(s), s + 1)
         Next
         FileClose(i)
         Call aktualisierer()
@@ -54,26 +54,26 @@ Public Class Dorf
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If txt1.Text <> "" And txt2.Text <> "" And txt3.Text <> "" And txt4.Text <> "" And txt5.Text <> "" And txt6.Text <> "" And txt7.Text <> "" And txt8.Text <> "" And txt9.Text <> "" Then
-            ' The new entry takes index Items.Count. With 3 entries it goes to doorf(3), matching
+            ' The new entry takes index Items.Count. With 3 entries it goes to dörfer(3), matching
             ' its list position.
-            ReDim Preserve doorf(ListBox1.Items.Count)
+            ReDim Preserve dörfer(ListBox1.Items.Count)
             Try
-                doorf(ListBox1.Items.Count).name = txt1.Text
-                doorf(ListBox1.Items.Count).prodh = CInt(txt2.Text)
-                doorf(ListBox1.Items.Count).profl = CInt(txt3.Text)
-                doorf(ListBox1.Items.Count).prode = CInt(txt4.Text)
-                doorf(ListBox1.Items.Count).prodg = CInt(txt5.Text)
-                doorf(ListBox1.Items.Count).lagh = CInt(txt6.Text)
-                doorf(ListBox1.Items.Count).lagl = CInt(txt7.Text)
-                doorf(ListBox1.Items.Count).lage = CInt(txt8.Text)
-                doorf(ListBox1.Items.Count).lagg = CInt(txt9.Text)
+                dörfer(ListBox1.Items.Count).name = txt1.Text
+                dörfer(ListBox1.Items.Count).prodh = CInt(txt2.Text)
+                dörfer(ListBox1.Items.Count).profl = CInt(txt3.Text)
+                dörfer(ListBox1.Items.Count).prode = CInt(txt4.Text)
+                dörfer(ListBox1.Items.Count).prodg = CInt(txt5.Text)
+                dörfer(ListBox1.Items.Count).lagh = CInt(txt6.Text)
+                dörfer(ListBox1.Items.Count).lagl = CInt(txt7.Text)
+                dörfer(ListBox1.Items.Count).lage = CInt(txt8.Text)
+                dörfer(ListBox1.Items.Count).lagg = CInt(txt9.Text)
                 ' The name is added to the list only after every CInt succeeds. After a failed
                 ' conversion the list count stays the same and the slot is emptied again, so a
                 ' later delete does not shift it into the list and the next add reuses it.
                 ListBox1.Items.Add(txt1.Text)
                 zähler = ListBox1.Items.Count
             Catch ex As Exception
-                doorf(ListBox1.Items.Count) = New dorrff
+                dörfer(ListBox1.Items.Count) = New Dorfdaten
                 MsgBox("Fehler! Haben Sie auch bei den Werten nur zahlen eingegeben?")
             End Try
         Else
@@ -90,15 +90,15 @@ Public Class Dorf
             Exit Sub
         End If
 
-        txt1.Text = doorf(ListBox1.SelectedIndex).name
-        txt2.Text = CStr(doorf(ListBox1.SelectedIndex).prodh)
-        txt3.Text = CStr(doorf(ListBox1.SelectedIndex).profl)
-        txt4.Text = CStr(doorf(ListBox1.SelectedIndex).prode)
-        txt5.Text = CStr(doorf(ListBox1.SelectedIndex).prodg)
-        txt6.Text = CStr(doorf(ListBox1.SelectedIndex).lagh)
-        txt7.Text = CStr(doorf(ListBox1.SelectedIndex).lagl)
-        txt8.Text = CStr(doorf(ListBox1.SelectedIndex).lage)
-        txt9.Text = CStr(doorf(ListBox1.SelectedIndex).lagg)
+        txt1.Text = dörfer(ListBox1.SelectedIndex).name
+        txt2.Text = CStr(dörfer(ListBox1.SelectedIndex).prodh)
+        txt3.Text = CStr(dörfer(ListBox1.SelectedIndex).profl)
+        txt4.Text = CStr(dörfer(ListBox1.SelectedIndex).prode)
+        txt5.Text = CStr(dörfer(ListBox1.SelectedIndex).prodg)
+        txt6.Text = CStr(dörfer(ListBox1.SelectedIndex).lagh)
+        txt7.Text = CStr(dörfer(ListBox1.SelectedIndex).lagl)
+        txt8.Text = CStr(dörfer(ListBox1.SelectedIndex).lage)
+        txt9.Text = CStr(dörfer(ListBox1.SelectedIndex).lagg)
         Dim filename As String
         Dim i As Short
         i = FreeFile()
@@ -106,7 +106,7 @@ Public Class Dorf
         FileOpen(i, filename, OpenMode.Random, OpenAccess.Default, OpenShare.Default)
         Dim s As Short
         For s = 0 To ListBox1.Items.Count - 1
-            FilePut(i, doorf(s), s + 1)
+            FilePut(i, dörfer(s), s + 1)
         Next
         FileClose(i)
         i = FreeFile()
@@ -129,13 +129,13 @@ Public Class Dorf
         If ListBox1.SelectedIndex <= -1 Then
             Exit Sub
         End If
-        doorf(ListBox1.SelectedIndex) = New dorrff
-        ' One slot past zähler keeps doorf(a + 1) in range on the last pass. With zähler 3 and
-        ' index 1 deleted, doorf(2) moves to 1 and doorf(3) moves to 2.
-        ReDim Preserve doorf(zähler)
+        dörfer(ListBox1.SelectedIndex) = New Dorfdaten
+        ' One slot past zähler keeps dörfer(a + 1) in range on the last pass. With zähler 3 and
+        ' index 1 deleted, dörfer(2) moves to 1 and dörfer(3) moves to 2.
+        ReDim Preserve dörfer(zähler)
         Dim a As Short
         For a = ListBox1.SelectedIndex To zähler - 1
-            doorf(a) = doorf(a + 1)
+            dörfer(a) = dörfer(a + 1)
         Next
         If ListBox1.Items.Count > 0 Then
             ListBox1.SelectedIndex = 0
@@ -152,8 +152,8 @@ Public Class Dorf
         Dim s As Short
         For s = 0 To zähler - 1
             ' Only entries with a name are listed.
-            If doorf(s).name <> "" Then
-                ListBox1.Items.Add(doorf(s).name)
+            If dörfer(s).name <> "" Then
+                ListBox1.Items.Add(dörfer(s).name)
             End If
         Next
     End Sub
@@ -166,7 +166,7 @@ Public Class Dorf
         FileOpen(i, filename, OpenMode.Random, OpenAccess.Default, OpenShare.Default)
         Dim s As Short
         For s = 0 To ListBox1.Items.Count - 1
-            FilePut(i, doorf(s), s + 1)
+            FilePut(i, dörfer(s), s + 1)
         Next
         FileClose(i)
         i = FreeFile()
@@ -192,7 +192,7 @@ Public Class Dorf
         End If
         If txt1.Text <> "" And txt2.Text <> "" And txt3.Text <> "" And txt4.Text <> "" And txt5.Text <> "" And txt6.Text <> "" And txt7.Text <> "" And txt8.Text <> "" And txt9.Text <> "" Then
             Try
-                Dim neu As dorrff = doorf(ListBox1.SelectedIndex)
+                Dim neu As Dorfdaten = dörfer(ListBox1.SelectedIndex)
                 neu.name = txt1.Text
                 neu.prodh = CInt(txt2.Text)
                 neu.profl = CInt(txt3.Text)
@@ -202,7 +202,7 @@ Public Class Dorf
                 neu.lagl = CInt(txt7.Text)
                 neu.lage = CInt(txt8.Text)
                 neu.lagg = CInt(txt9.Text)
-                doorf(ListBox1.SelectedIndex) = neu
+                dörfer(ListBox1.SelectedIndex) = neu
 
                 aktualisierer()
             Catch ex As Exception

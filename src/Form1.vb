@@ -27,10 +27,11 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Shows a tool and hides this form; the tool's Closing handler shows it again through nun.
+    ''' Shows a tool and hides this form; the tool's Closing handler shows it again through
+    ''' startfenster.
     ''' </summary>
     Sub öffnen(ByVal tool As System.Windows.Forms.Form)
-        nun = Me
+        startfenster = Me
         tool.Show()
         Hide()
     End Sub

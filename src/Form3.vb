@@ -15,14 +15,14 @@ Public Class Form3
     Dim zähler As Int16
 
     Private Sub Form3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' Closing this form shows nun again.
-        nun.show()
+        ' Closing this form shows startfenster again.
+        startfenster.show()
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         GroupBox1.Visible = RadioButton1.Checked
         ' Preselecting the first village keeps SelectedIndex from being −1 when the calculation
-        ' indexes doorf with it.
+        ' indexes dörfer with it.
         If ComboBox2.Items.Count > 0 Then ComboBox2.SelectedIndex = 0
     End Sub
 
@@ -63,8 +63,8 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Builds the report text in space, either for troops (RadioButton1) or for a building upgrade
-    ''' (RadioButton2), and then opens bericht modally.
+    ''' Builds the report text in berichtText, either for troops (RadioButton1) or for a building
+    ''' upgrade (RadioButton2), and then opens bericht modally.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim prod As Double
@@ -104,26 +104,26 @@ Public Class Form3
                 i_lehm = i_lehm * NumericUpDown1.Value
                 i_getr = i_getr * NumericUpDown1.Value
 
-                space = "Sie benötigen " & -i_holz & " Holz, " & -i_lehm & " Lehm, " & -i_eisen & " Eisen und " & -i_getr & " Getreide."
+                berichtText = "Sie benötigen " & -i_holz & " Holz, " & -i_lehm & " Lehm, " & -i_eisen & " Eisen und " & -i_getr & " Getreide."
                 '###methode###
                 '(lagerkapaz. vom dorf-)grundbedarf=Abzug vom lager
                 'abzug vom lager ist geringer als lagerkapaz.
                 '###methode###
 
-                i_holz = i_holz + doorf(ComboBox2.SelectedIndex).lagh
-                i_lehm = i_lehm + doorf(ComboBox2.SelectedIndex).lagl
-                i_getr = i_getr + doorf(ComboBox2.SelectedIndex).lagg
-                i_eisen = i_eisen + doorf(ComboBox2.SelectedIndex).lage
-                space = space & ControlChars.NewLine & ControlChars.NewLine
-                space = space & "Mit ihrem lager in diesem Dorf benötigen sie nur noch " & -i_holz & " Holz, " & -i_lehm & " Lehm, " & -i_eisen & " Eisen und " & -i_getr & " Getreide."
+                i_holz = i_holz + dörfer(ComboBox2.SelectedIndex).lagh
+                i_lehm = i_lehm + dörfer(ComboBox2.SelectedIndex).lagl
+                i_getr = i_getr + dörfer(ComboBox2.SelectedIndex).lagg
+                i_eisen = i_eisen + dörfer(ComboBox2.SelectedIndex).lage
+                berichtText = berichtText & ControlChars.NewLine & ControlChars.NewLine
+                berichtText = berichtText & "Mit ihrem lager in diesem Dorf benötigen sie nur noch " & -i_holz & " Holz, " & -i_lehm & " Lehm, " & -i_eisen & " Eisen und " & -i_getr & " Getreide."
 
                 'die resourcenproduktion wird in der dauer ausgedrückt, die sie brauchen um die anderen 2 resourcen zu produzieren, somit sieht man, welche ressource ohne handler gebraucht wird und wie lang die anderen indessen produzieren (471/480/12 stunden)
                 'da resourcen also verglichen werden, muss der überschuss der ressource in stunden ausgedrückt werden, um die produktion über die "zeit" zu bekommen
 
-                prod = -i_holz / doorf(ComboBox2.SelectedIndex).prodh
-                Dim profl As Double = -i_lehm / doorf(ComboBox2.SelectedIndex).profl
-                Dim prode As Double = -i_eisen / doorf(ComboBox2.SelectedIndex).prode
-                Dim prodg As Double = -i_getr / doorf(ComboBox2.SelectedIndex).prodg
+                prod = -i_holz / dörfer(ComboBox2.SelectedIndex).prodh
+                Dim profl As Double = -i_lehm / dörfer(ComboBox2.SelectedIndex).profl
+                Dim prode As Double = -i_eisen / dörfer(ComboBox2.SelectedIndex).prode
+                Dim prodg As Double = -i_getr / dörfer(ComboBox2.SelectedIndex).prodg
 
                 Dim max As Double
                 ' max ends up as the hours of the slowest resource, the time until everything is
@@ -211,28 +211,28 @@ Public Class Form3
 
                 Dim zeitm As String = mn & ":" & proberesteh & ":" & proberestem
 
-                space &= ControlChars.NewLine & ControlChars.NewLine 'space-trenner
-                space &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & Math.Floor(max / 24) & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
+                berichtText &= ControlChars.NewLine & ControlChars.NewLine 'berichtText-trenner
+                berichtText &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & Math.Floor(max / 24) & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
 
-                space &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
+                berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
-                space &= "Also nochmal: sie brauchen " & ControlChars.CrLf & i_h1 & ControlChars.CrLf & "Und können dafür " & i_h2 & " verschicken."
+                berichtText &= "Also nochmal: sie brauchen " & ControlChars.CrLf & i_h1 & ControlChars.CrLf & "Und können dafür " & i_h2 & " verschicken."
 
-                space &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
+                berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
-                space &= "TIPP:" & ControlChars.NewLine
-                space &= "in " & min & " Stunden, also in " & zeitm & " haben sie von den am wenigsten benötigten Rohstoffen genug!" & ControlChars.CrLf & "Wenn mann nun etwas mehr als den Mittelwert der Zeit min und max nimmt, würde ich ihnen folgende Marktaktionen empfehlen:"
+                berichtText &= "TIPP:" & ControlChars.NewLine
+                berichtText &= "in " & min & " Stunden, also in " & zeitm & " haben sie von den am wenigsten benötigten Rohstoffen genug!" & ControlChars.CrLf & "Wenn mann nun etwas mehr als den Mittelwert der Zeit min und max nimmt, würde ich ihnen folgende Marktaktionen empfehlen:"
 
-                space &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
+                berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
                 ' Expected balance after the midpoint time (max + min) / 2: production over that
                 ' time plus the current balance. E.g. midpoint 4 h, 100 wood per hour and a
                 ' balance of −500 give −100, so 100 wood is to be bought. Assigning to Integer
                 ' rounds halves to even.
-                Dim e1 As Integer = (max + min) / 2 * doorf(ComboBox2.SelectedIndex).prodh + i_holz
-                Dim e2 As Integer = (max + min) / 2 * doorf(ComboBox2.SelectedIndex).profl + i_lehm
-                Dim e3 As Integer = (max + min) / 2 * doorf(ComboBox2.SelectedIndex).prode + i_eisen 'erwartete resse 
-                Dim e4 As Integer = (max + min) / 2 * doorf(ComboBox2.SelectedIndex).prodg + i_getr
+                Dim e1 As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prodh + i_holz
+                Dim e2 As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).profl + i_lehm
+                Dim e3 As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prode + i_eisen 'erwartete resse 
+                Dim e4 As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prodg + i_getr
 
 
                 ' Both lists are reused for the market advice, so they are emptied first.
@@ -262,7 +262,7 @@ Public Class Form3
                     i_h1 &= -e4 & " Getreide "
                 End If
 
-                space &= "Ich würde " & i_h1 & " kaufen während ich " & i_h2 & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
+                berichtText &= "Ich würde " & i_h1 & " kaufen während ich " & i_h2 & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
 
                 Dim b As New bericht
                 b.ShowDialog()
@@ -321,7 +321,7 @@ Public Class Form3
                 i_eisen = Math.Round(i_eisen / 5) * 5
                 i_getr = Math.Round(i_getr / 5) * 5
 
-                space = "Sie benötigen " & -i_holz & " Holz, " & -i_lehm & " Lehm, " & -i_eisen & " Eisen und " & -i_getr & " Getreide."
+                berichtText = "Sie benötigen " & -i_holz & " Holz, " & -i_lehm & " Lehm, " & -i_eisen & " Eisen und " & -i_getr & " Getreide."
                 '###methode###
                 '(lagerkapaz. vom dorf-)grundbedarf=Abzug vom lager
                 'abzug vom lager ist geringer als lagerkapaz.
@@ -329,20 +329,20 @@ Public Class Form3
 
 
 
-                i_holz = i_holz + doorf(ComboBox4.SelectedIndex).lagh
-                i_lehm = i_lehm + doorf(ComboBox4.SelectedIndex).lagl
-                i_getr = i_getr + doorf(ComboBox4.SelectedIndex).lagg
-                i_eisen = i_eisen + doorf(ComboBox4.SelectedIndex).lage
-                space = space & ControlChars.NewLine & ControlChars.NewLine
+                i_holz = i_holz + dörfer(ComboBox4.SelectedIndex).lagh
+                i_lehm = i_lehm + dörfer(ComboBox4.SelectedIndex).lagl
+                i_getr = i_getr + dörfer(ComboBox4.SelectedIndex).lagg
+                i_eisen = i_eisen + dörfer(ComboBox4.SelectedIndex).lage
+                berichtText = berichtText & ControlChars.NewLine & ControlChars.NewLine
 
-                space = space & "Mit ihrem lager in diesem Dorf benötigen sie nur noch " & -i_holz & " Holz, " & -i_lehm & " Lehm, " & -i_eisen & " Eisen und " & -i_getr & " Getreide."
+                berichtText = berichtText & "Mit ihrem lager in diesem Dorf benötigen sie nur noch " & -i_holz & " Holz, " & -i_lehm & " Lehm, " & -i_eisen & " Eisen und " & -i_getr & " Getreide."
 
                 'prod = anzahl res erwartet/zeit in h
                 '############
-                Dim prodh As Double = -i_holz / doorf(ComboBox4.SelectedIndex).prodh
-                Dim profl As Double = -i_lehm / doorf(ComboBox4.SelectedIndex).profl
-                Dim prode As Double = -i_eisen / doorf(ComboBox4.SelectedIndex).prode
-                Dim prodg As Double = -i_getr / doorf(ComboBox4.SelectedIndex).prodg
+                Dim prodh As Double = -i_holz / dörfer(ComboBox4.SelectedIndex).prodh
+                Dim profl As Double = -i_lehm / dörfer(ComboBox4.SelectedIndex).profl
+                Dim prode As Double = -i_eisen / dörfer(ComboBox4.SelectedIndex).prode
+                Dim prodg As Double = -i_getr / dörfer(ComboBox4.SelectedIndex).prodg
 
                 Dim max As Double
                 If prodh >= profl And prodh >= prode And prodh >= prodg Then
@@ -418,24 +418,24 @@ Public Class Form3
 
                 Dim zeitm As String = mn & ":" & proberesteh & ":" & proberestem
 
-                space &= ControlChars.NewLine & ControlChars.NewLine 'space-trenner
-                space &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & Math.Floor(max / 24) & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
+                berichtText &= ControlChars.NewLine & ControlChars.NewLine 'berichtText-trenner
+                berichtText &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & Math.Floor(max / 24) & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
 
-                space &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
+                berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
-                space &= "Also nochmal: sie brauchen " & ControlChars.CrLf & i_h1 & ControlChars.CrLf & "Und können dafür " & i_h2 & " verschicken."
+                berichtText &= "Also nochmal: sie brauchen " & ControlChars.CrLf & i_h1 & ControlChars.CrLf & "Und können dafür " & i_h2 & " verschicken."
 
-                space &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
+                berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
-                space &= "TIPP:" & ControlChars.NewLine
-                space &= "in " & min & " Stunden, also in " & zeitm & " haben sie von den am wenigsten benötigten Rohstoffen genug!" & ControlChars.CrLf & "Wenn man nun etwas mehr als den Mittelwert der Zeit min und max nimmt, würde ich ihnen folgende Marktaktionen empfehlen:"
+                berichtText &= "TIPP:" & ControlChars.NewLine
+                berichtText &= "in " & min & " Stunden, also in " & zeitm & " haben sie von den am wenigsten benötigten Rohstoffen genug!" & ControlChars.CrLf & "Wenn man nun etwas mehr als den Mittelwert der Zeit min und max nimmt, würde ich ihnen folgende Marktaktionen empfehlen:"
 
-                space &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
+                berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
-                Dim e1 As Integer = ((max + min) / 2 * doorf(ComboBox4.SelectedIndex).prodh + i_holz)
-                Dim e2 As Integer = ((max + min) / 2 * doorf(ComboBox4.SelectedIndex).profl + i_lehm)
-                Dim e3 As Integer = ((max + min) / 2 * doorf(ComboBox4.SelectedIndex).prode + i_eisen) 'erwartete resse
-                Dim e4 As Integer = ((max + min) / 2 * doorf(ComboBox4.SelectedIndex).prodg + i_getr)
+                Dim e1 As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prodh + i_holz)
+                Dim e2 As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).profl + i_lehm)
+                Dim e3 As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prode + i_eisen) 'erwartete resse
+                Dim e4 As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prodg + i_getr)
 
 
                 ' Market amounts are rounded to multiples of 5 here, like the building costs; the
@@ -471,7 +471,7 @@ Public Class Form3
                     i_h1 &= -e4 & " Getreide "
                 End If
 
-                space &= "Ich würde " & i_h1 & " kaufen während ich " & i_h2 & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
+                berichtText &= "Ich würde " & i_h1 & " kaufen während ich " & i_h2 & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
 
                 Dim b As New bericht
                 b.ShowDialog()
@@ -502,12 +502,12 @@ Public Class Form3
             temp = "Dorf.car"
             file = FreeFile()
             FileOpen(file, temp, OpenMode.Random)
-            ' Random-access record numbers start at 1, so record i + 1 goes into doorf(i). ReDim
-            ' Preserve grows the array one slot per record; with a count of 0 doorf is left as it
+            ' Random-access record numbers start at 1, so record i + 1 goes into dörfer(i). ReDim
+            ' Preserve grows the array one slot per record; with a count of 0 dörfer is left as it
             ' was.
             For i As Int16 = 0 To zähler - 1
-                ReDim Preserve doorf(i)
-                FileGet(file, doorf(i), i + 1)
+                ReDim Preserve dörfer(i)
+                FileGet(file, dörfer(i), i + 1)
             Next
             FileClose(file)
 
@@ -515,10 +515,10 @@ Public Class Form3
             ComboBox2.Items.Clear() 'combobox_updating...
             ComboBox4.Items.Clear()
             For i As Int16 = 0 To zähler - 1
-                ' Villages are added without filtering, so both list indexes equal the doorf
+                ' Villages are added without filtering, so both list indexes equal the dörfer
                 ' index.
-                ComboBox2.Items.Add(doorf(i).name)
-                ComboBox4.Items.Add(doorf(i).name)
+                ComboBox2.Items.Add(dörfer(i).name)
+                ComboBox4.Items.Add(dörfer(i).name)
             Next
             If ComboBox4.Items.Count > 0 Then ComboBox4.SelectedIndex = 0
             If ComboBox2.Items.Count > 0 Then ComboBox2.SelectedIndex = 0
@@ -595,8 +595,8 @@ Public Class Form3
             file = FreeFile()
             FileOpen(file, temp, OpenMode.Random)
             For i As Int16 = 0 To zähler - 1
-                ReDim Preserve doorf(i)
-                FileGet(file, doorf(i), i + 1)
+                ReDim Preserve dörfer(i)
+                FileGet(file, dörfer(i), i + 1)
             Next
             FileClose(file)
 
@@ -604,8 +604,8 @@ Public Class Form3
             ComboBox2.Items.Clear() 'combobox_updating...
             ComboBox4.Items.Clear()
             For i As Int16 = 0 To zähler - 1
-                ComboBox2.Items.Add(doorf(i).name)
-                ComboBox4.Items.Add(doorf(i).name)
+                ComboBox2.Items.Add(dörfer(i).name)
+                ComboBox4.Items.Add(dörfer(i).name)
             Next
             If ComboBox4.Items.Count > 0 Then ComboBox4.SelectedIndex = 0
             If ComboBox2.Items.Count > 0 Then ComboBox2.SelectedIndex = 0

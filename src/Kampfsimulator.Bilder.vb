@@ -9,11 +9,11 @@ Partial Public Class Kampfsimulator
 #End Region
 
     ''' <summary>
-    ''' Closing fires before the form is gone, so nun is shown again while this window is still
-    ''' closing. This handler never sets e.Cancel.
+    ''' Closing fires before the form is gone, so startfenster is shown again while this window is
+    ''' still closing. This handler never sets e.Cancel.
     ''' </summary>
     Private Sub Kampfsimulator_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        nun.show()
+        startfenster.show()
     End Sub
 
     ''' <summary>

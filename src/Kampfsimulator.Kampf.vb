@@ -187,25 +187,25 @@ Partial Public Class Kampfsimulator
             ' 10 expected gives 200 / 350 = 0.571, raised to 1.5 is 0.432, times 10 rounds to 4
             ' lost and 6 back. Math.Round sends an exact half to the even neighbour.
             Dim x As Integer = Math.Round(Math.Pow((caballero * 20) / (Späher * 35), 3 / 2) * Späher)
-            ' space holds the complete report text before bericht is created and shown modally at
-            ' the end.
-            space = "Sie verlieren " & x & " Späher."
+            ' berichtText holds the complete report text before bericht is created and shown modally
+            ' at the end.
+            berichtText = "Sie verlieren " & x & " Späher."
 
             If x < Späher Then
-                space = space & vbCrLf & "Aber einige kehren zurück!" & vbCrLf & "Von den " & Späher & " geschickten kehren " & Späher - Val(x) & " zurück."
+                berichtText = berichtText & vbCrLf & "Aber einige kehren zurück!" & vbCrLf & "Von den " & Späher & " geschickten kehren " & Späher - Val(x) & " zurück."
             End If
             ' The ratio is below 1 in this branch, so x can equal the number sent only when
             ' rounding lifts a near-total loss up to it.
             If x >= Späher Then ' eher unnötig
-                space = space & vbCrLf & "Was dann ja wohl alle wären... schicken Sie mehr Späher!"
+                berichtText = berichtText & vbCrLf & "Was dann ja wohl alle wären... schicken Sie mehr Späher!"
             End If
         Else
-            space = "Sie verlieren alle " & Späher & " Späher!"
+            berichtText = "Sie verlieren alle " & Späher & " Späher!"
         End If
         ' The +1 keeps the result strictly above the break-even point of the check above. Example:
         ' 10 expected gives 200 / 35 + 1 = 6.71, rounded to 7, and 7 * 35 = 245 exceeds 200. With
         ' 0 expected it reports 1.
-        space = space & vbCrLf & vbCrLf & "Sie wären mit minimal " & Math.Round(caballero * 20 / 35 + 1) & " Spähern ausgekommen!"
+        berichtText = berichtText & vbCrLf & vbCrLf & "Sie wären mit minimal " & Math.Round(caballero * 20 / 35 + 1) & " Spähern ausgekommen!"
         bericht = New bericht
         bericht.ShowDialog()
     End Sub
@@ -280,20 +280,20 @@ Partial Public Class Kampfsimulator
             verlierer = 1 / (1 + x)
         End If
 
-        space = "Angriff: " & Math.Round(angriff) & vbCrLf & "Verteidigung: " & Math.Round(verteidigung) & vbCrLf
+        berichtText = "Angriff: " & Math.Round(angriff) & vbCrLf & "Verteidigung: " & Math.Round(verteidigung) & vbCrLf
         If gewonnen Then
-            space = space & "Der Angreifer gewinnt!"
+            berichtText = berichtText & "Der Angreifer gewinnt!"
         Else
-            space = space & "Der Verteidiger gewinnt!"
+            berichtText = berichtText & "Der Verteidiger gewinnt!"
         End If
         For p = 0 To 3
             If dabei(p) Then
                 Dim anteil As Double = verlierer
                 If gewonnen = (p = 0) Then anteil = sieger
-                space = space & vbCrLf & vbCrLf & "Verluste " & armeen(p) & ":"
+                berichtText = berichtText & vbCrLf & vbCrLf & "Verluste " & armeen(p) & ":"
                 For i = 0 To 9
                     verlust(p)(i).Text = Math.Round(Val(anzahl(p)(i).Text) * anteil)
-                    space = space & " " & verlust(p)(i).Text
+                    berichtText = berichtText & " " & verlust(p)(i).Text
                 Next
             End If
         Next
@@ -306,7 +306,7 @@ Partial Public Class Kampfsimulator
     ''' one panel's army. Volk is 0 römer, 1 germane, 2 gallier; each upgrade level adds 1.5 %.
     ''' </summary>
     Function armee(ByVal volk As Short, ByVal anzahl() As TextBox, ByVal stufe() As TextBox, ByVal held As CheckBox, ByVal heldwerte() As TextBox) As Double()
-        Dim einheiten()() As Truppenn = {römer, germane, gallier}
+        Dim einheiten()() As Truppe = {römer, germane, gallier}
         ' Cavalry are the slots from this one up to slot 6 (1-based).
         Dim ersterReiter() As Short = {4, 5, 3}
         Dim w(3) As Double

@@ -25,20 +25,20 @@ Module Module1
     Public trag(60) As Tragen
     Public truzeit(60) As zeit
     Public Gebäude(40) As geb
-    Public gallier(20) As Truppenn
-    Public germane(20) As Truppenn
-    Public römer(20) As Truppenn
+    Public gallier(20) As Truppe
+    Public germane(20) As Truppe
+    Public römer(20) As Truppe
     ''' <summary>
     ''' This has no size yet and must be given one with ReDim before any element is used.
     ''' </summary>
-    Public doorf() As dorrff
-    Public ttt As Integer
-    Public space As String
+    Public dörfer() As Dorfdaten
+    Public eintragsanzahl As Integer
+    Public berichtText As String
     Public dat()() As String
-    Public nun As Object
+    Public startfenster As Object
     Public geändert As String
 
-    Structure Truppenn
+    Structure Truppe
         Dim Holz As Integer
         Dim Lehm As Integer
         Dim Eisen As Integer
@@ -53,7 +53,7 @@ Module Module1
         Dim Name As String
     End Structure
 
-    Structure dorrff
+    Structure Dorfdaten
         Dim name As String
         Dim prodh As Integer
         Dim profl As Integer

@@ -25,7 +25,7 @@ Public Class Truppentool
             MsgBox("Datenbank nciht vorhanden!")
             Exit Sub
         End If
-        If ttt = 0 Then
+        If eintragsanzahl = 0 Then
             MsgBox("keine Datenbank vorhanden!")
             Exit Sub
         End If
@@ -35,7 +35,7 @@ Public Class Truppentool
         ListBox3.Items.Clear()
         ListBox4.Items.Clear()
         Dim a As Int16
-        For a = 0 To ttt - 1
+        For a = 0 To eintragsanzahl - 1
             If na = dat(a)(0) Then
                 ListBox1.Items.Add(dat(a)(1) & "    ")
             End If
@@ -58,7 +58,7 @@ Public Class Truppentool
     End Sub
 
     Private Sub Truppentool_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        nun.show()
+        startfenster.show()
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
@@ -103,15 +103,15 @@ Public Class Truppentool
             teil = Split(alles, Chr(10))
             FileClose(ds2)
 
-            ttt = teil.Length
+            eintragsanzahl = teil.Length
             If teil(0) = "" Then
-                ttt = ttt - 1
+                eintragsanzahl = eintragsanzahl - 1
             End If
-            If ttt = 0 Then
+            If eintragsanzahl = 0 Then
                 Exit Sub
             End If
             Dim a, b, c As Int16
-            For a = 0 To ttt - 1
+            For a = 0 To eintragsanzahl - 1
                 ReDim Preserve dat(a)
                 ReDim Preserve dat(a)(15)
                 dat(a) = Split(teil(a), "|")
@@ -220,7 +220,7 @@ Public Class Truppentool
                 Dim bla As Int16
                 Dim z2 As Int16 = 0
                 Dim z3 As Int16 = 0
-                For bla = 0 To ttt - 1
+                For bla = 0 To eintragsanzahl - 1
                     If dat(bla)(1) = geändert Then
                         z2 = bla + 1
                     End If
@@ -301,15 +301,15 @@ Public Class Truppentool
                 teil = Split(alles, Chr(10))
                 FileClose(ds)
 
-                ttt = teil.Length
+                eintragsanzahl = teil.Length
                 If teil(0) = "" Then
-                    ttt = ttt - 1
+                    eintragsanzahl = eintragsanzahl - 1
                 End If
-                If ttt = 0 Then
+                If eintragsanzahl = 0 Then
                     Exit Sub
                 End If
                 Dim a2, b2, c2 As Int16
-                For a2 = 0 To ttt - 1
+                For a2 = 0 To eintragsanzahl - 1
                     ReDim Preserve dat((a2))
                     ReDim Preserve dat((a2))(15)
                     dat(a2) = Split(teil(a2), "|")

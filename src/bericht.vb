@@ -9,10 +9,10 @@ Public Class bericht
     End Sub
 
     ''' <summary>
-    ''' Shows the report that the calling tool put into space before it opened this window.
+    ''' Shows the report that the calling tool put into berichtText before it opened this window.
     ''' </summary>
     Private Sub bericht_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        TextBox1.Text = space
+        TextBox1.Text = berichtText
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -404,6 +404,6 @@ Partial Public Class signatur
     End Sub
 
     Private Sub signatur_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Module1.nun.show()
+        Module1.startfenster.show()
     End Sub
 End Class

@@ -39,8 +39,8 @@ Public Class truppedit
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'speichern, bzw. abändern 
         Dim i, i1 As Short
-        If ttt = 0 Then MsgBox("keine Datenbank vorhanden!") : Exit Sub
-        For i = 0 To ttt - 1
+        If eintragsanzahl = 0 Then MsgBox("keine Datenbank vorhanden!") : Exit Sub
+        For i = 0 To eintragsanzahl - 1
             If TextBox1.Text = "" Then MsgBox("Sie haben keinen Namen angegeben!") : Exit Sub
             If TextBox14.Text = "" Then MsgBox("Sie haben kein pers. Passwort angegeben!") : Exit Sub
             If TextBox3.Text = "" Then MsgBox("Sie haben kein Ally-Passwort angegeben!") : Exit Sub
@@ -76,7 +76,7 @@ Public Class truppedit
                         'in die Datei schreiben
                         'den string vorher verschlüsseln
                         Dim ii As Short
-                        For ii = 0 To ttt - 1
+                        For ii = 0 To eintragsanzahl - 1
                             stri = stri & verschlüssler2(dat(ii)(0)) & "|" _
                             & verschlüssler2(dat(ii)(1)) & "|" _
                             & verschlüssler2(dat(ii)(2)) & "|" _
@@ -111,7 +111,7 @@ Public Class truppedit
             Else
                 i1 = i1 + 1
             End If
-            If i1 = ttt Then MsgBox("Spieler existiert nicht! bitte legen sie ihn neu an!") : Exit Sub
+            If i1 = eintragsanzahl Then MsgBox("Spieler existiert nicht! bitte legen sie ihn neu an!") : Exit Sub
         Next
         Me.Close()
 
@@ -147,20 +147,20 @@ Public Class truppedit
         'neu anlegen bzw. 1. eintrag
         Dim ei As Short
         Dim i, i1 As Short
-        If ttt = 0 Then
+        If eintragsanzahl = 0 Then
             MsgBox("keine Datenbank vorhanden!")
         Else
-            For i = 0 To ttt - 1
+            For i = 0 To eintragsanzahl - 1
                 If TextBox1.Text = "" Then MsgBox("Sie haben keinen Namen angegeben!") : Exit Sub
                 If TextBox14.Text = "" Then MsgBox("Sie haben kein pers. Passwort angegeben!") : Exit Sub
                 If TextBox3.Text = "" Then MsgBox("Sie haben kein Ally-Passwort angegeben!") : Exit Sub
                 If dat(i)(1) = TextBox1.Text Then MsgBox("Name existiert bereits!") : Exit Sub
 
                 i1 = i1 + 1
-                If i1 = ttt Then
+                If i1 = eintragsanzahl Then
                     Dim bk = MsgBox("Wollen Sie einen neuen Eintrag anlegen?", MsgBoxStyle.YesNo)
                     If bk = 6 Then
-                        i = ttt
+                        i = eintragsanzahl
                         ReDim Preserve dat(i)
                         Dim na1 As Short
                         For na1 = 0 To 15
@@ -186,7 +186,7 @@ Public Class truppedit
                         dat(i)(14) = Now.Date & " " & Now.Hour & ":" & Now.Minute
 
                         geändert = dat(i)(1)
-                        ttt = ttt + 1
+                        eintragsanzahl = eintragsanzahl + 1
                         ei = FreeFile()
                         Dim at = "TRP.car"
                         'alles übertragen:
@@ -194,7 +194,7 @@ Public Class truppedit
                         'in die Datei schreiben
                         'den string vorher verschlüsseln
                         Dim r As Short
-                        For r = 0 To ttt - 1
+                        For r = 0 To eintragsanzahl - 1
                             strin = strin & verschlüssler2(dat(r)(0)) & "|" _
                             & verschlüssler2(dat(r)(1)) & "|" _
                             & verschlüssler2(dat(r)(2)) & "|" _
@@ -256,7 +256,7 @@ Public Class truppedit
             dat(na)(14) = Now.Date & " " & Now.Hour & ":" & Now.Minute
 
             geändert = dat(na)(1)
-            ttt = ttt + 1
+            eintragsanzahl = eintragsanzahl + 1
             kju = FreeFile()
             Dim datei = "TRP.car"
             'alles übertragen:
@@ -293,7 +293,7 @@ Public Class truppedit
         Dim n As String = InputBox("Wer?")
         Dim ppw As String = InputBox("pers. Passwort?")
         Dim i, i1 As Short
-        For i = 0 To ttt - 1
+        For i = 0 To eintragsanzahl - 1
             If dat(i)(1) = n Then
                 If dat(i)(15) = ppw Then
 
@@ -320,7 +320,7 @@ Public Class truppedit
             Else
                 i1 = i1 + 1
             End If
-            If i1 = ttt Then MsgBox("Spieler existiert nicht!")
+            If i1 = eintragsanzahl Then MsgBox("Spieler existiert nicht!")
         Next
 
     End Sub
@@ -328,14 +328,14 @@ Public Class truppedit
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim n As String = InputBox("Wer?")
         Dim ppw As String = InputBox("pers. Passwort?")
-        Dim anz As Short = ttt
+        Dim anz As Short = eintragsanzahl
         Dim i, i1 As Short
-        For i = 0 To ttt - 1
+        For i = 0 To eintragsanzahl - 1
             If dat(i)(1) = n Then
                 If dat(i)(15) = ppw Then
 
-                    dat(i) = dat(ttt - 1)
-                    ttt = ttt - 1
+                    dat(i) = dat(eintragsanzahl - 1)
+                    eintragsanzahl = eintragsanzahl - 1
                     'neu schreiben
                     'in die Datei schreiben
                     'den string vorher verschlüsseln
@@ -345,7 +345,7 @@ Public Class truppedit
                     'alles übertragen:
                     Dim stri As String = ""
                     Dim ii As Short
-                    For ii = 0 To ttt - 1
+                    For ii = 0 To eintragsanzahl - 1
                         stri = stri & verschlüssler2(dat(ii)(0)) & "|" _
                         & verschlüssler2(dat(ii)(1)) & "|" _
                         & verschlüssler2(dat(ii)(2)) & "|" _

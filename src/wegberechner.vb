@@ -31,7 +31,7 @@ Public Class wegberechner
     End Sub
 
     Private Sub wegberechner_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        nun.show()
+        startfenster.show()
     End Sub
 
     ''' <summary>
@@ -209,7 +209,7 @@ Public Class wegberechner
                     End If
                 End If
             End If
-            space = "Sie benötigen für den Weg von " & dce & " Feldern mit " & cb1.SelectedItem & " soviel Zeit: " & vbCrLf & cec & ":" & cce & ":" & ecc
+            berichtText = "Sie benötigen für den Weg von " & dce & " Feldern mit " & cb1.SelectedItem & " soviel Zeit: " & vbCrLf & cec & ":" & cce & ":" & ecc
             Dim R As New bericht
             R.ShowDialog()
         Else
@@ -298,7 +298,7 @@ Public Class wegberechner
             End If
 
             ' mya(langsam) names the troop whose speed set the time.
-            space = "Sie benötigen für den Weg von " & Result & " Feldern mit " & mya(langsam) & " als langsamster Einheit soviel Zeit: " & vbCrLf & cec & ":" & cce & ":" & ecc
+            berichtText = "Sie benötigen für den Weg von " & Result & " Feldern mit " & mya(langsam) & " als langsamster Einheit soviel Zeit: " & vbCrLf & cec & ":" & cce & ":" & ecc
             Dim R As New bericht
             R.ShowDialog()
         End If
@@ -326,7 +326,7 @@ Public Class wegberechner
             If truzeit(i).Felder > (t2 + 1) And truzeit(i).Name <> "" Then tt3 &= vbCrLf & truzeit(i).Name
             If truzeit(i).Felder < (t2 - 1) And truzeit(i).Name <> "" Then tt4 &= vbCrLf & truzeit(i).Name
         Next
-        space = "Ohne berücksichtigung des Turnierplatzes sind hier vermutlich dabei:" & tt2 & vbCrLf & vbCrLf & "dabei könnten auch schnellere Truppen dabei sein, wie:" & tt3 & vbCrLf & vbCrLf & "Aber mit sicherheit ohne Turnierplatz keine:" & tt4
+        berichtText = "Ohne berücksichtigung des Turnierplatzes sind hier vermutlich dabei:" & tt2 & vbCrLf & vbCrLf & "dabei könnten auch schnellere Truppen dabei sein, wie:" & tt3 & vbCrLf & vbCrLf & "Aber mit sicherheit ohne Turnierplatz keine:" & tt4
         Dim R As New bericht
         R.ShowDialog()
     End Sub
@@ -386,7 +386,7 @@ Public Class wegberechner
         ' Button1's formula solved for the level: a = 10(x - T*y) / (T*y - 30). Example: x = 50, T
         ' = 6, y = 7.222 h gives a = 5. When T*y equals 30 the denominator is zero.
         a = ((((-10 * x) + (Tempo * y * 10))) / (30 - (Tempo * y)))
-        space = "Vermutlich hatte der Angreifer einen Turnierplatz Level " & Math.Round(a) & "." & vbCrLf & "Sollten Sie sich auf einem Speed-Server befinden oder ihr gegner ein Artefakt besitzen, kann der Turnierplatz auch halb so groß sein."
+        berichtText = "Vermutlich hatte der Angreifer einen Turnierplatz Level " & Math.Round(a) & "." & vbCrLf & "Sollten Sie sich auf einem Speed-Server befinden oder ihr gegner ein Artefakt besitzen, kann der Turnierplatz auch halb so groß sein."
         Dim R As New bericht
         R.ShowDialog()
     End Sub
@@ -404,7 +404,7 @@ Public Class wegberechner
         Dim e21(), h2(), h3(), a As Short
         Dim it, it3, it4 As Double
         ' Cleared before the Try. An early exit therefore shows an empty or partial report.
-        space = ""
+        berichtText = ""
         Try
             If cb4.Text = "feindliches Volk" Then
                 MsgBox("Bitte wählen Sie ein feindliches VOlk aus!")
@@ -450,7 +450,7 @@ Public Class wegberechner
                         End If
                     Next
                 End If
-                space &= "Der erste Angriff fördert folgende Möglichkeiten (auswertung am ende!): " & vbCrLf & Str
+                berichtText &= "Der erste Angriff fördert folgende Möglichkeiten (auswertung am ende!): " & vbCrLf & Str
                 Str = ""
             End If
             If chb2.Checked Then
@@ -486,7 +486,7 @@ Public Class wegberechner
                         End If
                     Next
                 End If
-                space &= vbCrLf & vbCrLf & "Der zweite Angriff fördert folgende Möglichkeiten: " & vbCrLf & Str
+                berichtText &= vbCrLf & vbCrLf & "Der zweite Angriff fördert folgende Möglichkeiten: " & vbCrLf & Str
                 Str = ""
             End If
             If chb3.Checked Then
@@ -522,7 +522,7 @@ Public Class wegberechner
                         End If
                     Next
                 End If
-                space &= vbCrLf & vbCrLf & "Der dritte Angriff fördert folgende Möglichkeiten: " & Str
+                berichtText &= vbCrLf & vbCrLf & "Der dritte Angriff fördert folgende Möglichkeiten: " & Str
                 Str = ""
             End If
             If chb4.Checked Then
@@ -558,7 +558,7 @@ Public Class wegberechner
                         End If
                     Next
                 End If
-                space &= vbCrLf & vbCrLf & "Der vierte Angriff fördert folgende Möglichkeiten: " & Str
+                berichtText &= vbCrLf & vbCrLf & "Der vierte Angriff fördert folgende Möglichkeiten: " & Str
                 Str = ""
             End If
             ' The first attack is required. The later ones only narrow its candidates.
@@ -614,9 +614,9 @@ Public Class wegberechner
                 Next
                 If Not e20 = 0 Then Erg = e20
             End If
-            space &= vbCrLf & vbCrLf & "Auswertung:"
-            space = space & vbCrLf & vbCrLf & "vermutlich ist es ein Turnierplatz lv " & Erg & vbCrLf
-            space &= vbCrLf & "Wenn kein Turnierplatz mit Sicherheit angegeben werden konnte, stammen die Truppen vermutlich nicht aus dem selben Dorf oder der angreifer hatte ein Speed-artefakt"
+            berichtText &= vbCrLf & vbCrLf & "Auswertung:"
+            berichtText = berichtText & vbCrLf & vbCrLf & "vermutlich ist es ein Turnierplatz lv " & Erg & vbCrLf
+            berichtText &= vbCrLf & "Wenn kein Turnierplatz mit Sicherheit angegeben werden konnte, stammen die Truppen vermutlich nicht aus dem selben Dorf oder der angreifer hatte ein Speed-artefakt"
         Catch ex As Exception
             MsgBox(ex.ToString)
         Finally

@@ -24,7 +24,7 @@ Module Helfer
                 Next
                 Environment.CurrentDirectory = ordner
                 Meldungen.Clear() : Berichte.Clear() : Schritte.Clear() : Unbeantwortet.Clear()
-                ttt = 0 : dat = Nothing : doorf = Nothing : geändert = Nothing : space = Nothing
+                eintragsanzahl = 0 : dat = Nothing : dörfer = Nothing : geändert = Nothing : berichtText = Nothing
                 Dim fehler As String = Nothing
                 Try
                     test.Invoke(Nothing, Nothing)

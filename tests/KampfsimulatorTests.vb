@@ -29,7 +29,7 @@ Module KampfsimulatorTests
         Dim ks As Kampfsimulator = Öffne()
         Dim boxen() As ComboBox = {ks.ComboBox1, ks.ComboBox2, ks.ComboBox3, ks.ComboBox4}
         Dim erstes() As Integer = {1, 11, 30, 43}
-        Dim völker()() As Truppenn = {römer, germane, gallier}
+        Dim völker()() As Truppe = {römer, germane, gallier}
         For p As Integer = 0 To 3
             For volk As Integer = 0 To 2
                 boxen(p).SelectedIndex = volk

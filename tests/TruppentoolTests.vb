@@ -76,7 +76,7 @@ Module TruppentoolTests
     ''' </summary>
     Public Sub Laden_zeigt_nur_die_eigene_Allianz()
         ZweiEinträge().Close()
-        ttt = 0
+        eintragsanzahl = 0
         Dim t As Truppentool = Öffne()
         Gleich("Asterix", Laden(t, "gallien"))
         Enthält(t.ListBox2.Items(0), "100 Phalanx, 20 Schwertkämpfer, 0 Späher")
@@ -127,7 +127,7 @@ Module TruppentoolTests
                         e.Button1.PerformClick()
                     End Sub, Meldung("Yes"), Eingabe("imperium"))
         t.Close()
-        ttt = 0
+        eintragsanzahl = 0
         t = Öffne()
         Laden(t, "gallien")
         Enthält(t.ListBox2.Items(0), "7 Phalanx, 0 Schwertkämpfer")
@@ -194,7 +194,7 @@ Module TruppentoolTests
         End Try
         Gleich(4, IO.File.ReadAllLines("TRP.car").Length)
         t.Close()
-        ttt = 0
+        eintragsanzahl = 0
         t = Öffne()
         Gleich("Asterix|Majestix|Troubadix", Laden(t, "gallien"))
         Enthält(t.ListBox2.Items(2), "3 Phalanx")
