@@ -173,26 +173,26 @@ Partial Public Class Kampfsimulator
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim Späher As Integer
-        Dim caballero As Integer
+        Dim erwartet As Integer
         ' Val reads only a leading number, so text or a cancelled box (empty string) becomes 0,
         ' and a fraction is rounded when stored in the Integer. With 0 sent and a non-negative
         ' expected count, the check below is false, so the division there never sees 0 sent.
         Späher = Val(InputBox("Wieviele Späher wollen Sie verschicken?", "Späherkampf", "0"))
-        caballero = Val(InputBox("Wieviele Späher erwarten Sie im feindlichen Dorf?", "Späherkampf", "0"))
+        erwartet = Val(InputBox("Wieviele Späher erwarten Sie im feindlichen Dorf?", "Späherkampf", "0"))
         Dim bericht As bericht
         ' Each sent scout counts 35 and each expected scout counts 20. Scouts come back only when
         ' the sent total is strictly larger, so equal totals fall to the total-loss branch below.
-        If Späher * 35 > caballero * 20 Then
+        If Späher * 35 > erwartet * 20 Then
             ' Losses grow with the defence-to-attack ratio raised to 3/2. Example: 10 sent against
             ' 10 expected gives 200 / 350 = 0.571, raised to 1.5 is 0.432, times 10 rounds to 4
             ' lost and 6 back. Math.Round sends an exact half to the even neighbour.
-            Dim x As Integer = Math.Round(Math.Pow((caballero * 20) / (Späher * 35), 3 / 2) * Späher)
+            Dim x As Integer = Math.Round(Math.Pow((erwartet * 20) / (Späher * 35), 3 / 2) * Späher)
             ' berichtText holds the complete report text before bericht is created and shown modally
             ' at the end.
             berichtText = "Sie verlieren " & x & " Späher."
 
             If x < Späher Then
-                berichtText = berichtText & vbCrLf & "Aber einige kehren zurück!" & vbCrLf & "Von den " & Späher & " geschickten kehren " & Späher - Val(x) & " zurück."
+                berichtText = berichtText & vbCrLf & "Aber einige kehren zurück!" & vbCrLf & "Von den " & Späher & " geschickten kehren " & Späher - x & " zurück."
             End If
             ' The ratio is below 1 in this branch, so x can equal the number sent only when
             ' rounding lifts a near-total loss up to it.
@@ -205,7 +205,7 @@ Partial Public Class Kampfsimulator
         ' The +1 keeps the result strictly above the break-even point of the check above. Example:
         ' 10 expected gives 200 / 35 + 1 = 6.71, rounded to 7, and 7 * 35 = 245 exceeds 200. With
         ' 0 expected it reports 1.
-        berichtText = berichtText & vbCrLf & vbCrLf & "Sie wären mit minimal " & Math.Round(caballero * 20 / 35 + 1) & " Spähern ausgekommen!"
+        berichtText = berichtText & vbCrLf & vbCrLf & "Sie wären mit minimal " & Math.Round(erwartet * 20 / 35 + 1) & " Spähern ausgekommen!"
         bericht = New bericht
         bericht.ShowDialog()
     End Sub
@@ -346,7 +346,7 @@ Partial Public Class Kampfsimulator
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim some As New Katta
-        some.ShowDialog()
+        Dim fenster As New Katta
+        fenster.ShowDialog()
     End Sub
 End Class
