@@ -20,59 +20,59 @@ Public Class Katta
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim kattas As Integer
-        Dim wsv As Short
-        Dim wsa As Short
-        Dim wsw As Short
-        Dim bez As String
-        Dim prob As Double
-        Dim gebz As Short
-        Dim gebz2 As Short
+        Dim katapulte As Integer
+        Dim einwohnerVerteidiger As Short
+        Dim einwohnerAngreifer As Short
+        Dim waffenstufe As Short
+        Dim meldung As String
+        Dim faktor As Double
+        Dim stufe As Short
+        Dim zerstörbar As Short
 
-        kattas = Convert.ToInt32(NUk.Value)
-        wsv = Convert.ToInt16(NUV.Value)
-        wsa = Convert.ToInt16(NUA.Value)
+        katapulte = Convert.ToInt32(NUk.Value)
+        einwohnerVerteidiger = Convert.ToInt16(NUV.Value)
+        einwohnerAngreifer = Convert.ToInt16(NUA.Value)
         ' Order matters: each later check overrides the ones before it.
-        If wsa <> 0 And wsv <> 0 Then
+        If einwohnerAngreifer <> 0 And einwohnerVerteidiger <> 0 Then
             ' If the defender has 200 and the attacker 100, the factor is 2^-0.3, about 0.81.
-            prob = (wsv / wsa) ^ (-0.3)
+            faktor = (einwohnerVerteidiger / einwohnerAngreifer) ^ (-0.3)
         End If
-        If wsa = 0 Then
-            prob = 1
+        If einwohnerAngreifer = 0 Then
+            faktor = 1
         End If
-        If wsv = 0 Then
-            prob = 2
+        If einwohnerVerteidiger = 0 Then
+            faktor = 2
         End If
         ' This runs last, so equal populations, including both zero, always give 1.
-        If wsa = wsv Then
-            prob = 1
+        If einwohnerAngreifer = einwohnerVerteidiger Then
+            faktor = 1
         End If
 
-        Dim katz As Integer
-        gebz = Convert.ToInt16(NUZ.Value)
-        wsw = Convert.ToInt16(NUw.Value)
+        Dim benötigt As Integer
+        stufe = Convert.ToInt16(NUZ.Value)
+        waffenstufe = Convert.ToInt16(NUw.Value)
         ' The check runs before any label changes. With zero catapults the square root below would
         ' be taken of -0.75.
-        If kattas = 0 Or gebz = 0 Then
+        If katapulte = 0 Or stufe = 0 Then
             MsgBox("Sie müssen mindestens Ziel und geschickte Kattapulte eingeben!")
             Exit Sub
         End If
         ' Level 10, weapon 0, factor 1: 111 / 8 = 13.875, rounded up to 14.
-        katz = Math.Ceiling(prob * ((gebz ^ 2 + gebz + 1) / (1.0205 ^ wsw * 8)))
+        benötigt = Math.Ceiling(faktor * ((stufe ^ 2 + stufe + 1) / (1.0205 ^ waffenstufe * 8)))
         ' This inverts the line above: 14 catapults give floor(-0.5 + sqrt(111.25)) = 10.
-        gebz2 = Math.Floor(-0.5 + Math.Sqrt(-0.75 + 8 * 1.0205 ^ wsw * (kattas / prob)))
+        zerstörbar = Math.Floor(-0.5 + Math.Sqrt(-0.75 + 8 * 1.0205 ^ waffenstufe * (katapulte / faktor)))
 
-        If kattas >= katz Then
+        If katapulte >= benötigt Then
             Label7.Text = "Sie zerstören das feindliche Gebäude!"
         Else
             Label7.Text = "Sie beschädigen das Gebäude nur zum Teil!"
         End If
 
-        bez = bez & vbNewLine
-        bez = bez & "Diese " & kattas & " Katapulte reichen aus, um ein Gebäude Stufe " & gebz2 & " zu zerstören."
-        bez = bez & vbNewLine
-        bez = bez & "Um das angegebene Gebäude Stufe " & gebz & " zu zerstören, würden ca. " & katz & " Katapulte benötigt."
+        meldung = meldung & vbNewLine
+        meldung = meldung & "Diese " & katapulte & " Katapulte reichen aus, um ein Gebäude Stufe " & zerstörbar & " zu zerstören."
+        meldung = meldung & vbNewLine
+        meldung = meldung & "Um das angegebene Gebäude Stufe " & stufe & " zu zerstören, würden ca. " & benötigt & " Katapulte benötigt."
 
-        Label6.Text = bez
+        Label6.Text = meldung
     End Sub
 End Class
