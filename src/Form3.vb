@@ -67,10 +67,9 @@ Public Class Form3
     ''' upgrade (RadioButton2), and then opens bericht modally.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim prod As Double
-        Dim probeh As Long
-        Dim i_h1 As String
-        Dim i_h2 As String
+        Dim minuten As Long
+        Dim fehlt As String
+        Dim übrig As String
         '##################################################
         If RadioButton1.Checked Then
             Try
@@ -120,7 +119,7 @@ Public Class Form3
                 'die resourcenproduktion wird in der dauer ausgedrückt, die sie brauchen um die anderen 2 resourcen zu produzieren, somit sieht man, welche ressource ohne handler gebraucht wird und wie lang die anderen indessen produzieren (471/480/12 stunden)
                 'da resourcen also verglichen werden, muss der überschuss der ressource in stunden ausgedrückt werden, um die produktion über die "zeit" zu bekommen
 
-                prod = -i_holz / dörfer(ComboBox2.SelectedIndex).prodh
+                Dim prodh As Double = -i_holz / dörfer(ComboBox2.SelectedIndex).prodh
                 Dim profl As Double = -i_lehm / dörfer(ComboBox2.SelectedIndex).profl
                 Dim prode As Double = -i_eisen / dörfer(ComboBox2.SelectedIndex).prode
                 Dim prodg As Double = -i_getr / dörfer(ComboBox2.SelectedIndex).prodg
@@ -128,95 +127,95 @@ Public Class Form3
                 Dim max As Double
                 ' max ends up as the hours of the slowest resource, the time until everything is
                 ' covered without trading. On ties a later matching test overrides an earlier one.
-                If prod >= profl And prod >= prode And prod >= prodg Then
-                    max = prod
+                If prodh >= profl And prodh >= prode And prodh >= prodg Then
+                    max = prodh
                 End If
-                If profl >= prod And profl >= prode And profl >= prodg Then
+                If profl >= prodh And profl >= prode And profl >= prodg Then
                     max = profl
                 End If
-                If prode >= profl And prod <= prode And prode >= prodg Then
+                If prode >= profl And prodh <= prode And prode >= prodg Then
                     max = prode
                 End If
-                If prodg >= profl And prodg >= prode And prod <= prodg Then
+                If prodg >= profl And prodg >= prode And prodh <= prodg Then
                     max = prodg
                 End If
 
                 Dim min As Double
                 ' min is the smallest of the positive hours, so it is the time until the first
                 ' missing resource is covered. If no resource is missing, min stays 0.
-                If (prod <= profl Or profl <= 0) And (prod <= prode Or prode <= 0) And (prod <= prodg Or prodg <= 0) And prod > 0 Then
-                    min = prod
+                If (prodh <= profl Or profl <= 0) And (prodh <= prode Or prode <= 0) And (prodh <= prodg Or prodg <= 0) And prodh > 0 Then
+                    min = prodh
                 End If
-                If (profl <= prod Or prod <= 0) And (profl <= prode Or prode <= 0) And (profl <= prodg Or prodg <= 0) And profl > 0 Then
+                If (profl <= prodh Or prodh <= 0) And (profl <= prode Or prode <= 0) And (profl <= prodg Or prodg <= 0) And profl > 0 Then
                     min = profl
                 End If
-                If (prode <= profl Or profl <= 0) And (prode <= prod Or prod <= 0) And (prode <= prodg Or prodg <= 0) And prode > 0 Then
+                If (prode <= profl Or profl <= 0) And (prode <= prodh Or prodh <= 0) And (prode <= prodg Or prodg <= 0) And prode > 0 Then
                     min = prode
                 End If
-                If (prodg <= profl Or profl <= 0) And (prodg <= prode Or prode <= 0) And (prod >= prodg Or prod <= 0) And prodg > 0 Then
+                If (prodg <= profl Or profl <= 0) And (prodg <= prode Or prode <= 0) And (prodh >= prodg Or prodh <= 0) And prodg > 0 Then
                     min = prodg
                 End If
 
-                Dim mx As Integer
-                Dim proberest As Integer
+                Dim stunden As Integer
+                Dim sekunden As Integer
                 ' Splits decimal hours into hours, minutes and seconds; e.g. 5.755 h gives 5, 45
                 ' and 18, shown as "5:45:18" without zero padding.
-                mx = Math.Floor(max)
+                stunden = Math.Floor(max)
                 If Not max Mod 1 = 0 Then
-                    probeh = Math.Floor((max - mx) * 60)
-                    If Not (max - mx) * 60 Mod 1 = 0 Then proberest = Math.Round(((max - mx) * 60 - probeh) * 60)
+                    minuten = Math.Floor((max - stunden) * 60)
+                    If Not (max - stunden) * 60 Mod 1 = 0 Then sekunden = Math.Round(((max - stunden) * 60 - minuten) * 60)
 
                 End If
 
                 '##################################################################################
 
-                Dim mn As Int16
+                Dim minStunden As Int16
                 ' Int16 holds at most 32767, so a min beyond that raises OverflowException on
                 ' conversion.
-                Dim proberesteh As Int16
-                Dim proberestem As Int16
-                mn = Math.Floor(min)
+                Dim minMinuten As Int16
+                Dim minSekunden As Int16
+                minStunden = Math.Floor(min)
                 If Not min Mod 1 = 0 Then
-                    proberesteh = Math.Floor((min - mn) * 60)
-                    If Not (min - mn) * 60 Mod 1 = 0 Then proberestem = Math.Round(((min - mn) * 60 - proberesteh) * 60)
+                    minMinuten = Math.Floor((min - minStunden) * 60)
+                    If Not (min - minStunden) * 60 Mod 1 = 0 Then minSekunden = Math.Round(((min - minStunden) * 60 - minMinuten) * 60)
                 End If
 
                 '############
 
                 If i_holz < 0 Then
-                    ' i_h1 lists what is still lacking, i_h2 the surplus that could be sent; a
-                    ' balance of exactly zero lands in i_h2. Both start as Nothing, which
+                    ' fehlt lists what is still lacking, übrig the surplus that could be sent; a
+                    ' balance of exactly zero lands in übrig. Both start as Nothing, which
                     ' concatenates as an empty string.
-                    i_h1 &= -i_holz & " Holz "
+                    fehlt &= -i_holz & " Holz "
                 Else
-                    i_h2 &= i_holz & " Holz "
+                    übrig &= i_holz & " Holz "
                 End If
                 If i_lehm < 0 Then
-                    i_h1 &= -i_lehm & " Lehm "
+                    fehlt &= -i_lehm & " Lehm "
                 Else
-                    i_h2 &= i_lehm & " Lehm "
+                    übrig &= i_lehm & " Lehm "
                 End If
                 If i_eisen < 0 Then
-                    i_h1 &= -i_eisen & " Eisen "
+                    fehlt &= -i_eisen & " Eisen "
                 Else
-                    i_h2 &= i_eisen & " Eisen "
+                    übrig &= i_eisen & " Eisen "
                 End If
                 If i_getr < 0 Then
-                    i_h1 &= -i_getr & " Getreide "
+                    fehlt &= -i_getr & " Getreide "
                 Else
-                    i_h2 &= i_getr & " Getreide "
+                    übrig &= i_getr & " Getreide "
                 End If
 
-                Dim zeit As String = mx & ":" & probeh & ":" & proberest
+                Dim zeit As String = stunden & ":" & minuten & ":" & sekunden
 
-                Dim zeitm As String = mn & ":" & proberesteh & ":" & proberestem
+                Dim zeitm As String = minStunden & ":" & minMinuten & ":" & minSekunden
 
                 berichtText &= ControlChars.NewLine & ControlChars.NewLine 'berichtText-trenner
                 berichtText &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & Math.Floor(max / 24) & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
 
                 berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
-                berichtText &= "Also nochmal: sie brauchen " & ControlChars.CrLf & i_h1 & ControlChars.CrLf & "Und können dafür " & i_h2 & " verschicken."
+                berichtText &= "Also nochmal: sie brauchen " & ControlChars.CrLf & fehlt & ControlChars.CrLf & "Und können dafür " & übrig & " verschicken."
 
                 berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
@@ -229,45 +228,45 @@ Public Class Form3
                 ' time plus the current balance. E.g. midpoint 4 h, 100 wood per hour and a
                 ' balance of −500 give −100, so 100 wood is to be bought. Assigning to Integer
                 ' rounds halves to even.
-                Dim e1 As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prodh + i_holz
-                Dim e2 As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).profl + i_lehm
-                Dim e3 As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prode + i_eisen 'erwartete resse 
-                Dim e4 As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prodg + i_getr
+                Dim erwartetHolz As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prodh + i_holz
+                Dim erwartetLehm As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).profl + i_lehm
+                Dim erwartetEisen As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prode + i_eisen 'erwartete resse 
+                Dim erwartetGetreide As Integer = (max + min) / 2 * dörfer(ComboBox2.SelectedIndex).prodg + i_getr
 
 
                 ' Both lists are reused for the market advice, so they are emptied first.
-                i_h1 = "" : i_h2 = "" 'infodings
+                fehlt = "" : übrig = "" 'infodings
 
-                If e1 >= 0 Then
-                    i_h2 &= e1 & " Holz "
+                If erwartetHolz >= 0 Then
+                    übrig &= erwartetHolz & " Holz "
                 Else
-                    i_h1 &= -e1 & " Holz "
+                    fehlt &= -erwartetHolz & " Holz "
                 End If
 
-                If e2 >= 0 Then
-                    i_h2 &= e2 & " Lehm "
+                If erwartetLehm >= 0 Then
+                    übrig &= erwartetLehm & " Lehm "
                 Else
-                    i_h1 &= -e2 & " Lehm "
+                    fehlt &= -erwartetLehm & " Lehm "
                 End If
 
-                If e3 >= 0 Then
-                    i_h2 &= e3 & " Eisen "
+                If erwartetEisen >= 0 Then
+                    übrig &= erwartetEisen & " Eisen "
                 Else
-                    i_h1 &= -e3 & " Eisen "
+                    fehlt &= -erwartetEisen & " Eisen "
                 End If
 
-                If e4 >= 0 Then
-                    i_h2 &= e4 & " Getreide "
+                If erwartetGetreide >= 0 Then
+                    übrig &= erwartetGetreide & " Getreide "
                 Else
-                    i_h1 &= -e4 & " Getreide "
+                    fehlt &= -erwartetGetreide & " Getreide "
                 End If
 
-                berichtText &= "Ich würde " & i_h1 & " kaufen während ich " & i_h2 & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
+                berichtText &= "Ich würde " & fehlt & " kaufen während ich " & übrig & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
 
                 Dim b As New bericht
                 b.ShowDialog()
 
-            Catch exx As OverflowException
+            Catch ex As OverflowException
                 MsgBox("Es scheint, als ob das Programm an seine Grenzen stößt^^ bitte keine 100000 Senatoren bauen oder so etwas...")
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -374,56 +373,56 @@ Public Class Form3
 
                 '##############3
 
-                Dim mx As Int64
-                Dim proberest As Long
-                mx = Math.Floor(max)
+                Dim stunden As Int64
+                Dim sekunden As Long
+                stunden = Math.Floor(max)
                 If Not max Mod 1 = 0 Then
-                    probeh = Math.Floor((max - mx) * 60)
-                    If Not (max - mx) * 60 Mod 1 = 0 Then proberest = Math.Round(((max - mx) * 60 - probeh) * 60)
+                    minuten = Math.Floor((max - stunden) * 60)
+                    If Not (max - stunden) * 60 Mod 1 = 0 Then sekunden = Math.Round(((max - stunden) * 60 - minuten) * 60)
                 End If
 
-                Dim mn As Int16
-                Dim proberesteh As Int16
-                Dim proberestem As Int16
-                mn = Math.Floor(min)
+                Dim minStunden As Int16
+                Dim minMinuten As Int16
+                Dim minSekunden As Int16
+                minStunden = Math.Floor(min)
                 If Not min Mod 1 = 0 Then
-                    proberesteh = Math.Floor((min - mn) * 60)
-                    If Not (min - mn) * 60 Mod 1 = 0 Then proberestem = Math.Round(((min - mn) * 60 - proberesteh) * 60)
+                    minMinuten = Math.Floor((min - minStunden) * 60)
+                    If Not (min - minStunden) * 60 Mod 1 = 0 Then minSekunden = Math.Round(((min - minStunden) * 60 - minMinuten) * 60)
                 End If
 
                 '############
 
                 If i_holz < 0 Then
-                    i_h1 &= -i_holz & " Holz "
+                    fehlt &= -i_holz & " Holz "
                 Else
-                    i_h2 &= i_holz & " Holz "
+                    übrig &= i_holz & " Holz "
                 End If
                 If i_lehm < 0 Then
-                    i_h1 &= -i_lehm & " Lehm "
+                    fehlt &= -i_lehm & " Lehm "
                 Else
-                    i_h2 &= i_lehm & " Lehm "
+                    übrig &= i_lehm & " Lehm "
                 End If
                 If i_eisen < 0 Then
-                    i_h1 &= -i_eisen & " Eisen "
+                    fehlt &= -i_eisen & " Eisen "
                 Else
-                    i_h2 &= i_eisen & " Eisen "
+                    übrig &= i_eisen & " Eisen "
                 End If
                 If i_getr < 0 Then
-                    i_h1 &= -i_getr & " Getreide "
+                    fehlt &= -i_getr & " Getreide "
                 Else
-                    i_h2 &= i_getr & " Getreide "
+                    übrig &= i_getr & " Getreide "
                 End If
 
-                Dim zeit As String = mx & ":" & probeh & ":" & proberest
+                Dim zeit As String = stunden & ":" & minuten & ":" & sekunden
 
-                Dim zeitm As String = mn & ":" & proberesteh & ":" & proberestem
+                Dim zeitm As String = minStunden & ":" & minMinuten & ":" & minSekunden
 
                 berichtText &= ControlChars.NewLine & ControlChars.NewLine 'berichtText-trenner
                 berichtText &= "Insgesamt würden Sie ohne Händler " & max & " Stunden brauchen, was als " & zeit & " schöner aussieht..." & ControlChars.CrLf & "( " & Math.Floor(max / 24) & " Tage und " & Math.Round(max Mod 24, 2) & " Stunden)"
 
                 berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
-                berichtText &= "Also nochmal: sie brauchen " & ControlChars.CrLf & i_h1 & ControlChars.CrLf & "Und können dafür " & i_h2 & " verschicken."
+                berichtText &= "Also nochmal: sie brauchen " & ControlChars.CrLf & fehlt & ControlChars.CrLf & "Und können dafür " & übrig & " verschicken."
 
                 berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
@@ -432,51 +431,51 @@ Public Class Form3
 
                 berichtText &= ControlChars.NewLine & ControlChars.NewLine '###spacetrenner
 
-                Dim e1 As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prodh + i_holz)
-                Dim e2 As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).profl + i_lehm)
-                Dim e3 As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prode + i_eisen) 'erwartete resse
-                Dim e4 As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prodg + i_getr)
+                Dim erwartetHolz As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prodh + i_holz)
+                Dim erwartetLehm As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).profl + i_lehm)
+                Dim erwartetEisen As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prode + i_eisen) 'erwartete resse
+                Dim erwartetGetreide As Integer = ((max + min) / 2 * dörfer(ComboBox4.SelectedIndex).prodg + i_getr)
 
 
                 ' Market amounts are rounded to multiples of 5 here, like the building costs; the
                 ' troop branch leaves them unrounded.
-                e1 = Math.Round(e1 / 5) * 5
-                e2 = Math.Round(e2 / 5) * 5
-                e3 = Math.Round(e3 / 5) * 5
-                e4 = Math.Round(e4 / 5) * 5
+                erwartetHolz = Math.Round(erwartetHolz / 5) * 5
+                erwartetLehm = Math.Round(erwartetLehm / 5) * 5
+                erwartetEisen = Math.Round(erwartetEisen / 5) * 5
+                erwartetGetreide = Math.Round(erwartetGetreide / 5) * 5
 
-                i_h1 = "" : i_h2 = "" 'infodings
+                fehlt = "" : übrig = "" 'infodings
 
-                If e1 >= 0 Then
-                    i_h2 &= e1 & " Holz "
+                If erwartetHolz >= 0 Then
+                    übrig &= erwartetHolz & " Holz "
                 Else
-                    i_h1 &= -e1 & " Holz "
+                    fehlt &= -erwartetHolz & " Holz "
                 End If
 
-                If e2 >= 0 Then
-                    i_h2 &= e2 & " Lehm "
+                If erwartetLehm >= 0 Then
+                    übrig &= erwartetLehm & " Lehm "
                 Else
-                    i_h1 &= -e2 & " Lehm "
+                    fehlt &= -erwartetLehm & " Lehm "
                 End If
 
-                If e3 >= 0 Then
-                    i_h2 &= e3 & " Eisen "
+                If erwartetEisen >= 0 Then
+                    übrig &= erwartetEisen & " Eisen "
                 Else
-                    i_h1 &= -e3 & " Eisen "
+                    fehlt &= -erwartetEisen & " Eisen "
                 End If
 
-                If e4 >= 0 Then
-                    i_h2 &= e4 & " Getreide "
+                If erwartetGetreide >= 0 Then
+                    übrig &= erwartetGetreide & " Getreide "
                 Else
-                    i_h1 &= -e4 & " Getreide "
+                    fehlt &= -erwartetGetreide & " Getreide "
                 End If
 
-                berichtText &= "Ich würde " & i_h1 & " kaufen während ich " & i_h2 & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
+                berichtText &= "Ich würde " & fehlt & " kaufen während ich " & übrig & " anzubieten hätte. so wäre ich in " & Math.Round(((max + min) / 2), 2) & " Stunden (in " & Math.Floor(((max + min) / 2) / 24) & " Tagen und " & Math.Round(((max + min) / 2) Mod 24, 2) & " Stunden) fertig^^" & ControlChars.CrLf & "(eventuell bei Freunden oder Ally-kollegen nachfragen, wenn nicht genügend Rohstoffe verschikt werden können)"
 
                 Dim b As New bericht
                 b.ShowDialog()
 
-            Catch exx As OverflowException
+            Catch ex As OverflowException
                 MsgBox("Es scheint, als ob das Programm an seine Grenzen stößt^^ bitte keine 100000 Senatoren bauen oder so etwas...")
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -492,16 +491,16 @@ Public Class Form3
         ' and the lists keep their previous content; the buildings are still read.
         If IO.File.Exists("Dorf.car") = True And IO.File.Exists("edit.car") Then
             Dim file As Int16 = FreeFile()
-            Dim temp As String
-            temp = "edit.car"
-            FileOpen(file, temp, OpenMode.Input)
+            Dim datei As String
+            datei = "edit.car"
+            FileOpen(file, datei, OpenMode.Input)
             zähler = LineInput(file)
             FileClose(file)
             'ende
             'dörfer neu laden....
-            temp = "Dorf.car"
+            datei = "Dorf.car"
             file = FreeFile()
-            FileOpen(file, temp, OpenMode.Random)
+            FileOpen(file, datei, OpenMode.Random)
             ' Random-access record numbers start at 1, so record i + 1 goes into dörfer(i). ReDim
             ' Preserve grows the array one slot per record; with a count of 0 dörfer is left as it
             ' was.
@@ -527,9 +526,9 @@ Public Class Form3
 
         If IO.File.Exists("Gebäude.car") = True Then 'ab hier gebäude.car
             Dim file As Int16 = FreeFile() 'ab hier gebäude.car
-            Dim temp As String = "Gebäude.car"
+            Dim datei As String = "Gebäude.car"
 
-            FileOpen(file, temp, OpenMode.Random)
+            FileOpen(file, datei, OpenMode.Random)
             ' Records 1 to 41 fill Gebäude(0) to Gebäude(40). Empty names are skipped in the list,
             ' so ComboBox3's index equals the Gebäude index only while the empty entries trail the
             ' used ones.
@@ -583,17 +582,17 @@ Public Class Form3
         If IO.File.Exists("Dorf.car") = True Then
             If Not IO.File.Exists("edit.car") Then Exit Sub
             Dim file As Int16 = FreeFile()
-            Dim temp As String
-            temp = "edit.car"
+            Dim datei As String
+            datei = "edit.car"
 
-            FileOpen(file, temp, OpenMode.Input)
+            FileOpen(file, datei, OpenMode.Input)
             zähler = LineInput(file)
             FileClose(file)
             'ende
             'dörfer neu laden....
-            temp = "Dorf.car"
+            datei = "Dorf.car"
             file = FreeFile()
-            FileOpen(file, temp, OpenMode.Random)
+            FileOpen(file, datei, OpenMode.Random)
             For i As Int16 = 0 To zähler - 1
                 ReDim Preserve dörfer(i)
                 FileGet(file, dörfer(i), i + 1)
