@@ -38,7 +38,7 @@ Public Class truppedit
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'speichern, bzw. abändern 
-        Dim i, i1 As Short
+        Dim i, andere As Short
         If eintragsanzahl = 0 Then MsgBox("keine Datenbank vorhanden!") : Exit Sub
         For i = 0 To eintragsanzahl - 1
             If TextBox1.Text = "" Then MsgBox("Sie haben keinen Namen angegeben!") : Exit Sub
@@ -46,8 +46,8 @@ Public Class truppedit
             If TextBox3.Text = "" Then MsgBox("Sie haben kein Ally-Passwort angegeben!") : Exit Sub
 
             If dat(i)(1) = TextBox1.Text Then 'ist schon gespeichert. Dessen Daten werden überschrieben
-                Dim akt = MsgBox("Wollen Sie die alten Daten dieses Spielers Überschreiben?", MsgBoxStyle.YesNo)
-                If akt = 6 Then
+                Dim überschreiben = MsgBox("Wollen Sie die alten Daten dieses Spielers Überschreiben?", MsgBoxStyle.YesNo)
+                If überschreiben = MsgBoxResult.Yes Then
                     Dim ppw As String = InputBox("Geben Sie das pers. Passwort an, welches vor den Änderungen wirksam war!")
                     If ppw = dat(i)(15) Then
 
@@ -72,12 +72,12 @@ Public Class truppedit
                         Dim nr As Short = FreeFile()
                         Dim datei = "TRP.car"
                         'alles übertragen:
-                        Dim stri As String
+                        Dim inhalt As String
                         'in die Datei schreiben
                         'den string vorher verschlüsseln
                         Dim ii As Short
                         For ii = 0 To eintragsanzahl - 1
-                            stri = stri & verschlüssler2(dat(ii)(0)) & "|" _
+                            inhalt = inhalt & verschlüssler2(dat(ii)(0)) & "|" _
                             & verschlüssler2(dat(ii)(1)) & "|" _
                             & verschlüssler2(dat(ii)(2)) & "|" _
                             & verschlüssler2(dat(ii)(3)) & "|" _
@@ -92,12 +92,12 @@ Public Class truppedit
                             & verschlüssler(5, dat(ii)(12)) & "|" _
                             & verschlüssler(4, dat(ii)(13)) & "|" _
                             & verschlüssler2(dat(ii)(14)) & "|" _
-                            & verschlüssler2(dat(ii)(15)) & Chr(10)
+                            & verschlüssler2(dat(ii)(15)) & vbLf
                         Next
-                        stri = stri.TrimEnd(Chr(10))
+                        inhalt = inhalt.TrimEnd(vbLf)
 
                         FileOpen(nr, datei, OpenMode.Output)
-                        Print(nr, stri)
+                        Print(nr, inhalt)
                         FileClose(nr)
                         nr = FreeFile()
                         datei = "han"
@@ -109,44 +109,39 @@ Public Class truppedit
                     End If
                 End If
             Else
-                i1 = i1 + 1
+                andere = andere + 1
             End If
-            If i1 = eintragsanzahl Then MsgBox("Spieler existiert nicht! bitte legen sie ihn neu an!") : Exit Sub
+            If andere = eintragsanzahl Then MsgBox("Spieler existiert nicht! bitte legen sie ihn neu an!") : Exit Sub
         Next
         Me.Close()
 
     End Sub
-    Function verschlüssler(ByVal verschl As Short, ByVal zahl As String)
-        Dim chrr(26) As Char
+    Function verschlüssler(ByVal basis As Short, ByVal zahl As String)
         Dim dez As Integer
-        Dim neu As String
-        Dim haupt As Short
-        Dim i As Short
-        For i = 0 To 25
-            chrr(i) = Chr(65 + i)
-        Next
+        Dim ergebnis As String
+        Dim rest As Short
         If zahl = "" Then zahl = 0
 
         dez = Int(zahl)
 
         Do Until dez = 0
-            haupt = dez Mod Int(verschl)
+            rest = dez Mod basis
 
-            If haupt < 10 Then neu = haupt & neu
-            If haupt >= 10 Then neu = Chr(haupt + 55) & neu
+            If rest < 10 Then ergebnis = rest & ergebnis
+            If rest >= 10 Then ergebnis = Chr(rest + 55) & ergebnis
 
-            dez = dez \ Int(verschl)
+            dez = dez \ basis
         Loop
-        If neu = "" Then neu = 0
-        If neu = Nothing Then neu = 0
-        Return neu
+        If ergebnis = "" Then ergebnis = 0
+        If ergebnis = Nothing Then ergebnis = 0
+        Return ergebnis
 
     End Function
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         'neu anlegen bzw. 1. eintrag
-        Dim ei As Short
-        Dim i, i1 As Short
+        Dim nr As Short
+        Dim i, andere As Short
         If eintragsanzahl = 0 Then
             MsgBox("keine Datenbank vorhanden!")
         Else
@@ -156,10 +151,10 @@ Public Class truppedit
                 If TextBox3.Text = "" Then MsgBox("Sie haben kein Ally-Passwort angegeben!") : Exit Sub
                 If dat(i)(1) = TextBox1.Text Then MsgBox("Name existiert bereits!") : Exit Sub
 
-                i1 = i1 + 1
-                If i1 = eintragsanzahl Then
-                    Dim bk = MsgBox("Wollen Sie einen neuen Eintrag anlegen?", MsgBoxStyle.YesNo)
-                    If bk = 6 Then
+                andere = andere + 1
+                If andere = eintragsanzahl Then
+                    Dim anlegen = MsgBox("Wollen Sie einen neuen Eintrag anlegen?", MsgBoxStyle.YesNo)
+                    If anlegen = MsgBoxResult.Yes Then
                         i = eintragsanzahl
                         ReDim Preserve dat(i)
                         Dim na1 As Short
@@ -187,15 +182,15 @@ Public Class truppedit
 
                         geändert = dat(i)(1)
                         eintragsanzahl = eintragsanzahl + 1
-                        ei = FreeFile()
-                        Dim at = "TRP.car"
+                        nr = FreeFile()
+                        Dim datei = "TRP.car"
                         'alles übertragen:
-                        Dim strin As String
+                        Dim inhalt As String
                         'in die Datei schreiben
                         'den string vorher verschlüsseln
                         Dim r As Short
                         For r = 0 To eintragsanzahl - 1
-                            strin = strin & verschlüssler2(dat(r)(0)) & "|" _
+                            inhalt = inhalt & verschlüssler2(dat(r)(0)) & "|" _
                             & verschlüssler2(dat(r)(1)) & "|" _
                             & verschlüssler2(dat(r)(2)) & "|" _
                             & verschlüssler2(dat(r)(3)) & "|" _
@@ -210,13 +205,13 @@ Public Class truppedit
                             & verschlüssler(5, dat(r)(12)) & "|" _
                             & verschlüssler(4, dat(r)(13)) & "|" _
                             & verschlüssler2(dat(r)(14)) & "|" _
-                            & verschlüssler2(dat(r)(15)) & Chr(10)
+                            & verschlüssler2(dat(r)(15)) & vbLf
                         Next
-                        strin = strin.TrimEnd(Chr(10))
+                        inhalt = inhalt.TrimEnd(vbLf)
 
-                        FileOpen(ei, at, OpenMode.Output)
-                        Print(ei, strin)
-                        FileClose(ei)
+                        FileOpen(nr, datei, OpenMode.Output)
+                        Print(nr, inhalt)
+                        FileClose(nr)
                     Else
                         MsgBox("falsches Passwort!")
                     End If
@@ -225,11 +220,9 @@ Public Class truppedit
             Me.Close()
             Exit Sub
         End If
-        Dim mx As MsgBoxResult = MsgBox("Wollen sie eine neue erstellen?", MsgBoxStyle.YesNo)
+        Dim erstellen As MsgBoxResult = MsgBox("Wollen sie eine neue erstellen?", MsgBoxStyle.YesNo)
 
-        If mx = 6 Then
-            Dim kju As Short
-            Dim lju As Short
+        If erstellen = MsgBoxResult.Yes Then
             Dim na As Short = 0
             ReDim Preserve dat(na)
             Dim na1 As Short
@@ -257,34 +250,33 @@ Public Class truppedit
 
             geändert = dat(na)(1)
             eintragsanzahl = eintragsanzahl + 1
-            kju = FreeFile()
+            nr = FreeFile()
             Dim datei = "TRP.car"
             'alles übertragen:
-            Dim strin As String
+            Dim inhalt As String
             'in die Datei schreiben
             'den string vorher verschlüsseln
-            lju = 0
-            strin = strin & verschlüssler2(dat(lju)(0)) & "|" _
-            & verschlüssler2(dat(lju)(1)) & "|" _
-            & verschlüssler2(dat(lju)(2)) & "|" _
-            & verschlüssler2(dat(lju)(3)) & "|" _
-            & verschlüssler(13, dat(lju)(4)) & "|" _
-            & verschlüssler(12, dat(lju)(5)) & "|" _
-            & verschlüssler(11, dat(lju)(6)) & "|" _
-            & verschlüssler(10, dat(lju)(7)) & "|" _
-            & verschlüssler(9, dat(lju)(8)) & "|" _
-            & verschlüssler(8, dat(lju)(9)) & "|" _
-            & verschlüssler(7, dat(lju)(10)) & "|" _
-            & verschlüssler(6, dat(lju)(11)) & "|" _
-            & verschlüssler(5, dat(lju)(12)) & "|" _
-            & verschlüssler(4, dat(lju)(13)) & "|" _
-            & verschlüssler2(dat(lju)(14)) & "|" _
-            & verschlüssler2(dat(lju)(15)) & Chr(10)
-            strin = strin.TrimEnd(Chr(10))
+            inhalt = inhalt & verschlüssler2(dat(na)(0)) & "|" _
+            & verschlüssler2(dat(na)(1)) & "|" _
+            & verschlüssler2(dat(na)(2)) & "|" _
+            & verschlüssler2(dat(na)(3)) & "|" _
+            & verschlüssler(13, dat(na)(4)) & "|" _
+            & verschlüssler(12, dat(na)(5)) & "|" _
+            & verschlüssler(11, dat(na)(6)) & "|" _
+            & verschlüssler(10, dat(na)(7)) & "|" _
+            & verschlüssler(9, dat(na)(8)) & "|" _
+            & verschlüssler(8, dat(na)(9)) & "|" _
+            & verschlüssler(7, dat(na)(10)) & "|" _
+            & verschlüssler(6, dat(na)(11)) & "|" _
+            & verschlüssler(5, dat(na)(12)) & "|" _
+            & verschlüssler(4, dat(na)(13)) & "|" _
+            & verschlüssler2(dat(na)(14)) & "|" _
+            & verschlüssler2(dat(na)(15)) & vbLf
+            inhalt = inhalt.TrimEnd(vbLf)
 
-            FileOpen(kju, datei, OpenMode.Output)
-            Print(kju, strin)
-            FileClose(kju)
+            FileOpen(nr, datei, OpenMode.Output)
+            Print(nr, inhalt)
+            FileClose(nr)
 
         End If
     End Sub
@@ -292,7 +284,7 @@ Public Class truppedit
         'laden des truppen-strings
         Dim n As String = InputBox("Wer?")
         Dim ppw As String = InputBox("pers. Passwort?")
-        Dim i, i1 As Short
+        Dim i, andere As Short
         For i = 0 To eintragsanzahl - 1
             If dat(i)(1) = n Then
                 If dat(i)(15) = ppw Then
@@ -318,9 +310,9 @@ Public Class truppedit
                     Exit For
                 End If
             Else
-                i1 = i1 + 1
+                andere = andere + 1
             End If
-            If i1 = eintragsanzahl Then MsgBox("Spieler existiert nicht!")
+            If andere = eintragsanzahl Then MsgBox("Spieler existiert nicht!")
         Next
 
     End Sub
@@ -329,7 +321,7 @@ Public Class truppedit
         Dim n As String = InputBox("Wer?")
         Dim ppw As String = InputBox("pers. Passwort?")
         Dim anz As Short = eintragsanzahl
-        Dim i, i1 As Short
+        Dim i, andere As Short
         For i = 0 To eintragsanzahl - 1
             If dat(i)(1) = n Then
                 If dat(i)(15) = ppw Then
@@ -343,10 +335,10 @@ Public Class truppedit
                     Dim nr As Short = FreeFile()
                     Dim datei = "TRP.car"
                     'alles übertragen:
-                    Dim stri As String = ""
+                    Dim inhalt As String = ""
                     Dim ii As Short
                     For ii = 0 To eintragsanzahl - 1
-                        stri = stri & verschlüssler2(dat(ii)(0)) & "|" _
+                        inhalt = inhalt & verschlüssler2(dat(ii)(0)) & "|" _
                         & verschlüssler2(dat(ii)(1)) & "|" _
                         & verschlüssler2(dat(ii)(2)) & "|" _
                         & verschlüssler2(dat(ii)(3)) & "|" _
@@ -361,12 +353,12 @@ Public Class truppedit
                         & verschlüssler(5, dat(ii)(12)) & "|" _
                         & verschlüssler(4, dat(ii)(13)) & "|" _
                         & verschlüssler2(dat(ii)(14)) & "|" _
-                        & verschlüssler2(dat(ii)(15)) & Chr(10)
+                        & verschlüssler2(dat(ii)(15)) & vbLf
                     Next
-                    stri = stri.TrimEnd(Chr(10))
+                    inhalt = inhalt.TrimEnd(vbLf)
 
                     FileOpen(nr, datei, OpenMode.Output)
-                    Print(nr, stri)
+                    Print(nr, inhalt)
                     FileClose(nr)
 
 
@@ -375,27 +367,27 @@ Public Class truppedit
                     Exit For
                 End If
             Else
-                i1 = i1 + 1
+                andere = andere + 1
             End If
-            If i1 = anz Then MsgBox("Spieler existiert nicht!")
+            If andere = anz Then MsgBox("Spieler existiert nicht!")
         Next
 
     End Sub
 
     Function verschlüssler2(ByVal was As String) As Object
-        Dim stri As String
-        Dim ent As String
+        Dim ergebnis As String
+        Dim anhang As String
         Dim i As Short, i2 As Short
         Dim ch As String
         For i = 0 To Len(was) - 1
             ch = Chr(Asc(was.Substring(i, 1)) + (2 * i) + 2)
             If ch = "|" Then ch = Chr(15)
-            stri = stri & ch
+            ergebnis = ergebnis & ch
         Next
         For i2 = 0 To Now.Second
-            ent = Chr(Int(Rnd() * 96 + 125)) & Chr(Int(Rnd() * 96 + 125))
+            anhang = Chr(Int(Rnd() * 96 + 125)) & Chr(Int(Rnd() * 96 + 125))
         Next
 
-        Return stri & ent
+        Return ergebnis & anhang
     End Function
 End Class
