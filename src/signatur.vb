@@ -18,20 +18,20 @@ Partial Public Class signatur
         ' Values above 10 would make a colour component exceed 255 in the brushes below, which
         ' Color.FromArgb rejects with an exception, so this check must stay ahead of them.
         If Val(txt2.Text) > 10 Or Val(txt3.Text) > 10 Or Val(txt4.Text) > 10 Then
-            MsgBox("mehr als 10 von 10 tagen aktiv?!? Bitte mal nachprüfen...", 0)
+            MsgBox("mehr als 10 von 10 tagen aktiv?!? Bitte mal nachprüfen...", MsgBoxStyle.OkOnly)
             Exit Sub
         End If
         ' txt5 and txt6 are only drawn as text and never turned into a colour, so they need no
         ' upper bound, only this non-negative check.
         If Val(txt2.Text) < 0 Or Val(txt3.Text) < 0 Or Val(txt4.Text) < 0 Or Val(txt5.Text) < 0 Or Val(txt6.Text) < 0 Then
-            MsgBox("Na so schlecht bist du auch nicht... Ein Wert ist negativ!", 0)
+            MsgBox("Na so schlecht bist du auch nicht... Ein Wert ist negativ!", MsgBoxStyle.OkOnly)
             Exit Sub
         End If
 
-        Dim bck As New Bitmap("Stat.JPG") ' Weist "bck" das Hintergrundbild "Stat.JPG" zu
-        Dim gr As Graphics = Graphics.FromImage(bck) ' Bezieht sich mit Graphics auf das Bild (Hintergrund)
+        Dim bild As New Bitmap("Stat.JPG") ' Weist "bild" das Hintergrundbild "Stat.JPG" zu
+        Dim gr As Graphics = Graphics.FromImage(bild) ' Bezieht sich mit Graphics auf das Bild (Hintergrund)
         Dim zahl As Double 'Variable, die im Folgenden als Farb-Berechung dient
-        Dim nome As String ' Variable zum Namen einfügen
+        Dim anzeigename As String ' Variable zum Namen einfügen
 
         Dim dunkel, hell, sehrhell As SolidBrush ' Deklaration der drei Farben für die Aktiv-Rechtecke
 
@@ -48,30 +48,30 @@ Partial Public Class signatur
         zahl = 10 - Int(txt4.Text)
         zahl_inv = 10 - zahl
         sehrhell = New SolidBrush(Color.FromArgb(CInt(zahl * 25.5), 0, CInt(zahl_inv * 25.5)))
-        nome = NAAM
-        nome = txt1.Text
+        anzeigename = nick
+        anzeigename = txt1.Text
         gr.FillRectangle(dunkel, 105, 25, 12, 12) ' Zeichnet die drei Aktiv-Rechtecke
         gr.FillRectangle(hell, 105, 43, 12, 12)
         gr.FillRectangle(sehrhell, 105, 61, 12, 12)
 
-        Dim lennome As Short ' Position für die Zentrierung des Namens
+        Dim namensX As Short ' Position für die Zentrierung des Namens
 
         ' Assumes 9 pixels per character. A 200-pixel-wide background and a 6-character name
         ' give (200 - 54) / 2 = 73. Names wider than the image give a negative x.
-        lennome = (bck.Width - (nome.Length * 9)) / 2 ' Bildbreite minus Namenslänge (9 Pixel pro Zeichen), halbiert
+        namensX = (bild.Width - (anzeigename.Length * 9)) / 2 ' Bildbreite minus Namenslänge (9 Pixel pro Zeichen), halbiert
         If txt1.Text = "" Then
-            nome = NAAM
+            anzeigename = nick
         End If
-        gr.DrawString(nome, New Font("Bitstream Vera Sans Mono", 10, FontStyle.Bold), New SolidBrush(Color.Black), lennome, 3) 'Zeichnet den Namen zentriert in die obere Leiste ein
+        gr.DrawString(anzeigename, New Font("Bitstream Vera Sans Mono", 10, FontStyle.Bold), New SolidBrush(Color.Black), namensX, 3) 'Zeichnet den Namen zentriert in die obere Leiste ein
         gr.DrawString(txt2.Text, New Font("Bitstream Vera Sans Mono", 9), New SolidBrush(Color.Black), 120, 24) 'Zeichnet die Werte der Textboxen ein
         gr.DrawString(txt3.Text, New Font("Bitstream Vera Sans Mono", 9), New SolidBrush(Color.Black), 120, 43)
         gr.DrawString(txt4.Text, New Font("Bitstream Vera Sans Mono", 9), New SolidBrush(Color.Black), 120, 60)
         gr.DrawString(txt5.Text, New Font("Bitstream Vera Sans Mono", 9), New SolidBrush(Color.Black), 120, 77)
         gr.DrawString(txt6.Text, New Font("Bitstream Vera Sans Mono", 9), New SolidBrush(Color.Black), 120, 95)
-        gr.DrawImage(bck, New PointF(0, 0))
+        gr.DrawImage(bild, New PointF(0, 0))
         gr.Dispose()
         If PictureBox1.Image IsNot Nothing Then PictureBox1.Image.Dispose() ' Gibt das vorige Bild und seine Datei frei
-        PictureBox1.Image = bck 'und kopiert es in die Picturebox 1
+        PictureBox1.Image = bild 'und kopiert es in die Picturebox 1
     End Sub
 
     Private Sub txt2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt2.TextChanged
@@ -112,17 +112,17 @@ Partial Public Class signatur
     End Sub
 
     ''' <summary>
-    ''' datei is derived from NAAM, so nothing can be saved before a nick exists.
+    ''' datei is derived from nick, so nothing can be saved before a nick exists.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If NAAM = "" Then ' Wenn der name leer ist (also noch nicht einggeben wurde), dann zeige diese Benachrichtigung
-            MsgBox("bitte geben sie unter -Datei- einen namen ein!", 0)
+        If nick = "" Then ' Wenn der name leer ist (also noch nicht einggeben wurde), dann zeige diese Benachrichtigung
+            MsgBox("bitte geben sie unter -Datei- einen namen ein!", MsgBoxStyle.OkOnly)
         Else
             If PictureBox1.Image Is Nothing Then ' Wenn PictureBox1 nichts zugewiesen ist - bild wird nicht erstellt -> Hinweis
-                MsgBox("Erst müssen sie ein Bild erstellen!", 0)
+                MsgBox("Erst müssen sie ein Bild erstellen!", MsgBoxStyle.OkOnly)
             Else
                 PictureBox1.Image.Save(wohin & "/" & datei, ImageFormat.Jpeg) ' Sonst speichere es
-                MsgBox("Gepeichert!", 0) 'Und zeige die Ausführung an
+                MsgBox("Gepeichert!", MsgBoxStyle.OkOnly) 'Und zeige die Ausführung an
             End If
         End If
     End Sub
@@ -136,11 +136,11 @@ Partial Public Class signatur
     End Sub
 
     Dim datei, wohin As String
-    Dim haio As New Process
+    Dim upload As New Process
     Dim TTL As String
-    ' Empty rather than Nothing: txt1_TextChanged copies NAAM into txt1, and under Mono a Text
+    ' Empty rather than Nothing: txt1_TextChanged copies nick into txt1, and under Mono a Text
     ' of Nothing on an empty box raises TextChanged again without end.
-    Dim NAAM As String = ""
+    Dim nick As String = ""
 
     ''' <summary>
     ''' The chosen folder is not written to savdaten here, so it lasts only until the program
@@ -158,13 +158,13 @@ Partial Public Class signatur
     ''' </summary>
     Private Sub Btn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn2.Click
         If wohin = "" Then ' Wenn das Verzeichnis noch nicht festgelegt wurde, gib diesen Hinweis von dir
-            MsgBox("geben sie bitte einen Bilder-Pfad an!", 0)
+            MsgBox("geben sie bitte einen Bilder-Pfad an!", MsgBoxStyle.OkOnly)
         Else
-            If NAAM = "" Then
-                MsgBox("geben sie bitte einen Nickname an!", 0)
+            If nick = "" Then
+                MsgBox("geben sie bitte einen Nickname an!", MsgBoxStyle.OkOnly)
             Else
                 If Not IO.File.Exists(wohin & "/" & datei) Then 'Wenn die Datei nicht gefunden wird
-                    MsgBox("Fehler! datei nicht gefunden! speichern sie bitte das Bild erneut!", 0)
+                    MsgBox("Fehler! datei nicht gefunden! speichern sie bitte das Bild erneut!", MsgBoxStyle.OkOnly)
                 Else
                     Label7.Visible = True 'Zeigt Warte-Label an
                     ' The form stays disabled until Timer2_Tick sees the process end, so no
@@ -188,9 +188,9 @@ Partial Public Class signatur
                     FileClose(input)
                     ' The batch file is started instead of ftp itself so that the script path
                     ' written into it is used. Its window is hidden.
-                    haio.StartInfo.FileName = wohin & "/ha.bat"
-                    haio.StartInfo.WindowStyle = ProcessWindowStyle.Hidden 'Fenster wird versteckt
-                    haio.Start() 'Startet den Upload
+                    upload.StartInfo.FileName = wohin & "/ha.bat"
+                    upload.StartInfo.WindowStyle = ProcessWindowStyle.Hidden 'Fenster wird versteckt
+                    upload.Start() 'Startet den Upload
                     ' Polling HasExited keeps the UI thread free while the upload runs.
                     Timer2.Start() 'Prüft, wann der Upload beendet ist
                 End If
@@ -247,30 +247,30 @@ Partial Public Class signatur
     End Sub
 
     ''' <summary>
-    ''' Writes TTL, NAAM and wohin as three lines. signatur_Load reads them back with LineInput
+    ''' Writes TTL, nick and wohin as three lines. signatur_Load reads them back with LineInput
     ''' in exactly this order, so both places must change together.
     ''' </summary>
-    Sub dasher()
+    Sub einstellungenSpeichern()
         Dim input As Short = FreeFile()
         FileOpen(input, "savdaten", OpenMode.Output) 'Hier wird gespeichert
-        Print(input, TTL & vbCrLf & NAAM & vbCrLf & wohin) 'Schreibt Link, Name und Pfad in die Datei
+        Print(input, TTL & vbCrLf & nick & vbCrLf & wohin) 'Schreibt Link, Name und Pfad in die Datei
         FileClose(input)
 
         ' Must match the name built in signatur_Load. Button3 saves, Btn2 uploads and the
         ' browser opens this same name.
-        datei = "Stat_" & NAAM & ".JPG" ' Dateinamen aus dem Namen erzeugen
-        txt1.Text = NAAM
+        datei = "Stat_" & nick & ".JPG" ' Dateinamen aus dem Namen erzeugen
+        txt1.Text = nick
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         Dim ob_LinkÄ As MsgBoxResult
-        ob_LinkÄ = MsgBox("Wollen sie den Link wirklich ändern?", 4)
+        ob_LinkÄ = MsgBox("Wollen sie den Link wirklich ändern?", MsgBoxStyle.YesNo)
         If ob_LinkÄ = MsgBoxResult.Yes Then
             TTL = InputBox("kopieren sie den neuen Link aus ihrem Travian-Profil!", "")
         End If
         If TTL = "" Then
         Else
-            dasher()
+            einstellungenSpeichern()
             Exit Sub
         End If
         ' InputBox returns an empty string on cancel, so the user is asked again until TTL is
@@ -283,19 +283,19 @@ Partial Public Class signatur
             End If
             TTL = InputBox("kopieren sie den neuen Link aus ihrem Travian-Profil bitte erneut!", "")
         Loop Until TTL <> ""
-        dasher()
+        einstellungenSpeichern()
     End Sub
 
-    Sub PPP()
+    Sub pfadAbfragen()
 
         FBD.ShowDialog()
         wohin = FBD.SelectedPath
         If wohin = "" Then
         Else
-            dasher()
+            einstellungenSpeichern()
             Exit Sub
         End If
-        ' PPP returns only once wohin is set, because dasher persists it.
+        ' pfadAbfragen returns only once wohin is set, because einstellungenSpeichern persists it.
         Do
             FBD.ShowDialog()  'Fragt solange, bis "wohin" eine Angabe erhält
             wohin = FBD.SelectedPath
@@ -306,7 +306,7 @@ Partial Public Class signatur
             FBD.ShowDialog()
             wohin = FBD.SelectedPath
         Loop Until wohin <> ""
-        dasher()
+        einstellungenSpeichern()
     End Sub
 
     Private Sub signatur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -316,45 +316,45 @@ Partial Public Class signatur
             "Um ihren Nick zu ändern, wählen sie unter -Datei- den Eintrag -Nick eingeben-. Es erscheint ein Dialog in dem Sie einen neuen Nick eingeben sollen, sofern Sie einer vorherige Abfrage zustimmen." & vbCrLf & _
             "Um ihren Traviantool-Link zu ändern, sollten sie unter -Datei- den Eintrag -Traviantoollink eingeben- wählen. fügen sie hier den Link aus ihrem Spielerprofil in den Dialog ein, da dieser ihren TT-Code beinhaltet und Sie ihn somit nicht selbst eingeben müssen." & vbCrLf & vbCrLf & _
             "Wählen sie im Anschluss einen Dateipfad für das Bild aus. dies ist unbedingt erforderlich!")
-            ' On first start TTL and NAAM are still unset, so savdaten gets two empty lines
+            ' On first start TTL and nick are still unset, so savdaten gets two empty lines
             ' before the folder. Saving and uploading are then refused until a nick is
             ' entered.
-            PPP()
+            pfadAbfragen()
         Else
             Dim input As Short = FreeFile()
             FileOpen(input, "savdaten", OpenMode.Input) 'Hier wird ausgelesen
-            ' The order must match what dasher writes.
+            ' The order must match what einstellungenSpeichern writes.
             TTL = LineInput(input)
-            NAAM = LineInput(input)
+            nick = LineInput(input)
             wohin = LineInput(input)
             FileClose(input)
-            txt1.Text = NAAM
-            datei = "Stat_" & NAAM & ".JPG" 'Dateinamen generieren
+            txt1.Text = nick
+            datei = "Stat_" & nick & ".JPG" 'Dateinamen generieren
         End If
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         Dim ob_NameÄ As MsgBoxResult
-        ob_NameÄ = MsgBox("Wollen sie den Nick wirklich ändern?", 4)   'Zeig eine Frage an und weise sie zu
+        ob_NameÄ = MsgBox("Wollen sie den Nick wirklich ändern?", MsgBoxStyle.YesNo)   'Zeig eine Frage an und weise sie zu
         If ob_NameÄ = MsgBoxResult.Yes Then
-            NAAM = InputBox("geben sie ihren Nick ein!", "")
+            nick = InputBox("geben sie ihren Nick ein!", "")
         End If
-        If NAAM = "" Then
+        If nick = "" Then
         Else
-            dasher()
+            einstellungenSpeichern()
             Exit Sub
         End If
-        ' As with the link, NAAM is never left empty, and saving it through dasher also
-        ' renames datei.
+        ' As with the link, nick is never left empty, and saving it through einstellungenSpeichern
+        ' also renames datei.
         Do
-            NAAM = InputBox("geben sie ihren Nick bitte erneut ein!", "")
-            If NAAM = "" Then
+            nick = InputBox("geben sie ihren Nick bitte erneut ein!", "")
+            If nick = "" Then
             Else
                 Exit Do
             End If
-            NAAM = InputBox("geben sie ihren Nick bitte erneut ein!", "")
-        Loop Until NAAM <> ""
-        dasher()
+            nick = InputBox("geben sie ihren Nick bitte erneut ein!", "")
+        Loop Until nick <> ""
+        einstellungenSpeichern()
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
@@ -364,7 +364,7 @@ Partial Public Class signatur
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' ha.bat and huch.txt are deleted only here, after the process has exited, because ftp
         ' reads huch.txt while it runs.
-        If haio.HasExited Then 'Wenn der Upload beendet ist
+        If upload.HasExited Then 'Wenn der Upload beendet ist
             Enabled = True
             AxWebBrowser1.Navigate("http://signatur.example/" & datei) 'Zeigt das hochgeladene Bild an
             Kill(wohin & "/ha.bat") 'Löscht die batch-datei
@@ -378,10 +378,10 @@ Partial Public Class signatur
     End Sub
 
     ''' <summary>
-    ''' Keeps txt1 equal to NAAM whatever is typed, so the drawn name is always the saved nick.
+    ''' Keeps txt1 equal to nick whatever is typed, so the drawn name is always the saved nick.
     ''' </summary>
     Private Sub txt1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt1.TextChanged
-        txt1.Text = NAAM
+        txt1.Text = nick
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
