@@ -122,7 +122,7 @@ Public Class wegberechner
     ''' </summary>
     Function Wegrechner(ByVal a1 As Short, ByVal b1 As Short, ByVal a2 As Short, ByVal b2 As Short) As Double
         Dim rech(8) As Double
-        Dim a As Double, i As Short
+        Dim kürzeste As Double, i As Short
         rech(0) = Math.Sqrt((400 + b2 + 1 + (400 - a2)) ^ 2 + (400 - b1 + 1 + (400 + a1)) ^ 2)
         rech(1) = Math.Sqrt((400 + b2 + 1 + (400 - a2)) ^ 2 + (Math.Abs(a1 - b1)) ^ 2)
         rech(2) = Math.Sqrt((400 + b2 + 1 + (400 - a2)) ^ 2 + (400 + b1 + 1 + (400 - a1)) ^ 2)
@@ -134,11 +134,11 @@ Public Class wegberechner
         rech(8) = Math.Sqrt((400 - b2 + 1 + (400 + a2)) ^ 2 + (400 - b1 + 1 + (400 + a1)) ^ 2)
         ' Above any candidate: an axis is at most 801 + 800 = 1601, and 1601 * Sqrt(2) is about
         ' 2264. Example: x from -400 to 400 with equal y gives rech(4) = 800 but rech(3) = 1.
-        a = 3000
+        kürzeste = 3000
         For i = 0 To 8
-            If rech(i) < a Then a = rech(i)
+            If rech(i) < kürzeste Then kürzeste = rech(i)
         Next
-        Return a
+        Return kürzeste
     End Function
 
     ''' <summary>
@@ -146,16 +146,15 @@ Public Class wegberechner
     ''' selected troops (Rb2).
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim Result As Double
-        Dim ecc As Double 'Die essentiellen sekinden
-        Dim dce As Double 'alles andere, einfach rechnen bis man sich festgelegt hat nach was man rechnen möchte (sekunden, minuten std.)
-        Dim cec As Double 'alles andere, einfach rechnen bis man sich festgelegt hat nach was man rechnen möchte (sekunden, minuten std.)
-        Dim cce As Double
-        Dim cee, Tempo As Short 'Tempo ist der Feldwert der langsamsten Einheit
-        Dim DFC As Double
-        Dim CFD, FDC As Double
+        Dim entfernung As Double
+        Dim sekunden As Double 'Die essentiellen sekinden
+        Dim stunden As Double 'alles andere, einfach rechnen bis man sich festgelegt hat nach was man rechnen möchte (sekunden, minuten std.)
+        Dim minuten As Double
+        Dim eintrag, Tempo As Short 'Tempo ist der Feldwert der langsamsten Einheit
+        Dim grundfelder As Double
+        Dim restzeit, grundzeit As Double
         If RB1.Checked Then
-            dce = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+            entfernung = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
             ' This is the text the designer gives cb1, so it means nothing was picked yet.
             If cb1.Text = "bitte auswählen" Then
                 MsgBox("Keine Truppe ausgewählt")
@@ -164,141 +163,141 @@ Public Class wegberechner
             ' Looks up the speed by name within the chosen people's range. If no name matches,
             ' Tempo stays 0.
             If CB3.SelectedIndex = 2 Then
-                For cee = 0 To 20
-                    If truzeit(cee).Name = cb1.Text Then Tempo = truzeit(cee).Felder
+                For eintrag = 0 To 20
+                    If truzeit(eintrag).Name = cb1.Text Then Tempo = truzeit(eintrag).Felder
                 Next
             ElseIf CB3.SelectedIndex = 1 Then
-                For cee = 21 To 40
-                    If truzeit(cee).Name = cb1.Text Then Tempo = truzeit(cee).Felder
+                For eintrag = 21 To 40
+                    If truzeit(eintrag).Name = cb1.Text Then Tempo = truzeit(eintrag).Felder
                 Next
             ElseIf CB3.SelectedIndex = 0 Then
-                For cee = 41 To 60
-                    If truzeit(cee).Name = cb1.Text Then Tempo = truzeit(cee).Felder
+                For eintrag = 41 To 60
+                    If truzeit(eintrag).Name = cb1.Text Then Tempo = truzeit(eintrag).Felder
                 Next
             End If
             ' The speed option doubles the troop speed before any time is computed.
             If ChbS.Checked Then Tempo *= 2
             ' Plain travel applies when the level box is unchecked or the level is 0 or below.
             If Not chbT.Checked Or Val(TextBox1.Text) <= 0 Then
-                FDC = dce / Tempo
-                cec = FDC
+                grundzeit = entfernung / Tempo
+                stunden = grundzeit
                 ' Splits decimal hours. Example: 2.5 h gives 2:30:0. A whole-hour result leaves
                 ' minutes and seconds at 0. The parts are not zero-padded.
-                If (cec Mod 1) <> 0 Then
-                    cce = (cec - Math.Floor(cec)) * 60
-                    cec = Math.Floor(cec)
-                    If (cce Mod 1) <> 0 Then
-                        ecc = Math.Round((cce - Math.Floor(cce)) * 60)
-                        cce = Math.Floor(cce)
+                If (stunden Mod 1) <> 0 Then
+                    minuten = (stunden - Math.Floor(stunden)) * 60
+                    stunden = Math.Floor(stunden)
+                    If (minuten Mod 1) <> 0 Then
+                        sekunden = Math.Round((minuten - Math.Floor(minuten)) * 60)
+                        minuten = Math.Floor(minuten)
                     End If
                 End If
             Else
                 ' The first 30 fields run at base speed and the rest at Tempo * (1 + level / 10).
                 ' Example: 50 fields, speed 6, level 5 gives 30/6 + 20/9 = 7.222 h, shown as
                 ' 7:13:20.
-                DFC = Math.Min(dce, 30)
-                FDC = DFC / Tempo
-                CFD = (dce - DFC) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
-                cec = FDC + CFD
-                If (cec Mod 1) <> 0 Then
-                    cce = (cec - Math.Floor(cec)) * 60
-                    cec = Math.Floor(cec)
-                    If (cce Mod 1) <> 0 Then
-                        ecc = Math.Round((cce - Math.Floor(cce)) * 60)
-                        cce = Math.Floor(cce)
+                grundfelder = Math.Min(entfernung, 30)
+                grundzeit = grundfelder / Tempo
+                restzeit = (entfernung - grundfelder) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
+                stunden = grundzeit + restzeit
+                If (stunden Mod 1) <> 0 Then
+                    minuten = (stunden - Math.Floor(stunden)) * 60
+                    stunden = Math.Floor(stunden)
+                    If (minuten Mod 1) <> 0 Then
+                        sekunden = Math.Round((minuten - Math.Floor(minuten)) * 60)
+                        minuten = Math.Floor(minuten)
                     End If
                 End If
             End If
-            berichtText = "Sie benötigen für den Weg von " & dce & " Feldern mit " & cb1.SelectedItem & " soviel Zeit: " & vbCrLf & cec & ":" & cce & ":" & ecc
+            berichtText = "Sie benötigen für den Weg von " & entfernung & " Feldern mit " & cb1.SelectedItem & " soviel Zeit: " & vbCrLf & stunden & ":" & minuten & ":" & sekunden
             Dim R As New bericht
             R.ShowDialog()
         Else
-            Dim mya() As Object
+            Dim auswahl() As Object
             Dim cc, langsam As Short
-            Dim Myc2() As Object, cci As Short
+            Dim tempi() As Object, minTempo As Short
 
-            Result = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+            entfernung = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
 
-            ' ReDim n gives n + 1 slots, so mya has one slot more than the selection. CopyTo fills
-            ' the first Count of them and the last stays Nothing.
-            ReDim Preserve mya(lb1.SelectedItems.Count)
+            ' ReDim n gives n + 1 slots, so auswahl has one slot more than the selection. CopyTo
+            ' fills the first Count of them and the last stays Nothing.
+            ReDim Preserve auswahl(lb1.SelectedItems.Count)
 
-            lb1.SelectedItems.CopyTo(mya, 0)
-            Dim i, ex, i3, ex3 As Short
+            lb1.SelectedItems.CopyTo(auswahl, 0)
+            Dim i, i3 As Short
 
             If CB3.SelectedIndex = 2 Then
                 For i = 0 To lb1.SelectedItems.Count
                     For i3 = 0 To 20
-                        If mya(i) = truzeit(i3).Name Then
-                            ' Myc2 is only grown when a name matches, so its length follows the
+                        If auswahl(i) = truzeit(i3).Name Then
+                            ' tempi is only grown when a name matches, so its length follows the
                             ' highest matched index.
-                            ReDim Preserve Myc2(i)
-                            Myc2(i) = truzeit(i3).Felder
+                            ReDim Preserve tempi(i)
+                            tempi(i) = truzeit(i3).Felder
                         End If
                     Next
                 Next
             ElseIf CB3.SelectedIndex = 1 Then
-                For ex = 0 To lb1.SelectedItems.Count
-                    For ex3 = 21 To 40
-                        If mya(ex) = truzeit(ex3).Name Then
-                            ReDim Preserve Myc2(ex)
-                            Myc2(ex) = truzeit(ex3).Felder
+                For i = 0 To lb1.SelectedItems.Count
+                    For i3 = 21 To 40
+                        If auswahl(i) = truzeit(i3).Name Then
+                            ReDim Preserve tempi(i)
+                            tempi(i) = truzeit(i3).Felder
                         End If
                     Next
                 Next
             ElseIf CB3.SelectedIndex = 0 Then
-                For ex = 0 To lb1.SelectedItems.Count
-                    For ex3 = 41 To 60
-                        If mya(ex) = truzeit(ex3).Name Then
-                            ReDim Preserve Myc2(ex)
-                            Myc2(ex) = truzeit(ex3).Felder
+                For i = 0 To lb1.SelectedItems.Count
+                    For i3 = 41 To 60
+                        If auswahl(i) = truzeit(i3).Name Then
+                            ReDim Preserve tempi(i)
+                            tempi(i) = truzeit(i3).Felder
                         End If
                     Next
                 Next
             End If
             ' The slowest valid speed wins. Values of 0 or below and of 100 or more never count.
             ' If nothing qualifies, Tempo stays 100 and langsam stays 0.
-            cci = 100
+            minTempo = 100
 
             For cc = 0 To lb1.SelectedItems.Count
-                If Myc2(cc) < cci And Myc2(cc) > 0 Then
+                If tempi(cc) < minTempo And tempi(cc) > 0 Then
                     langsam = cc
-                    cci = Myc2(cc)
+                    minTempo = tempi(cc)
                 End If
             Next
 
-            Tempo = cci
+            Tempo = minTempo
 
             If ChbS.Checked Then Tempo *= 2
 
             If Not chbT.Checked Or Val(TextBox1.Text) <= 0 Then
-                FDC = Result / Tempo
-                cec = FDC
-                If (cec Mod 1) <> 0 Then
-                    cce = (cec - Math.Floor(cec)) * 60
-                    cec = Math.Floor(cec)
-                    If (cce Mod 1) <> 0 Then
-                        ecc = Math.Round((cce - Math.Floor(cce)) * 60)
-                        cce = Math.Floor(cce)
+                grundzeit = entfernung / Tempo
+                stunden = grundzeit
+                If (stunden Mod 1) <> 0 Then
+                    minuten = (stunden - Math.Floor(stunden)) * 60
+                    stunden = Math.Floor(stunden)
+                    If (minuten Mod 1) <> 0 Then
+                        sekunden = Math.Round((minuten - Math.Floor(minuten)) * 60)
+                        minuten = Math.Floor(minuten)
                     End If
                 End If
             Else
-                DFC = Math.Min(Result, 30)
-                FDC = DFC / Tempo
-                CFD = (Result - DFC) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
-                cec = FDC + CFD
-                If (cec Mod 1) <> 0 Then
-                    cce = (cec - Math.Floor(cec)) * 60
-                    cec = Math.Floor(cec)
-                    If (cce Mod 1) <> 0 Then
-                        ecc = Math.Round((cce - Math.Floor(cce)) * 60)
-                        cce = Math.Floor(cce)
+                grundfelder = Math.Min(entfernung, 30)
+                grundzeit = grundfelder / Tempo
+                restzeit = (entfernung - grundfelder) / (Tempo * (1 + (Val(TextBox1.Text) / 10)))
+                stunden = grundzeit + restzeit
+                If (stunden Mod 1) <> 0 Then
+                    minuten = (stunden - Math.Floor(stunden)) * 60
+                    stunden = Math.Floor(stunden)
+                    If (minuten Mod 1) <> 0 Then
+                        sekunden = Math.Round((minuten - Math.Floor(minuten)) * 60)
+                        minuten = Math.Floor(minuten)
                     End If
                 End If
             End If
 
-            ' mya(langsam) names the troop whose speed set the time.
-            berichtText = "Sie benötigen für den Weg von " & Result & " Feldern mit " & mya(langsam) & " als langsamster Einheit soviel Zeit: " & vbCrLf & cec & ":" & cce & ":" & ecc
+            ' auswahl(langsam) names the troop whose speed set the time.
+            berichtText = "Sie benötigen für den Weg von " & entfernung & " Feldern mit " & auswahl(langsam) & " als langsamster Einheit soviel Zeit: " & vbCrLf & stunden & ":" & minuten & ":" & sekunden
             Dim R As New bericht
             R.ShowDialog()
         End If
@@ -308,25 +307,25 @@ Public Class wegberechner
     ''' Guesses which troops an attack holds, from the distance and the time the user enters.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim tt As Double
-        Dim tt2, tt3, tt4 As String
-        Dim t2 As Double
-        t2 = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
-        tt = Val(txtz1h.Text) + (Val(txtz1m.Text) / 60) + (Val(txtz1s.Text) / 3600)
+        Dim dauer As Double
+        Dim dabei, schneller, langsamer As String
+        Dim tempo As Double
+        tempo = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+        dauer = Val(txtz1h.Text) + (Val(txtz1m.Text) / 60) + (Val(txtz1s.Text) / 3600)
         ' Speed in fields per hour. Example: 20 fields in 2:00:00 gives 10.
-        t2 = t2 / tt
+        tempo = tempo / dauer
         ' Table speeds are unboosted, so a boosted march is halved to compare with them.
-        If ChbS.Checked Then t2 /= 2
+        If ChbS.Checked Then tempo /= 2
         ' Scans all 61 entries, every people, regardless of CB3.
         For i As Short = 0 To 60
             ' An army moves at its slowest member's speed. Entries within one field per hour of
             ' the derived speed are likely present. Faster ones may have travelled along. Slower
             ' ones could not have arrived in that time.
-            If truzeit(i).Felder <= (t2 + 1) And truzeit(i).Felder >= (t2 - 1) And truzeit(i).Name <> "" Then tt2 &= vbCrLf & truzeit(i).Name
-            If truzeit(i).Felder > (t2 + 1) And truzeit(i).Name <> "" Then tt3 &= vbCrLf & truzeit(i).Name
-            If truzeit(i).Felder < (t2 - 1) And truzeit(i).Name <> "" Then tt4 &= vbCrLf & truzeit(i).Name
+            If truzeit(i).Felder <= (tempo + 1) And truzeit(i).Felder >= (tempo - 1) And truzeit(i).Name <> "" Then dabei &= vbCrLf & truzeit(i).Name
+            If truzeit(i).Felder > (tempo + 1) And truzeit(i).Name <> "" Then schneller &= vbCrLf & truzeit(i).Name
+            If truzeit(i).Felder < (tempo - 1) And truzeit(i).Name <> "" Then langsamer &= vbCrLf & truzeit(i).Name
         Next
-        berichtText = "Ohne berücksichtigung des Turnierplatzes sind hier vermutlich dabei:" & tt2 & vbCrLf & vbCrLf & "dabei könnten auch schnellere Truppen dabei sein, wie:" & tt3 & vbCrLf & vbCrLf & "Aber mit sicherheit ohne Turnierplatz keine:" & tt4
+        berichtText = "Ohne berücksichtigung des Turnierplatzes sind hier vermutlich dabei:" & dabei & vbCrLf & vbCrLf & "dabei könnten auch schnellere Truppen dabei sein, wie:" & schneller & vbCrLf & vbCrLf & "Aber mit sicherheit ohne Turnierplatz keine:" & langsamer
         Dim R As New bericht
         R.ShowDialog()
     End Sub
@@ -336,57 +335,58 @@ Public Class wegberechner
     ''' troops.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim a, b, x, y As Double
-        Dim iazi11 As Short
-        Dim my() As Object
-        Dim MYc() As Object
-        Dim Myi, Tempo As Short
-        y = Val(txtz3h.Text) + (Val(txtz3m.Text) / 60) + (Val(txtz3s.Text) / 3600)
-        x = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+        Dim stufe, langsam, entfernung, dauer As Double
+        Dim i As Short
+        Dim auswahl() As Object
+        Dim tempi() As Object
+        Dim eintrag, Tempo As Short
+        dauer = Val(txtz3h.Text) + (Val(txtz3m.Text) / 60) + (Val(txtz3s.Text) / 3600)
+        entfernung = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
         ' Same sizing and name lookup as the multi-troop path of Button1, using cb2.
-        ReDim Preserve my(cb2.SelectedItems.Count)
-        cb2.SelectedItems.CopyTo(my, 0)
+        ReDim Preserve auswahl(cb2.SelectedItems.Count)
+        cb2.SelectedItems.CopyTo(auswahl, 0)
         If CB3.SelectedIndex = 2 Then
-            For iazi11 = 0 To cb2.SelectedItems.Count
-                For Myi = 0 To 20
-                    If my(iazi11) = truzeit(Myi).Name Then
-                        ReDim Preserve MYc(iazi11)
-                        MYc(iazi11) = truzeit(Myi).Felder
+            For i = 0 To cb2.SelectedItems.Count
+                For eintrag = 0 To 20
+                    If auswahl(i) = truzeit(eintrag).Name Then
+                        ReDim Preserve tempi(i)
+                        tempi(i) = truzeit(eintrag).Felder
                     End If
                 Next
             Next
         ElseIf CB3.SelectedIndex = 1 Then
-            For iazi11 = 0 To cb2.SelectedItems.Count
-                For Myi = 21 To 40
-                    If my(iazi11) = truzeit(Myi).Name Then
-                        ReDim Preserve MYc(iazi11)
-                        MYc(iazi11) = truzeit(Myi).Felder
+            For i = 0 To cb2.SelectedItems.Count
+                For eintrag = 21 To 40
+                    If auswahl(i) = truzeit(eintrag).Name Then
+                        ReDim Preserve tempi(i)
+                        tempi(i) = truzeit(eintrag).Felder
                     End If
                 Next
             Next
         ElseIf CB3.SelectedIndex = 0 Then
-            For iazi11 = 0 To cb2.SelectedItems.Count
-                For Myi = 41 To 60
-                    If my(iazi11) = truzeit(Myi).Name Then
-                        ReDim Preserve MYc(iazi11)
-                        MYc(iazi11) = truzeit(Myi).Felder
+            For i = 0 To cb2.SelectedItems.Count
+                For eintrag = 41 To 60
+                    If auswahl(i) = truzeit(eintrag).Name Then
+                        ReDim Preserve tempi(i)
+                        tempi(i) = truzeit(eintrag).Felder
                     End If
                 Next
             Next
         End If
         ' Same slowest-speed rule as Button1: only speeds above 0 and below 100 count.
         Tempo = 100
-        For iazi11 = 0 To cb2.SelectedItems.Count
-            If MYc(iazi11) < Tempo And MYc(iazi11) > 0 Then
-                b = iazi11
-                Tempo = MYc(iazi11)
+        For i = 0 To cb2.SelectedItems.Count
+            If tempi(i) < Tempo And tempi(i) > 0 Then
+                langsam = i
+                Tempo = tempi(i)
             End If
         Next
         If ChbS.Checked Then Tempo *= 2
-        ' Button1's formula solved for the level: a = 10(x - T*y) / (T*y - 30). Example: x = 50, T
-        ' = 6, y = 7.222 h gives a = 5. When T*y equals 30 the denominator is zero.
-        a = ((((-10 * x) + (Tempo * y * 10))) / (30 - (Tempo * y)))
-        berichtText = "Vermutlich hatte der Angreifer einen Turnierplatz Level " & Math.Round(a) & "." & vbCrLf & "Sollten Sie sich auf einem Speed-Server befinden oder ihr gegner ein Artefakt besitzen, kann der Turnierplatz auch halb so groß sein."
+        ' Button1's formula solved for the level: stufe = 10(entfernung - T*dauer) / (T*dauer - 30).
+        ' Example: entfernung = 50, T = 6, dauer = 7.222 h gives stufe = 5. When T*dauer equals 30
+        ' the denominator is zero.
+        stufe = (-10 * entfernung + Tempo * dauer * 10) / (30 - Tempo * dauer)
+        berichtText = "Vermutlich hatte der Angreifer einen Turnierplatz Level " & Math.Round(stufe) & "." & vbCrLf & "Sollten Sie sich auf einem Speed-Server befinden oder ihr gegner ein Artefakt besitzen, kann der Turnierplatz auch halb so groß sein."
         Dim R As New bericht
         R.ShowDialog()
     End Sub
@@ -396,13 +396,13 @@ Public Class wegberechner
     ''' attack, every troop of the chosen people is tried with the same formula as Button6.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dim PT, tt3, FK As Double
-        Dim Str As String
-        Dim PK, PL, PM, PN, PO, UI, UIA As Short
-        Dim er(), e3(), e2(), e4(), ko As Short
-        Dim e20, eu, Erg As Short
-        Dim e21(), h2(), h3(), a As Short
-        Dim it, it3, it4 As Double
+        Dim entfernung, dauer1, stufe As Double
+        Dim liste As String
+        Dim anzahl1, anzahl12, anzahl2, anzahl3, anzahl4, anzahl123, anzahl1234 As Short
+        Dim stufen1(), stufen2(), stufen4(), stufen3(), eintrag As Short
+        Dim letzte, eu, ergebnis As Short
+        Dim gemeinsam12(), gemeinsam123(), gemeinsam1234(), a As Short
+        Dim dauer2, dauer3, dauer4 As Double
         ' Cleared before the Try. An early exit therefore shows an empty or partial report.
         berichtText = ""
         Try
@@ -414,208 +414,209 @@ Public Class wegberechner
                 MsgBox("Sie müssen schon angegriffen werden, um einen Turnierplatz erraten zu können!")
                 Exit Sub
             End If
-            PT = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
+            entfernung = Wegrechner(Val(txta1.Text), Val(txtb1.Text), Val(txta2.Text), Val(txtb2.Text))
             If chb1.Checked Then
-                tt3 = Val(txt4h.Text) + Val(txt4m.Text) / 60 + Val(txt4s.Text) / 3600
+                dauer1 = Val(txt4h.Text) + Val(txt4m.Text) / 60 + Val(txt4s.Text) / 3600
                 If cb4.SelectedIndex = 0 Then
-                    For ko = 0 To 20
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
+                    For eintrag = 0 To 20
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer1 * 10) / (30 - truzeit(eintrag).Felder * dauer1)
                         ' Only results between 0 and 20 are kept. Each kept level is added to that
-                        ' attack's own array: er, e3, e4 or e2.
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve er(PK)
-                            er(PK) = Math.Round(Math.Round(FK))
-                            PK += 1
+                        ' attack's own array: stufen1, stufen2, stufen3 or stufen4.
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen1(anzahl1)
+                            stufen1(anzahl1) = Math.Round(stufe)
+                            anzahl1 += 1
                         End If
                     Next
                 ElseIf cb4.SelectedIndex = 1 Then
-                    For ko = 21 To 40
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve er(PK)
-                            er(PK) = Math.Round(Math.Round(FK))
-                            PK += 1
+                    For eintrag = 21 To 40
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer1 * 10) / (30 - truzeit(eintrag).Felder * dauer1)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen1(anzahl1)
+                            stufen1(anzahl1) = Math.Round(stufe)
+                            anzahl1 += 1
                         End If
                     Next
                 ElseIf cb4.SelectedIndex = 2 Then
-                    For ko = 41 To 60
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * tt3 * 10))) / (30 - (truzeit(ko).Felder * tt3)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve er(PK)
-                            er(PK) = Math.Round(Math.Round(FK))
-                            PK += 1
+                    For eintrag = 41 To 60
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer1 * 10) / (30 - truzeit(eintrag).Felder * dauer1)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen1(anzahl1)
+                            stufen1(anzahl1) = Math.Round(stufe)
+                            anzahl1 += 1
                         End If
                     Next
                 End If
-                berichtText &= "Der erste Angriff fördert folgende Möglichkeiten (auswertung am ende!): " & vbCrLf & Str
-                Str = ""
+                berichtText &= "Der erste Angriff fördert folgende Möglichkeiten (auswertung am ende!): " & vbCrLf & liste
+                liste = ""
             End If
             If chb2.Checked Then
-                it = Val(txt5h.Text) + Val(txt5m.Text) / 60 + Val(txt5s.Text) / 3600
+                dauer2 = Val(txt5h.Text) + Val(txt5m.Text) / 60 + Val(txt5s.Text) / 3600
                 If cb4.SelectedIndex = 0 Then
-                    For ko = 0 To 20
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e3(PM)
-                            e3(PM) = Math.Round(Math.Round(FK))
-                            PM += 1
+                    For eintrag = 0 To 20
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer2 * 10) / (30 - truzeit(eintrag).Felder * dauer2)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen2(anzahl2)
+                            stufen2(anzahl2) = Math.Round(stufe)
+                            anzahl2 += 1
                         End If
                     Next
                 ElseIf cb4.SelectedIndex = 1 Then
-                    For ko = 21 To 40
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e3(PM)
-                            e3(PM) = Math.Round(Math.Round(FK))
-                            PM += 1
+                    For eintrag = 21 To 40
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer2 * 10) / (30 - truzeit(eintrag).Felder * dauer2)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen2(anzahl2)
+                            stufen2(anzahl2) = Math.Round(stufe)
+                            anzahl2 += 1
                         End If
                     Next
                 ElseIf cb4.SelectedIndex = 2 Then
-                    For ko = 41 To 60
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it * 10))) / (30 - (truzeit(ko).Felder * it)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e3(PM)
-                            e3(PM) = Math.Round(Math.Round(FK))
-                            PM += 1
+                    For eintrag = 41 To 60
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer2 * 10) / (30 - truzeit(eintrag).Felder * dauer2)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen2(anzahl2)
+                            stufen2(anzahl2) = Math.Round(stufe)
+                            anzahl2 += 1
                         End If
                     Next
                 End If
-                berichtText &= vbCrLf & vbCrLf & "Der zweite Angriff fördert folgende Möglichkeiten: " & vbCrLf & Str
-                Str = ""
+                berichtText &= vbCrLf & vbCrLf & "Der zweite Angriff fördert folgende Möglichkeiten: " & vbCrLf & liste
+                liste = ""
             End If
             If chb3.Checked Then
-                it3 = Val(txt6h.Text) + Val(txt6m.Text) / 60 + Val(txt6s.Text) / 3600
+                dauer3 = Val(txt6h.Text) + Val(txt6m.Text) / 60 + Val(txt6s.Text) / 3600
                 If cb4.SelectedIndex = 0 Then
-                    For ko = 0 To 20
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e4(PN)
-                            e4(PN) = Math.Round(Math.Round(FK))
-                            PN += 1
+                    For eintrag = 0 To 20
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer3 * 10) / (30 - truzeit(eintrag).Felder * dauer3)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen3(anzahl3)
+                            stufen3(anzahl3) = Math.Round(stufe)
+                            anzahl3 += 1
                         End If
                     Next
                 ElseIf cb4.SelectedIndex = 1 Then
-                    For ko = 21 To 40
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e4(PN)
-                            e4(PN) = Math.Round(Math.Round(FK))
-                            PN += 1
+                    For eintrag = 21 To 40
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer3 * 10) / (30 - truzeit(eintrag).Felder * dauer3)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen3(anzahl3)
+                            stufen3(anzahl3) = Math.Round(stufe)
+                            anzahl3 += 1
                         End If
                     Next
                 ElseIf cb4.SelectedIndex = 2 Then
-                    For ko = 41 To 60
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it3 * 10))) / (30 - (truzeit(ko).Felder * it3)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e4(PN)
-                            e4(PN) = Math.Round(Math.Round(FK))
-                            PN += 1
+                    For eintrag = 41 To 60
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer3 * 10) / (30 - truzeit(eintrag).Felder * dauer3)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen3(anzahl3)
+                            stufen3(anzahl3) = Math.Round(stufe)
+                            anzahl3 += 1
                         End If
                     Next
                 End If
-                berichtText &= vbCrLf & vbCrLf & "Der dritte Angriff fördert folgende Möglichkeiten: " & Str
-                Str = ""
+                berichtText &= vbCrLf & vbCrLf & "Der dritte Angriff fördert folgende Möglichkeiten: " & liste
+                liste = ""
             End If
             If chb4.Checked Then
-                it4 = Val(txt7h.Text) + Val(txt7m.Text) / 60 + Val(txt7s.Text) / 3600
+                dauer4 = Val(txt7h.Text) + Val(txt7m.Text) / 60 + Val(txt7s.Text) / 3600
                 If cb4.SelectedIndex = 0 Then
-                    For ko = 0 To 20
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e2(PO)
-                            e2(PO) = Math.Round(Math.Round(FK))
-                            PO += 1
+                    For eintrag = 0 To 20
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer4 * 10) / (30 - truzeit(eintrag).Felder * dauer4)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen4(anzahl4)
+                            stufen4(anzahl4) = Math.Round(stufe)
+                            anzahl4 += 1
                         End If
                     Next
                 ElseIf cb4.SelectedIndex = 1 Then
-                    For ko = 21 To 40
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e2(PO)
-                            e2(PO) = Math.Round(Math.Round(FK))
-                            PO += 1
+                    For eintrag = 21 To 40
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer4 * 10) / (30 - truzeit(eintrag).Felder * dauer4)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen4(anzahl4)
+                            stufen4(anzahl4) = Math.Round(stufe)
+                            anzahl4 += 1
                         End If
                     Next
                 ElseIf cb4.SelectedIndex = 2 Then
-                    For ko = 41 To 60
-                        FK = ((((-10 * PT) + (truzeit(ko).Felder * it4 * 10))) / (30 - (truzeit(ko).Felder * it4)))
-                        If Math.Abs(FK - Math.Round(FK)) < 0.08 And FK <= 20 And FK >= 0 Then
-                            Str = Str & vbCrLf & "Es könnte bei " & truzeit(ko).Name & " ein Turnierplatz lv " & Math.Round(FK) & " sein."
-                            ReDim Preserve e2(PO)
-                            e2(PO) = Math.Round(Math.Round(FK))
-                            PO += 1
+                    For eintrag = 41 To 60
+                        stufe = (-10 * entfernung + truzeit(eintrag).Felder * dauer4 * 10) / (30 - truzeit(eintrag).Felder * dauer4)
+                        If Math.Abs(stufe - Math.Round(stufe)) < 0.08 And stufe <= 20 And stufe >= 0 Then
+                            liste = liste & vbCrLf & "Es könnte bei " & truzeit(eintrag).Name & " ein Turnierplatz lv " & Math.Round(stufe) & " sein."
+                            ReDim Preserve stufen4(anzahl4)
+                            stufen4(anzahl4) = Math.Round(stufe)
+                            anzahl4 += 1
                         End If
                     Next
                 End If
-                berichtText &= vbCrLf & vbCrLf & "Der vierte Angriff fördert folgende Möglichkeiten: " & Str
-                Str = ""
+                berichtText &= vbCrLf & vbCrLf & "Der vierte Angriff fördert folgende Möglichkeiten: " & liste
+                liste = ""
             End If
             ' The first attack is required. The later ones only narrow its candidates.
-            If PK = 0 Then
+            If anzahl1 = 0 Then
                 MsgBox("Haben Sie einen Angriff ins erste Feld eingesetzt?")
                 Exit Sub
             End If
-            ' Levels common to attacks 1 and 2 go into e21. The next stage matches e21 against
-            ' attack 3 into h2, and the last stage matches h2 against attack 4.
-            If Not PK = 0 And Not PM = 0 Then
-                e20 = 0
-                For eu = 0 To PK - 1
-                    For a = 0 To PM - 1
-                        If er(eu) = e3(a) Then
-                            ReDim Preserve e21(PL)
-                            e21(PL) = er(eu)
-                            PL += 1
-                            e20 = er(eu)
+            ' Levels common to attacks 1 and 2 go into gemeinsam12. The next stage matches
+            ' gemeinsam12 against attack 3 into gemeinsam123, and the last stage matches
+            ' gemeinsam123 against attack 4.
+            If Not anzahl1 = 0 And Not anzahl2 = 0 Then
+                letzte = 0
+                For eu = 0 To anzahl1 - 1
+                    For a = 0 To anzahl2 - 1
+                        If stufen1(eu) = stufen2(a) Then
+                            ReDim Preserve gemeinsam12(anzahl12)
+                            gemeinsam12(anzahl12) = stufen1(eu)
+                            anzahl12 += 1
+                            letzte = stufen1(eu)
                         End If
                     Next
                 Next
-                ' Erg takes the last common level found. A common level of 0 looks the same as no
-                ' match, so it never replaces Erg.
-                If Not e20 = 0 Then Erg = e20
+                ' ergebnis takes the last common level found. A common level of 0 looks the same as
+                ' no match, so it never replaces ergebnis.
+                If Not letzte = 0 Then ergebnis = letzte
             End If
-            ' This stage reads e21, so it finds nothing unless attacks 1 and 2 already shared a
-            ' level.
-            If Not PM = 0 And Not PN = 0 Then
-                e20 = 0
-                For eu = 0 To PL - 1
-                    For a = 0 To PN - 1
-                        If e21(eu) = e4(a) Then
-                            ReDim Preserve h2(UI)
-                            h2(UI) = e21(eu)
-                            UI += 1
-                            e20 = e21(eu)
+            ' This stage reads gemeinsam12, so it finds nothing unless attacks 1 and 2 already
+            ' shared a level.
+            If Not anzahl2 = 0 And Not anzahl3 = 0 Then
+                letzte = 0
+                For eu = 0 To anzahl12 - 1
+                    For a = 0 To anzahl3 - 1
+                        If gemeinsam12(eu) = stufen3(a) Then
+                            ReDim Preserve gemeinsam123(anzahl123)
+                            gemeinsam123(anzahl123) = gemeinsam12(eu)
+                            anzahl123 += 1
+                            letzte = gemeinsam12(eu)
                         End If
                     Next
                 Next
-                If Not e20 = 0 Then Erg = e20
+                If Not letzte = 0 Then ergebnis = letzte
             End If
-            If Not PN = 0 And Not PO = 0 Then
-                e20 = 0
-                For eu = 0 To UI - 1
-                    For a = 0 To PO - 1
-                        If h2(eu) = e2(a) Then
-                            ReDim Preserve h3(UI)
-                            h3(UI) = h2(eu)
-                            UIA += 1
-                            e20 = h2(eu)
+            If Not anzahl3 = 0 And Not anzahl4 = 0 Then
+                letzte = 0
+                For eu = 0 To anzahl123 - 1
+                    For a = 0 To anzahl4 - 1
+                        If gemeinsam123(eu) = stufen4(a) Then
+                            ReDim Preserve gemeinsam1234(anzahl123)
+                            gemeinsam1234(anzahl123) = gemeinsam123(eu)
+                            anzahl1234 += 1
+                            letzte = gemeinsam123(eu)
                         End If
                     Next
                 Next
-                If Not e20 = 0 Then Erg = e20
+                If Not letzte = 0 Then ergebnis = letzte
             End If
             berichtText &= vbCrLf & vbCrLf & "Auswertung:"
-            berichtText = berichtText & vbCrLf & vbCrLf & "vermutlich ist es ein Turnierplatz lv " & Erg & vbCrLf
+            berichtText = berichtText & vbCrLf & vbCrLf & "vermutlich ist es ein Turnierplatz lv " & ergebnis & vbCrLf
             berichtText &= vbCrLf & "Wenn kein Turnierplatz mit Sicherheit angegeben werden konnte, stammen die Truppen vermutlich nicht aus dem selben Dorf oder der angreifer hatte ein Speed-artefakt"
         Catch ex As Exception
             MsgBox(ex.ToString)
